@@ -1,0 +1,51 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Unlocker_Tab_Watermark_Bulk_Clear_list_Button As Button
+    Friend WithEvents Unlocker_Tab_RenameFolders_Bulk_Clear_List_Button As Button
+    Friend WithEvents Unlocker_Tab_RenameFiles_Bulk_Clear_List_Button As Button
+    Friend WithEvents Settings_Tab_Report_Bug_Label As Label
+    Friend WithEvents Settings_Save_Button_Saved_Label As Label
+    Friend WithEvents Clean_Tab_Shutdown_After_Clean_CheckBox As CheckBox
+    Friend WithEvents Key_Find_ListBox_Title_label As Label
+    Friend WithEvents Label6 As Label
+    Friend WithEvents Label4 As Label
+    Friend WithEvents Label2 As Label
+    Friend WithEvents Label1 As Label
+    Friend WithEvents Settings_Tab_Activate_PRO_TextBox As TextBox
+    Friend WithEvents Settings_Tab_Activate_PRO_Button As Button
+    Friend WithEvents Productkeys_Yearly_Label As Label
+    Friend WithEvents Check_For_Updates_Label As Label
+    Friend WithEvents Pro_Tools_Tab_Main_TabControl_Panel As Panel
+    Friend WithEvents Pro_Tools_Tab_Main_TabControl As TabControl
+    Friend WithEvents TabPage6 As TabPage
+    Friend WithEvents Pro_Tools_Tab_DNS_Changer_Button As Button
+    Friend WithEvents Label8 As Label
+    Friend WithEvents Pro_Tools_Tab_DNS_Changer_ListBox As ListBox
+    Friend WithEvents TabPage7 As TabPage
+    Friend WithEvents Pro_Tools_Tab_DNS_Changer_AdapterName_Label As Label
+    Friend WithEvents Pro_Tools_Tab_DNS_Changer_InterfaceName_Label As Label
+    Friend WithEvents Main_TabControl_ProTools_Label As Label
+    Friend WithEvents Pro_Tools_Tab_DNS_Changer_Button_Label As Label
+    Friend WithEvents Label41 As Label
+    Friend WithEvents Label39 As Label
+    Friend WithEvents Label42 As Label
+    Friend WithEvents Pro_Tools_Tab_Bulk_Uninstaller_Menu_Label As Label
+    Friend WithEvents Pro_Tools_Tab_DNS_Changer_Menu_Label As Label
+    Friend WithEvents Pro_Tools_Tab_Bulk_Uninstaller_Uninstall_Button As Button
+    Friend WithEvents Pro_Tools_Tab_Bulk_Uninstaller_Refresh_Button As Button
+    Friend WithEvents Pro_Tools_Tab_Bulk_Uninstaller_CheckedListBox As CheckedListBox
+    Friend WithEvents ExitEasySystemUtilityToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents Pro_Tools_Tab_DNS_Changer_ComboBox As ComboBox
+    Friend WithEvents Pro_Tools_Tab_DNS_Changer_Reset_Button As Button
+    Friend WithEvents TabPage18 As TabPage
+    Friend WithEvents Large_Folder_Tab_Bulk_Clear_List_Button As Button
+    Friend WithEvents Large_Folder_Tab_Bulk_Browse_Button As Button
+    Friend WithEvents Large_Folder_Tab_Bulk_Remove_List_Button As Button
+    Friend WithEvents Panel12 As Panel
+    Friend WithEvents Large_Folder_Tab_Bulk_Finish_Label As Label
+    Friend WithEvents Label67 As Label
+    Friend WithEvents Large_Folder_Tab_Browse_TextBox As TextBox
+    Friend WithEvents Large_Folder_Tab_Browse_Button As Button
+    Friend WithEvents Large_Folder_Tab_Remove_Button As Button
+End Class

@@ -1,0 +1,54 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Large_Folder_Tab_Bulk_Delete_Folder_Button As Button
+    Friend WithEvents Large_Folder_Tab_Finished_Label As Label
+    Friend WithEvents Large_Folder_Tab_Bulk_Browse_Button2 As Button
+    Friend WithEvents Label76 As Label
+    Friend WithEvents Large_Folder_Tab_Bulk_ListBox As ListBox
+    Friend WithEvents Label77 As Label
+    Friend WithEvents Label78 As Label
+    Friend WithEvents Unlocker_TabControl_LargeFolders_Label As Label
+    Friend WithEvents Label53 As Label
+    Friend WithEvents Pro_Tools_Tab_Top_Menu_Panel As Panel
+    Friend WithEvents Clean_Tab_CheckedListBox_Save_Button As Button
+    Friend WithEvents Launch_Tab_Clear_List_Button As Button
+    Friend WithEvents Clean_Tab_Software_CheckedListBox As CheckedListBox
+    Friend WithEvents Buy_Pro_Label As Label
+    Friend WithEvents AD_Holder_PictureBox As PictureBox
+    Friend WithEvents AD_Holder_PictureBox_Close_Label As Label
+    Friend WithEvents Updates_Timer As Timer
+    Friend WithEvents Label14 As Label
+    Friend WithEvents TabPage19 As TabPage
+    Friend WithEvents ToolStripMenuItem2 As ToolStripMenuItem
+    Friend WithEvents Settings_Quick_Clean_System_Tray_CheckBox As CheckBox
+    Friend WithEvents ESU_Current_Version_Label As Label
+    Friend WithEvents Repair_Tab_Attempt_Repair_Graphical_Glitches_Button As Button
+    Friend WithEvents Label81 As Label
+    Friend WithEvents Label80 As Label
+    Friend WithEvents Label79 As Label
+    Friend WithEvents Label75 As Label
+    Friend WithEvents Label74 As Label
+    Friend WithEvents Label63 As Label
+    Friend WithEvents Label34 As Label
+    Friend WithEvents Home_Tab_Purchase_Button As Button
+    Friend WithEvents Panel18 As Panel
+    Friend WithEvents Settings_Tab_Purchase_PRO_Button As Button
+    Friend WithEvents Main_TabControl_Community_Label As Label
+    Friend WithEvents Productkeys_Lifetime_Label As Label
+    Friend WithEvents Start_ESU_As_Admin_Button As Button
+    Friend WithEvents ToolStripSeparator1 As ToolStripSeparator
+    Friend WithEvents Dead_PixelTab_Main_Panel As Panel
+    Friend WithEvents Dead_PixelTab_Title_Panel As Panel
+    Friend WithEvents Dead_Pixel_Tab_Border_Panel As Panel
+    Friend WithEvents Label104 As Label
+    Friend WithEvents Label107 As Label
+    Friend WithEvents Dead_PixelTab_Run_Fixer_Button As Button
+    Friend WithEvents Label106 As Label
+    Friend WithEvents Dead_PixelTab_Start_Test_Button As Button
+    Friend WithEvents Label105 As Label
+    Friend WithEvents Dead_PixelTab_Start_Test_Custom_Color_PictureBox As PictureBox
+    Friend WithEvents Dead_PixelTab_Start_Test_Orange_Color_PictureBox As PictureBox
+    Friend WithEvents Dead_PixelTab_Start_Test_Pink_Color_PictureBox As PictureBox
+    Friend WithEvents Dead_PixelTab_Start_Test_Yellow_Color_PictureBox As PictureBox
+End Class

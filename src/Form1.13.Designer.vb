@@ -1,0 +1,54 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Dead_PixelTab_Start_Test_Blue_Color_PictureBox As PictureBox
+    Friend WithEvents Dead_PixelTab_Start_Test_Green_Color_PictureBox As PictureBox
+    Friend WithEvents Dead_PixelTab_Start_Test_Red_Color_PictureBox As PictureBox
+    Friend WithEvents Dead_PixelTab_Start_Test_Black_Color_PictureBox As PictureBox
+    Friend WithEvents Dead_PixelTab_Start_Test_White_Color_PictureBox As PictureBox
+    Friend WithEvents Dead_PixelTab_Close_Label As Label
+    Friend WithEvents Repair_Tab_Attempt_Repair_Dead_Pixels_Button As Button
+    Friend WithEvents Label85 As Label
+    Friend WithEvents Label84 As Label
+    Friend WithEvents Label83 As Label
+    Friend WithEvents Label82 As Label
+    Friend WithEvents Label86 As Label
+    Friend WithEvents Clean_Tab_RichTextBox_ContextMenuStrip As ContextMenuStrip
+    Friend WithEvents ToolStripMenuItem3 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem4 As ToolStripMenuItem
+    Friend WithEvents Label87 As Label
+    Friend WithEvents Finder_TabControl As TabControl
+    Friend WithEvents TabPage20 As TabPage
+    Friend WithEvents Finder_Tab_Large_Files_ListBox As ListBox
+    Friend WithEvents TabPage21 As TabPage
+    Friend WithEvents Label38 As Label
+    Friend WithEvents Finder_Tab_Large_Files_Scan_Button As Button
+    Friend WithEvents Finder_Tab_Large_Files_DriveLetter_Scan_ComboBox As ComboBox
+    Friend WithEvents Finder_Tab_Large_Files_Scan_Button_Label As Label
+    Friend WithEvents Label88 As Label
+    Friend WithEvents Finder_Tab_Large_Files_Menu_Label As Label
+    Friend WithEvents Finder_Tab_Wifi_Password_Menu_Label As Label
+    Friend WithEvents Panel14 As Panel
+    Friend WithEvents ToolTip1 As ToolTip
+    Friend WithEvents Clean_Tab_CheckedListBox_Include_Button As Button
+    Friend WithEvents Label89 As Label
+    Friend WithEvents Repair_Tab_Attempt_Repair_System_Files_Button As Button
+    Friend WithEvents TabPage22 As TabPage
+    Friend WithEvents Finder_Tab_Large_Folders_Scan_Button_Label As Label
+    Friend WithEvents Label91 As Label
+    Friend WithEvents Label92 As Label
+    Friend WithEvents Finder_Tab_Large_Folders_Scan_Button As Button
+    Friend WithEvents Finder_Tab_Large_Folders_DriveLetter_Scan_ComboBox As ComboBox
+    Friend WithEvents Finder_Tab_Large_Folders_ListBox As ListBox
+    Friend WithEvents Finder_Tab_Large_Folders_Menu_Label As Label
+    Friend WithEvents Settings_Rename_Files_Before_Removing_CheckBox As CheckBox
+    Friend WithEvents Label90 As Label
+    Friend WithEvents Repair_Tab_Attempt_Repair_Internet_Button As Button
+    Friend WithEvents Label93 As Label
+    Friend WithEvents Settings_Tab_Main_TabControl_Panel As Panel
+    Friend WithEvents Settings_Tab_Main_TabControl As TabControl
+    Friend WithEvents TabPage23 As TabPage
+    Friend WithEvents TabPage24 As TabPage
+    Friend WithEvents Settings_Tab_Activate_Menu_Label As Label
+    Friend WithEvents Settings_Tab_Settings_Menu_Label As Label
+End Class

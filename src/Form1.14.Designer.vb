@@ -1,0 +1,54 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Settings_Tab_Custom_Include_Menu_Label As Label
+    Friend WithEvents Settings_Tab_Top_Menu_Panel As Panel
+    Friend WithEvents TabPage25 As TabPage
+    Friend WithEvents TabPage26 As TabPage
+    Friend WithEvents Settings_Tab_Key_Icon_Label As Label
+    Friend WithEvents Settings_Tab_Custom_Include_Browse_TextBox_Remove_Button As Button
+    Friend WithEvents Settings_Tab_Custom_Include_Custom_Paths_ListBox As ListBox
+    Friend WithEvents Settings_Tab_Custom_Include_Browse_TextBox As TextBox
+    Friend WithEvents Settings_Tab_Custom_Include_Browse_TextBox_Browse_Button As Button
+    Friend WithEvents Settings_Tab_Custom_Include_Browse_TextBox_Add_Button As Button
+    Friend WithEvents Label94 As Label
+    Friend WithEvents Settings_Tab_Custom_Settings_Save_Button As Button
+    Friend WithEvents Settings_Tab_Custom_Settings_Save_Button_Label As Label
+    Friend WithEvents Settings_Tab_Custom_Exclude_Menu_Label As Label
+    Friend WithEvents Settings_Tab_Custom_Exclude_Settings_Save_Button As Button
+    Friend WithEvents Settings_Tab_Custom_Exclude_Settings_Save_Button_Label As Label
+    Friend WithEvents Label96 As Label
+    Friend WithEvents Settings_Tab_Custom_Exclude_Browse_TextBox_Remove_Button As Button
+    Friend WithEvents Settings_Tab_Custom_Exclude_Custom_Paths_ListBox As ListBox
+    Friend WithEvents Settings_Tab_Custom_Exclude_Browse_TextBox As TextBox
+    Friend WithEvents Settings_Tab_Custom_Exclude_Browse_TextBox_Browse_Button As Button
+    Friend WithEvents Settings_Tab_Custom_Exclude_Browse_TextBox_Add_Button As Button
+    Friend WithEvents Clean_Tab_CheckedListBox_Exclude_Button As Button
+    Friend WithEvents Finder_Tab_Large_User_Profile_Menu_Label As Label
+    Friend WithEvents TabPage27 As TabPage
+    Friend WithEvents Label95 As Label
+    Friend WithEvents Label97 As Label
+    Friend WithEvents User_Profile_Storage_Space_ListBox As ListBox
+    Friend WithEvents Finder_Tab_Large_User_Profile_Button_Label As Label
+    Friend WithEvents Main_Did_You_Know_Label As Label
+    Friend WithEvents DidYouKnowTimer As Timer
+    Friend WithEvents Settings_Language_ComboBox As ComboBox
+    Friend WithEvents Label98 As Label
+    Friend WithEvents Current_Language_Label As Label
+    Friend WithEvents Button1 As Button
+    Friend WithEvents RichTextBox1 As RichTextBox
+    Friend WithEvents Settings_Language_ComboBox1 As ComboBox
+    Friend WithEvents Label101 As Label
+    Friend WithEvents Repair_Tab_Attempt_Repair_Firefox_Button As Button
+    Friend WithEvents Label100 As Label
+    Friend WithEvents Repair_Tab_Attempt_Repair_Chrome_Button As Button
+    Friend WithEvents Label99 As Label
+    Friend WithEvents Repair_Tab_Attempt_Repair_Edge_Button As Button
+    Friend WithEvents Settings_Tab_Activate_ESU_Panel As Panel
+    Friend WithEvents Label102 As Label
+    Friend WithEvents Label103 As Label
+    Friend WithEvents Label108 As Label
+    Friend WithEvents Settings_Share_Usage_Analytics_CheckBox As CheckBox
+    Friend WithEvents PictureBox1 As PictureBox
+    Friend WithEvents Panel11 As Panel
+End Class

@@ -1,0 +1,52 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Home_Tab_Overview_Motherboard_Label As System.Windows.Forms.Label
+    Friend WithEvents Home_Tab_Overview_Memory_Label As System.Windows.Forms.Label
+    Friend WithEvents Home_Tab_Overview_Graphics_Label As System.Windows.Forms.Label
+    Friend WithEvents Home_Tab_Overview_CPU_Label As System.Windows.Forms.Label
+    Friend WithEvents TabPage9 As System.Windows.Forms.TabPage
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents Clean_Tab_CheckedListBox_Software_Button As System.Windows.Forms.Button
+    Friend WithEvents Clean_Tab_CheckedListBox_Windows_Button As System.Windows.Forms.Button
+    Friend WithEvents Clean_Tab_CheckedListBox_Header_Label As System.Windows.Forms.Label
+    Friend WithEvents TabPage10 As System.Windows.Forms.TabPage
+    Friend WithEvents Main_TabControl_Generator_Label As System.Windows.Forms.Label
+    Friend WithEvents Main_TabControl_Launch_Label As System.Windows.Forms.Label
+    Friend WithEvents Main_TabControl_Settings_Label As System.Windows.Forms.Label
+    Friend WithEvents Generator_Tab_TrackBar As System.Windows.Forms.TrackBar
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents Generator_Tab_NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Generator_Tab_Single_TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Label29 As System.Windows.Forms.Label
+    Friend WithEvents Generator_Tab_Bulk_Textbox As System.Windows.Forms.TextBox
+    Friend WithEvents Generator_Tab_Bulk_Copy_Password_Button As System.Windows.Forms.Button
+    Friend WithEvents Generator_Tab_Single_Copy_Password_Button As System.Windows.Forms.Button
+    Friend WithEvents Label28 As System.Windows.Forms.Label
+    Friend WithEvents Generator_Tab_CheckedListBox As System.Windows.Forms.CheckedListBox
+    Friend WithEvents Generator_Tab_Bulk_Button As System.Windows.Forms.Button
+    Friend WithEvents Generator_Tab_Bulk_NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents TabPage11 As System.Windows.Forms.TabPage
+    Friend WithEvents Main_TabControl_Repair_Label As System.Windows.Forms.Label
+    Friend WithEvents Label32 As System.Windows.Forms.Label
+    Friend WithEvents Repair_Tab_Attempt_Repair_Button As System.Windows.Forms.Button
+    Friend WithEvents Repair_Tab_Browse_Button As System.Windows.Forms.Button
+    Friend WithEvents Repair_Tab_Browse_Repair_TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Label31 As System.Windows.Forms.Label
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents Repair_Tab_Deep_Attempt_Repair_Button As System.Windows.Forms.Button
+    Friend WithEvents Repair_Tab_Attempt_Repair_Button_Label As System.Windows.Forms.Label
+    Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents Info_RichTextBox As System.Windows.Forms.RichTextBox
+    Friend WithEvents Timer_Task As System.Windows.Forms.Timer
+    Friend WithEvents Easy_System_Utility_Title_Label As System.Windows.Forms.Label
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents Unlock_Pro_Version_Label As System.Windows.Forms.Label
+    Friend WithEvents Main_Close_Label As System.Windows.Forms.Label
+    Friend WithEvents Main_Minimize_Label As System.Windows.Forms.Label
+    Friend WithEvents Panel4 As System.Windows.Forms.Panel
+    Friend WithEvents Panel5 As System.Windows.Forms.Panel
+    Friend WithEvents Panel6 As System.Windows.Forms.Panel
+    Friend WithEvents Panel7 As System.Windows.Forms.Panel
+End Class

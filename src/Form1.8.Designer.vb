@@ -1,0 +1,55 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Panel9 As Panel
+    Friend WithEvents Panel8 As Panel
+    Friend WithEvents Panel10 As Panel
+    Friend WithEvents Easy_System_Utility_Main_Top_Title_Label As Label
+    Friend WithEvents Panel13 As Panel
+    Friend WithEvents Label33 As Label
+    Friend WithEvents Launch_Tab_ListBox As ListBox
+    Friend WithEvents Launch_Tab_Add_Button As Button
+    Friend WithEvents Launch_Tab_Browse_Button As Button
+    Friend WithEvents Launch_Tab_Browse_TextBox As TextBox
+    Friend WithEvents Label37 As Label
+    Friend WithEvents Launch_Tab_Remove_Button As Button
+    Friend WithEvents Launch_Tab_Browse_ComboBox As ComboBox
+    Friend WithEvents ContextMenuStrip1 As ContextMenuStrip
+    Friend WithEvents ToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents NotifyIcon1 As NotifyIcon
+    Friend WithEvents Label35 As Label
+    Friend WithEvents Unlocker_TabControl_Panel As Panel
+    Friend WithEvents Unlocker_TabControl As TabControl
+    Friend WithEvents TabPage12 As TabPage
+    Friend WithEvents TabPage13 As TabPage
+    Friend WithEvents Label36 As Label
+    Friend WithEvents Panel15 As Panel
+    Friend WithEvents Label40 As Label
+    Friend WithEvents Unlocker_Tab_Unlock_File_TextBox As TextBox
+    Friend WithEvents Unlocker_Tab_Browse_Unlock_File_Button As Button
+    Friend WithEvents Unlocker_Tab_Unlock_Unlock_File_Button As Button
+    Friend WithEvents Unlocker_Tab_Unlock_Files_Finished_Label As Label
+    Friend WithEvents Label43 As Label
+    Friend WithEvents Label44 As Label
+    Friend WithEvents TabPage14 As TabPage
+    Friend WithEvents Unlocker_Tab_Image_Browse_TextBox As TextBox
+    Friend WithEvents Unlocker_Tab_Image_Reduce_Size_Button As Button
+    Friend WithEvents Label47 As Label
+    Friend WithEvents Unlocker_Tab_Image_Browse_Button As Button
+    Friend WithEvents Label48 As Label
+    Friend WithEvents Settings_Save_Button As Button
+    Friend WithEvents Settings_Context_Menu_CheckBox As CheckBox
+    Friend WithEvents Settings_Start_With_Windows_CheckBox As CheckBox
+    Friend WithEvents TabPage15 As TabPage
+    Friend WithEvents Unlocker_Tab_Watermark_Apply_Button As Button
+    Friend WithEvents Label50 As Label
+    Friend WithEvents Unlocker_Tab_Watermark_Browse_Button As Button
+    Friend WithEvents Unlocker_Tab_Watermark_Browse_TextBox As TextBox
+    Friend WithEvents Label51 As Label
+    Friend WithEvents Unlocker_Tab_Watermark_WatermarkText_TextBox As TextBox
+    Friend WithEvents Unlocker_TabControl_Watermark_Label As Label
+    Friend WithEvents Unlocker_TabControl_Image_Size_Label As Label
+    Friend WithEvents Unlocker_TabControl_Unlock_Files_Label As Label
+    Friend WithEvents Unlocker_TabControl_Unlock_Folders_Label As Label
+    Friend WithEvents Unlocker_Tab_Top_Menu_Panel As Panel
+End Class

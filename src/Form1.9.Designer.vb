@@ -1,0 +1,53 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Home_Tab_Quick_Link_Label5 As System.Windows.Forms.Label
+    Friend WithEvents Home_Tab_Quick_Link_Label4 As System.Windows.Forms.Label
+    Friend WithEvents Home_Tab_Quick_Link_Label3 As System.Windows.Forms.Label
+    Friend WithEvents Panel16 As System.Windows.Forms.Panel
+    Friend WithEvents Unlocker_Tab_Image_Reduce_Size_Finish_Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label54 As System.Windows.Forms.Label
+    Friend WithEvents Unlocker_Tab_Image_Reduce_Size_Button2 As System.Windows.Forms.Button
+    Friend WithEvents Unlocker_Tab_Image_Add_File_Button As System.Windows.Forms.Button
+    Friend WithEvents Unlocker_Tab_Image_Bulk_ListBox As System.Windows.Forms.ListBox
+    Friend WithEvents Label55 As System.Windows.Forms.Label
+    Friend WithEvents Label56 As System.Windows.Forms.Label
+    Friend WithEvents Panel17 As System.Windows.Forms.Panel
+    Friend WithEvents Label52 As System.Windows.Forms.Label
+    Friend WithEvents Label58 As System.Windows.Forms.Label
+    Friend WithEvents Unlocker_Tab_Watermark_Bulk_Add_Images_Button As System.Windows.Forms.Button
+    Friend WithEvents Unlocker_Tab_Watermark_Bulk_Image_ListBox As System.Windows.Forms.ListBox
+    Friend WithEvents Unlocker_Tab_Watermark_Bulk_Remove_Image_Button As System.Windows.Forms.Button
+    Friend WithEvents Label59 As System.Windows.Forms.Label
+    Friend WithEvents Label60 As System.Windows.Forms.Label
+    Friend WithEvents Label57 As System.Windows.Forms.Label
+    Friend WithEvents Label61 As System.Windows.Forms.Label
+    Friend WithEvents Unlocker_Tab_Watermark_WatermarkText_TextBox2 As System.Windows.Forms.TextBox
+    Friend WithEvents Unlocker_TabControl_RenameFiles_Label As System.Windows.Forms.Label
+    Friend WithEvents Unlocker_TabControl_RenameFolders_Label As System.Windows.Forms.Label
+    Friend WithEvents Settings_AutoClean_DateTimePicker As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Settings_AutoClean_Days_ComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents Settings_AutoClean_Task_ComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents Settings_AutoClean_CheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents Label64 As System.Windows.Forms.Label
+    Friend WithEvents Settings_Clean_On_Windows_Startup_CheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents Repair_Tab_Attempt_Repair_Printer_Button As System.Windows.Forms.Button
+    Friend WithEvents Unlocker_Tab_Bulk_Image_Quality_TrackBar As System.Windows.Forms.TrackBar
+    Friend WithEvents Unlocker_Tab_Bulk_Image_Quality_TrackBar_Label As System.Windows.Forms.Label
+    Friend WithEvents Unlocker_Tab_Bulk_Image_Dimensions_CheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents Unlocker_Tab_Bulk_Image_Dimensions_Height_TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Unlocker_Tab_Bulk_Image_Dimensions_Width_TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Label66 As System.Windows.Forms.Label
+    Friend WithEvents Unlocker_Tab_Bulk_Image_Resample_ComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents Label65 As System.Windows.Forms.Label
+    Friend WithEvents Unlocker_Tab_Image_Bulk_Remove_File_Button As System.Windows.Forms.Button
+    Friend WithEvents Unlocker_Tab_Watermark_Bulk_Add_Watermark_Button As System.Windows.Forms.Button
+    Friend WithEvents Unlocker_Tab_Watermark_Bulk_Opacity_TrackBar_label As System.Windows.Forms.Label
+    Friend WithEvents Unlocker_Tab_Watermark_Bulk_Opacity_TrackBar As System.Windows.Forms.TrackBar
+    Friend WithEvents ColorDialog1 As System.Windows.Forms.ColorDialog
+    Friend WithEvents Unlocker_Tab_Watermark_Bulk_Colour_PictureBox As System.Windows.Forms.PictureBox
+    Friend WithEvents Unlocker_Tab_Watermark_Bulk_Font_ComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents Label68 As System.Windows.Forms.Label
+    Friend WithEvents Unlocker_Tab_Watermark_Bulk_Font_Size_ComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents TabPage16 As System.Windows.Forms.TabPage
+End Class

@@ -1,0 +1,268 @@
+Public Class SettingsCodeFile
+    Public Shared Sub SaveSettingsSub()
+        ' CreateDirectory does nothing if the folder already exists, so it is safe to run on every
+        ' save.
+        IO.Directory.CreateDirectory(GlobalVariables.localappdata & "\ValdaNix\Easy System Utility\")
+        Dim path As String = GlobalVariables.localappdata & "\ValdaNix\Easy System Utility\config.txt"
+        ' The StreamWriter replaces the whole file, so every setting must be written on each save.
+        Using outputFile As New System.IO.StreamWriter(path)
+            'Minimise to System Tray
+            If Form1.Settings_Minimise_System_Tray_CheckBox.Checked = True Then
+                outputFile.WriteLine("Minimise-System-Tray=True")
+            Else
+                outputFile.WriteLine("Minimise-System-Tray=False")
+            End If
+            'Auto Clean Settings
+            If Form1.Settings_AutoClean_CheckBox.Checked = True Then
+                outputFile.WriteLine("Auto-Clean-Enabled=True")
+                ' Saving also turns the auto-clean timer on or off to match the checkbox.
+                Form1.AutoCleanTimer.Enabled = True
+                ' A combo text other than Daily, Weekly or Monthly writes no task type or time.
+                If Form1.Settings_AutoClean_Task_ComboBox.Text = "Daily" Then
+                    outputFile.WriteLine("Auto-Clean-Task-ComboBox=Daily")
+                    Dim dt As DateTime = Form1.Settings_AutoClean_DateTimePicker.Value
+                    ' The saved time is the picker value plus one interval, e.g. a Daily picker at
+                    ' 10 Jan 09:00 writes 11 Jan 09:00. Load puts this advanced value back into
+                    ' the picker, so each later save moves it on by another interval.
+                    dt = dt.AddDays(1)
+                    ' The date is written and read back (CDate) in the current culture's format,
+                    ' so the file must be read under the same culture it was written in.
+                    outputFile.WriteLine("Auto-Clean-Task-Time=" & dt)
+                End If
+                If Form1.Settings_AutoClean_Task_ComboBox.Text = "Weekly" Then
+                    outputFile.WriteLine("Auto-Clean-Task-ComboBox=Weekly")
+                    Dim wt As DateTime = Form1.Settings_AutoClean_DateTimePicker.Value
+                    wt = wt.AddDays(7)
+                    outputFile.WriteLine("Auto-Clean-Task-Time=" & wt)
+                End If
+                If Form1.Settings_AutoClean_Task_ComboBox.Text = "Monthly" Then
+                    outputFile.WriteLine("Auto-Clean-Task-ComboBox=Monthly")
+                    Dim mt As DateTime = Form1.Settings_AutoClean_DateTimePicker.Value
+                    mt = mt.AddMonths(1)
+                    outputFile.WriteLine("Auto-Clean-Task-Time=" & mt)
+                    GlobalVariables.GlobalAutoCleanTaskTime = CStr(mt)
+                End If
+            Else
+                outputFile.WriteLine("Auto-Clean-Enabled=False")
+                Form1.AutoCleanTimer.Enabled = False
+            End If
+            'Run Clean Windows Startup Settings
+            If Form1.Settings_Clean_On_Windows_Startup_CheckBox.Checked = True Then
+                outputFile.WriteLine("Run-Clean-On-Windows-Startup=True")
+            Else
+                outputFile.WriteLine("Run-Clean-On-Windows-Startup=False")
+            End If
+            'Launch Items List Settings
+            Dim includedApplications As New List(Of String)
+            For Each item In Form1.Launch_Tab_ListBox.Items
+                outputFile.WriteLine("Launch-Items-List=" & item.ToString)
+            Next
+            'Clean Items CheckedListbox Settings
+            For Each item1 In Form1.Clean_Tab_CheckedListBox.CheckedItems
+                outputFile.WriteLine("Clean-Items-List-Checked=" & item1.ToString)
+            Next
+            'Clean Items Softwares CheckedListbox Settings
+            For Each item1 In Form1.Clean_Tab_Software_CheckedListBox.CheckedItems
+                outputFile.WriteLine("Clean-Items-List-Checked=" & item1.ToString)
+            Next
+            'Start with Windows
+            If Form1.Settings_Start_With_Windows_CheckBox.Checked = True Then
+                outputFile.WriteLine("ESU-Start-With-Windows=True")
+            Else
+                outputFile.WriteLine("ESU-Start-With-Windows=False")
+            End If
+            'Quick Clean System Tray option
+            If Form1.Settings_Quick_Clean_System_Tray_CheckBox.Checked = True Then
+                outputFile.WriteLine("Quick-Clean-System-Tray=True")
+            Else
+                outputFile.WriteLine("Quick-Clean-System-Tray=False")
+            End If
+            'Selected Language
+            outputFile.WriteLine("Settings-ESU-Language=" & Form1.Settings_Language_ComboBox.Text)
+            'Custom Include Custom Paths
+            Dim includedCustomPaths As New List(Of String)
+            For Each item In Form1.Settings_Tab_Custom_Include_Custom_Paths_ListBox.Items
+                outputFile.WriteLine("Custom-Include-Items-List=" & item.ToString)
+            Next
+            'Custom Exclude Custom Paths
+            Dim excludedCustomPaths As New List(Of String)
+            For Each item In Form1.Settings_Tab_Custom_Exclude_Custom_Paths_ListBox.Items
+                outputFile.WriteLine("Custom-Exclude-Items-List=" & item.ToString)
+            Next
+            'Share Usage Analytics
+            outputFile.WriteLine("EnableAnalytics=" & Form1.Settings_Share_Usage_Analytics_CheckBox.Checked)
+            'Ad Popup Next Shown Date
+            If NotificationWindowForm.AD_Popup_Shown_Label.Text = "True" Then
+                ' Once a popup has been shown, its date becomes now. Otherwise the date loaded
+                ' earlier is written back unchanged.
+                outputFile.WriteLine("APU=" & DateTime.Now)
+            Else
+                outputFile.WriteLine("APU=" & GlobalVariables.adpopupdate)
+            End If
+            If NotificationWindowForm.Feedback_Popup_Shown_Label.Text = "True" Then
+                outputFile.WriteLine("APU2=" & DateTime.Now)
+            Else
+                outputFile.WriteLine("APU2=" & GlobalVariables.feedbackpopupdate)
+            End If
+
+            ' APU3 is written only when the ad popup was shown, so in other cases the key drops
+            ' out of the file.
+            If NotificationWindowForm.AD_Popup_Shown_Label.Text = "True" Then
+                outputFile.WriteLine("APU3=" & GlobalVariables.pushadpopup)
+            End If
+        End Using
+        If Form1.Settings_Start_With_Windows_CheckBox.Checked = True Then
+            Try
+                Dim registryKey As Microsoft.Win32.RegistryKey
+                registryKey = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run", True)
+                ' CreateSubKey opens the key for writing, or creates it if it does not exist.
+                If registryKey Is Nothing Then
+                    registryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run")
+                End If
+                ' The path is quoted so that spaces in it survive. The -wstart argument marks a
+                ' launch made by Windows at sign-in.
+                registryKey.SetValue("Easy System Utility", $"""{Application.ExecutablePath}"" -wstart")
+                registryKey.Close()
+            Catch ex As Exception
+
+            End Try
+        End If
+        If Form1.Settings_Start_With_Windows_CheckBox.Checked = False Then
+            Try
+                Dim registryKey As Microsoft.Win32.RegistryKey
+                registryKey = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run", True)
+                If registryKey IsNot Nothing Then
+                    ' DeleteValue throws when the value does not exist. The empty Catch absorbs
+                    ' this, along with any access error.
+                    registryKey.DeleteValue("Easy System Utility")
+                    registryKey.Close()
+                End If
+            Catch ex As Exception
+
+            End Try
+        End If
+    End Sub
+    Public Shared Sub LoadSettingsSub()
+        Dim checkconfigcontents As String = "False"
+        Try
+            For Each line As String In System.IO.File.ReadLines(GlobalVariables.localappdata & "\ValdaNix\Easy System Utility\config.txt")
+                Dim stringFilePath As String = line
+                Dim stringFileName As String = System.IO.Path.GetFileNameWithoutExtension(stringFilePath)
+                checkconfigcontents = "True"
+                If line.Contains("Minimise-System-Tray=") Then
+                    stringFilePath = stringFilePath.Replace("Minimise-System-Tray=", "")
+                    Form1.Settings_Minimise_System_Tray_CheckBox.Checked = CBool(stringFilePath)
+                End If
+                ' The auto-clean and clean-on-startup keys are applied only when GlobalActivatePro
+                ' is "True". Otherwise the form keeps its current values, and the next save writes
+                ' those instead of the file's.
+                If GlobalVariables.GlobalActivatePro = "True" Then
+                    If line.Contains("Auto-Clean-Enabled=") Then
+                        stringFilePath = stringFilePath.Replace("Auto-Clean-Enabled=", "")
+                        Form1.Settings_AutoClean_CheckBox.Checked = CBool(stringFilePath)
+                    End If
+                    If line.Contains("Auto-Clean-Task-ComboBox=") Then
+                        stringFilePath = stringFilePath.Replace("Auto-Clean-Task-ComboBox=", "")
+                        Form1.Settings_AutoClean_Task_ComboBox.Text = stringFilePath
+                    End If
+                    If line.Contains("Auto-Clean-Task-Time=") Then
+                        stringFilePath = stringFilePath.Replace("Auto-Clean-Task-Time=", "")
+                        Form1.Settings_AutoClean_DateTimePicker.Value = CDate(stringFilePath)
+                        GlobalVariables.GlobalAutoCleanTaskTime = stringFilePath
+                    End If
+                    If line.Contains("Run-Clean-On-Windows-Startup=") Then
+                        stringFilePath = stringFilePath.Replace("Run-Clean-On-Windows-Startup=", "")
+                        Form1.Settings_Clean_On_Windows_Startup_CheckBox.Checked = CBool(stringFilePath)
+                    End If
+                End If
+                If line.Contains("Launch-Items-List=") Then
+                    stringFilePath = stringFilePath.Replace("Launch-Items-List=", "")
+                    ' Items are appended without clearing the list first, so a second load adds
+                    ' duplicates.
+                    Form1.Launch_Tab_ListBox.Items.Add(stringFilePath)
+                    ' Each item is inserted at index 0, so the menu shows launch items in the
+                    ' reverse of file order.
+                    Form1.ContextMenuStrip1.Items.Insert(0, New ToolStripMenuItem(stringFilePath))
+                End If
+                If line.Contains("Clean-Items-List-Checked=") Then
+                    stringFilePath = stringFilePath.Replace("Clean-Items-List-Checked=", "")
+                    ' FindString matches the first item starting with the text, ignoring case, not
+                    ' only an exact name.
+                    Dim targetIndex As Integer = Form1.Clean_Tab_CheckedListBox.FindString(stringFilePath)
+                    Dim targetIndex2 As Integer = Form1.Clean_Tab_Software_CheckedListBox.FindString(stringFilePath)
+                    If targetIndex <> -1 Then
+                        Form1.Clean_Tab_CheckedListBox.SetItemChecked(targetIndex, True) ' Sets the item as checked
+                    End If
+                    If targetIndex2 <> -1 Then
+                        Form1.Clean_Tab_Software_CheckedListBox.SetItemChecked(targetIndex2, True) ' Sets the item as checked
+                    End If
+                End If
+                If line.Contains("ESU-Start-With-Windows=") Then
+                    stringFilePath = stringFilePath.Replace("ESU-Start-With-Windows=", "")
+                    Form1.Settings_Start_With_Windows_CheckBox.Checked = CBool(stringFilePath)
+                End If
+                If line.Contains("Quick-Clean-System-Tray=") Then
+                    stringFilePath = stringFilePath.Replace("Quick-Clean-System-Tray=", "")
+                    Form1.Settings_Quick_Clean_System_Tray_CheckBox.Checked = CBool(stringFilePath)
+                End If
+                If line.Contains("Settings-ESU-Language=") Then
+                    stringFilePath = stringFilePath.Replace("Settings-ESU-Language=", "")
+                    Form1.Settings_Language_ComboBox.Text = stringFilePath
+                    ' Unlisted language names leave the two-letter combo unchanged.
+                    If stringFilePath = "English" Then
+                        Form1.Settings_Language_ComboBox1.Text = "EN"
+                    End If
+                    If stringFilePath = "Arabic" Then
+                        Form1.Settings_Language_ComboBox1.Text = "AR"
+                    End If
+                    If stringFilePath = "Italian" Then
+                        Form1.Settings_Language_ComboBox1.Text = "IT"
+                    End If
+                    If stringFilePath = "Polish" Then
+                        Form1.Settings_Language_ComboBox1.Text = "PL"
+                    End If
+                    If stringFilePath = "French" Then
+                        Form1.Settings_Language_ComboBox1.Text = "FR"
+                    End If
+                    If stringFilePath = "German" Then
+                        Form1.Settings_Language_ComboBox1.Text = "DE"
+                    End If
+                    If stringFilePath = "Spanish" Then
+                        Form1.Settings_Language_ComboBox1.Text = "ES"
+                    End If
+                End If
+                If line.Contains("Custom-Include-Items-List=") Then
+                    stringFilePath = stringFilePath.Replace("Custom-Include-Items-List=", "")
+                    Form1.Settings_Tab_Custom_Include_Custom_Paths_ListBox.Items.Add(stringFilePath)
+                End If
+                If line.Contains("Custom-Exclude-Items-List=") Then
+                    stringFilePath = stringFilePath.Replace("Custom-Exclude-Items-List=", "")
+                    Form1.Settings_Tab_Custom_Exclude_Custom_Paths_ListBox.Items.Add(stringFilePath)
+                End If
+                If line.Contains("EnableAnalytics=") Then
+                    stringFilePath = stringFilePath.Replace("EnableAnalytics=", "")
+                    Form1.Settings_Share_Usage_Analytics_CheckBox.Checked = CBool(stringFilePath)
+                End If
+                If line.Contains("APU=") Then
+                    stringFilePath = stringFilePath.Replace("APU=", "")
+                    GlobalVariables.adpopupdate = stringFilePath
+                End If
+                If line.Contains("APU2=") Then
+                    stringFilePath = stringFilePath.Replace("APU2=", "")
+                    GlobalVariables.feedbackpopupdate = stringFilePath
+                End If
+                If line.Contains("APU3=") Then
+                    stringFilePath = stringFilePath.Replace("APU3=", "")
+                    GlobalVariables.pushadpopup = stringFilePath
+                End If
+            Next
+        Catch ex As Exception
+            ' Only a failure before the first line is read (for example, a missing file) writes a
+            ' fresh config from the current form state. A failure on a later line leaves the file
+            ' as it is.
+            If checkconfigcontents = "False" Then
+                SaveSettingsSub()
+            End If
+        End Try
+    End Sub
+End Class
