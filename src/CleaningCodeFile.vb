@@ -49,6 +49,7 @@ Partial Public Class CleaningCodeFile
             Analyze_Total_Option_File_Size_Info = 0
             If CleanOrAnalyze = "Clean" Then
                 Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
                 ' The label is set only after the awaited work returns, so it names the category
                 ' that has just finished.
@@ -56,6 +57,7 @@ Partial Public Class CleaningCodeFile
             End If
             If CleanOrAnalyze = "Analyze" Then
                 Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Analyzing: Custom Locations"
             End If
@@ -81,11 +83,13 @@ Partial Public Class CleaningCodeFile
             Analyze_Total_Option_File_Size_Info = 0
             If CleanOrAnalyze = "Clean" Then
                 Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Cleaning: Prefetch Files"
             End If
             If CleanOrAnalyze = "Analyze" Then
                 Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Analyzing: Prefetch Files"
             End If
@@ -127,6 +131,7 @@ Partial Public Class CleaningCodeFile
 
             If CleanOrAnalyze = "Analyze" Then
                 Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Analyzing: Recycle Bin Files"
             End If
@@ -206,11 +211,13 @@ Partial Public Class CleaningCodeFile
             If CleanOrAnalyze = "Clean" Then
 
                 Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Cleaning: Downloaded Program Files"
             End If
             If CleanOrAnalyze = "Analyze" Then
                 Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Analyzing: Downloaded Program Files"
             End If
@@ -229,11 +236,13 @@ Partial Public Class CleaningCodeFile
             Analyze_Total_Option_File_Size_Info = 0
             If CleanOrAnalyze = "Clean" Then
                 Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Cleaning: Temporary Files"
             End If
             If CleanOrAnalyze = "Analyze" Then
                 Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Analyzing: Temporary Files"
             End If
@@ -268,10 +277,12 @@ Partial Public Class CleaningCodeFile
             Analyze_Total_Option_File_Size_Info = 0
             If CleanOrAnalyze = "Clean" Then
                 Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(ThumbnailFiles, CleanOrAnalyze)
                                End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Cleaning: Thumbnail Cache Files"
             ElseIf CleanOrAnalyze = "Analyze" Then
                 Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(ThumbnailFiles, CleanOrAnalyze)
                                End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Analyzing: Thumbnail Cache Files"
             End If
@@ -288,10 +299,12 @@ Partial Public Class CleaningCodeFile
             Analyze_Total_Option_File_Size_Info = 0
             If CleanOrAnalyze = "Clean" Then
                 Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Cleaning: DirectX Shader Cache Files"
             ElseIf CleanOrAnalyze = "Analyze" Then
                 Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Analyzing: DirectX Shader Cache Files"
             End If
@@ -310,10 +323,12 @@ Partial Public Class CleaningCodeFile
             Analyze_Total_Option_File_Size_Info = 0
             If CleanOrAnalyze = "Clean" Then
                 Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Cleaning: Windows Log Files"
             ElseIf CleanOrAnalyze = "Analyze" Then
                 Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Analyzing: Windows Log Files"
             End If
@@ -331,10 +346,12 @@ Partial Public Class CleaningCodeFile
             Analyze_Total_Option_File_Size_Info = 0
             If CleanOrAnalyze = "Clean" Then
                 Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Cleaning: Windows Recent Files"
             ElseIf CleanOrAnalyze = "Analyze" Then
                 Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Analyzing: Windows Recent Files"
             End If
@@ -354,10 +371,12 @@ Partial Public Class CleaningCodeFile
             Analyze_Total_Option_File_Size_Info = 0
             If CleanOrAnalyze = "Clean" Then
                 Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Cleaning: Windows Delivery Optimisation Files"
             ElseIf CleanOrAnalyze = "Analyze" Then
                 Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Analyzing: Windows Delivery Optimisation Files"
             End If
@@ -375,10 +394,12 @@ Partial Public Class CleaningCodeFile
             Analyze_Total_Option_File_Size_Info = 0
             If CleanOrAnalyze = "Clean" Then
                 Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Cleaning: Windows Crash Dump Files"
             ElseIf CleanOrAnalyze = "Analyze" Then
                 Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Analyzing: Windows Crash Dump Files"
             End If
@@ -399,10 +420,12 @@ Partial Public Class CleaningCodeFile
 
             If CleanOrAnalyze = "Clean" Then
                 Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Cleaning: Windows Error Report Archive"
             ElseIf CleanOrAnalyze = "Analyze" Then
                 Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Analyzing: Windows Error Report Archive"
             End If
@@ -422,10 +445,12 @@ Partial Public Class CleaningCodeFile
 
             If CleanOrAnalyze = "Clean" Then
                 Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Cleaning: Windows Cryptnet Url Cache"
             ElseIf CleanOrAnalyze = "Analyze" Then
                 Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Analyzing: Windows Cryptnet Url Cache"
             End If
@@ -442,10 +467,12 @@ Partial Public Class CleaningCodeFile
             Analyze_Total_Option_File_Size_Info = 0
             If CleanOrAnalyze = "Clean" Then
                 Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Cleaning: Windows Defender Backup Files"
             ElseIf CleanOrAnalyze = "Analyze" Then
                 Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Analyzing: Windows Defender Backup Files"
             End If
@@ -463,10 +490,12 @@ Partial Public Class CleaningCodeFile
             Analyze_Total_Option_File_Size_Info = 0
             If CleanOrAnalyze = "Clean" Then
                 Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Cleaning: Windows Data Usage"
             ElseIf CleanOrAnalyze = "Analyze" Then
                 Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Analyzing: Windows Data Usage"
             End If
@@ -491,10 +520,12 @@ Partial Public Class CleaningCodeFile
 
 
                 Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Cleaning: Microsoft Edge Cache"
             ElseIf CleanOrAnalyze = "Analyze" Then
                 Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Analyzing: Microsoft Edge Cache"
             End If
@@ -511,10 +542,12 @@ Partial Public Class CleaningCodeFile
 
             If CleanOrAnalyze = "Clean" Then
                 Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FilesToClean, CleanOrAnalyze)
                                End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Cleaning: Microsoft Edge Visited Links"
             ElseIf CleanOrAnalyze = "Analyze" Then
                 Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FilesToClean, CleanOrAnalyze)
                                End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Analyzing: Microsoft Edge Visited Links"
             End If
@@ -528,10 +561,12 @@ Partial Public Class CleaningCodeFile
             Dim FilesToClean As New List(Of String) From {globalvariables.localappdata & "\Microsoft\Edge\User Data\Default\Top Sites"}
             If CleanOrAnalyze = "Clean" Then
                 Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FilesToClean, CleanOrAnalyze)
                                End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Cleaning: Microsoft Edge Top Sites"
             ElseIf CleanOrAnalyze = "Analyze" Then
                 Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FilesToClean, CleanOrAnalyze)
                                End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Analyzing: Microsoft Edge Top Sites"
             End If
@@ -544,10 +579,12 @@ Partial Public Class CleaningCodeFile
             Dim FoldersToClean As New List(Of String) From {globalvariables.localappdata & "\Microsoft\Edge\User Data\Default\Session Storage", globalvariables.localappdata & "\Microsoft\Edge\User Data\Default\Sessions"}
             If CleanOrAnalyze = "Clean" Then
                 Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Cleaning: Microsoft Edge Session History"
             ElseIf CleanOrAnalyze = "Analyze" Then
                 Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Analyzing: Microsoft Edge Session History"
             End If
@@ -561,10 +598,12 @@ Partial Public Class CleaningCodeFile
             Dim FoldersToClean As New List(Of String) From {globalvariables.localappdata & "\Microsoft\Edge\User Data\Default\Login Data"}
             If CleanOrAnalyze = "Clean" Then
                 Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Cleaning: Microsoft Edge Login Data"
             ElseIf CleanOrAnalyze = "Analyze" Then
                 Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Analyzing: Microsoft Edge Login Data"
             End If
@@ -579,10 +618,12 @@ Partial Public Class CleaningCodeFile
 
             If CleanOrAnalyze = "Clean" Then
                 Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Cleaning: Google Chrome Cache"
             ElseIf CleanOrAnalyze = "Analyze" Then
                 Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Analyzing: Google Chrome Cache"
             End If
@@ -596,10 +637,12 @@ Partial Public Class CleaningCodeFile
             Dim FilesToClean As New List(Of String) From {globalvariables.localappdata & "\Google\Chrome\User Data\Default\Visited Links"}
             If CleanOrAnalyze = "Clean" Then
                 Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FilesToClean, CleanOrAnalyze)
                                End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Cleaning: Google Chrome Visited Links"
             ElseIf CleanOrAnalyze = "Analyze" Then
                 Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FilesToClean, CleanOrAnalyze)
                                End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Analyzing: Google Chrome Visited Links"
             End If
@@ -614,10 +657,12 @@ Partial Public Class CleaningCodeFile
 
             If CleanOrAnalyze = "Clean" Then
                 Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FilesToClean, CleanOrAnalyze)
                                End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Cleaning: Google Chrome Top Sites"
             ElseIf CleanOrAnalyze = "Analyze" Then
                 Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FilesToClean, CleanOrAnalyze)
                                End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Analyzing: Google Chrome Top Sites"
             End If
@@ -633,10 +678,12 @@ Partial Public Class CleaningCodeFile
             If CleanOrAnalyze = "Clean" Then
 
                 Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Cleaning: Google Chrome Session History"
             ElseIf CleanOrAnalyze = "Analyze" Then
                 Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Analyzing: Google Chrome Session History"
             End If
@@ -650,10 +697,12 @@ Partial Public Class CleaningCodeFile
             Dim FoldersToClean As New List(Of String) From {globalvariables.localappdata & "\Google\Chrome\User Data\Default\Login Data"}
             If CleanOrAnalyze = "Clean" Then
                 Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Cleaning: Google Chrome Login Data"
             ElseIf CleanOrAnalyze = "Analyze" Then
                 Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Analyzing: Google Chrome Login Data"
             End If
@@ -671,10 +720,12 @@ Partial Public Class CleaningCodeFile
 
             If CleanOrAnalyze = "Clean" Then
                 Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Cleaning: Firefox Cache"
             ElseIf CleanOrAnalyze = "Analyze" Then
                 Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Analyzing: Firefox Cache"
             End If
@@ -689,10 +740,12 @@ Partial Public Class CleaningCodeFile
 
             If CleanOrAnalyze = "Clean" Then
                 Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FilesToClean, CleanOrAnalyze)
                                End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Cleaning: Firefox Session History"
             ElseIf CleanOrAnalyze = "Analyze" Then
                 Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FilesToClean, CleanOrAnalyze)
                                End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Analyzing: Firefox Session History"
             End If
@@ -706,10 +759,12 @@ Partial Public Class CleaningCodeFile
             Dim FilesToClean As New List(Of String) From {globalvariables.userappdataroaming & "\Mozilla\Firefox\Profiles\*RANDOM*\formhistory.sqlite"}
             If CleanOrAnalyze = "Clean" Then
                 Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FilesToClean, CleanOrAnalyze)
                                End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Cleaning: Firefox Form History"
             ElseIf CleanOrAnalyze = "Analyze" Then
                 Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FilesToClean, CleanOrAnalyze)
                                End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Analyzing: Firefox Form History"
             End If
@@ -727,10 +782,12 @@ Partial Public Class CleaningCodeFile
 
             If CleanOrAnalyze = "Clean" Then
                 Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Cleaning: Opera Session History"
             ElseIf CleanOrAnalyze = "Analyze" Then
                 Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Analyzing: Opera Session History"
             End If
@@ -745,10 +802,12 @@ Partial Public Class CleaningCodeFile
             If CleanOrAnalyze = "Clean" Then
 
                 Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FilesToClean, CleanOrAnalyze)
                                End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Cleaning: Opera Visited Links"
             ElseIf CleanOrAnalyze = "Analyze" Then
                 Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FilesToClean, CleanOrAnalyze)
                                End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Analyzing: Opera Visited Links"
             End If
@@ -763,10 +822,12 @@ Partial Public Class CleaningCodeFile
             If CleanOrAnalyze = "Clean" Then
 
                 Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FilesToClean, CleanOrAnalyze)
                                End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Cleaning: Opera Login Data"
             ElseIf CleanOrAnalyze = "Analyze" Then
                 Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FilesToClean, CleanOrAnalyze)
                                End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Analyzing: Opera Login Data"
             End If
@@ -780,10 +841,12 @@ Partial Public Class CleaningCodeFile
             Dim FoldersToClean As New List(Of String) From {globalvariables.userappdataroaming & "\Opera Software\Opera Stable\Crash Reports\reports"}
             If CleanOrAnalyze = "Clean" Then
                 Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Cleaning: Opera Crash Reports"
             ElseIf CleanOrAnalyze = "Analyze" Then
                 Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Analyzing: Opera Crash Reports"
             End If
@@ -799,10 +862,12 @@ Partial Public Class CleaningCodeFile
             Dim FoldersToClean As New List(Of String) From {globalvariables.localappdata & "\Opera Software\Opera Stable\Cache", globalvariables.localappdata & "\Opera Software\Opera Stable\System Cache", globalvariables.localappdata & "\Opera Software\Opera Stable\Default\Cache", globalvariables.localappdata & "\Opera Software\Opera Stable\Default\System Cache"}
             If CleanOrAnalyze = "Clean" Then
                 Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Cleaning: Opera Cache"
             ElseIf CleanOrAnalyze = "Analyze" Then
                 Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Analyzing: Opera Cache"
             End If
@@ -818,10 +883,12 @@ Partial Public Class CleaningCodeFile
 
             If CleanOrAnalyze = "Clean" Then
                 Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Cleaning: Brave Browser Cache"
             ElseIf CleanOrAnalyze = "Analyze" Then
                 Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Analyzing: Brave Browser Cache"
             End If
@@ -836,10 +903,12 @@ Partial Public Class CleaningCodeFile
 
             If CleanOrAnalyze = "Clean" Then
                 Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Cleaning: Brave Browser Session History"
             ElseIf CleanOrAnalyze = "Analyze" Then
                 Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Analyzing: Brave Browser Session History"
             End If
@@ -853,10 +922,12 @@ Partial Public Class CleaningCodeFile
             Dim FoldersToClean As New List(Of String) From {globalvariables.localappdata & "\BraveSoftware\Brave-Browser\User Data\Default\Login Data"}
             If CleanOrAnalyze = "Clean" Then
                 Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Cleaning: Brave Browser Login Data"
             ElseIf CleanOrAnalyze = "Analyze" Then
                 Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Analyzing: Brave Browser Login Data"
             End If
@@ -871,10 +942,12 @@ Partial Public Class CleaningCodeFile
 
             If CleanOrAnalyze = "Clean" Then
                 Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Cleaning: Brave Browser Top Sites"
             ElseIf CleanOrAnalyze = "Analyze" Then
                 Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Analyzing: Brave Browser Top Sites"
             End If
@@ -889,10 +962,12 @@ Partial Public Class CleaningCodeFile
 
             If CleanOrAnalyze = "Clean" Then
                 Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Cleaning: Brave Browser Visited Links"
             ElseIf CleanOrAnalyze = "Analyze" Then
                 Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Analyzing: Brave Browser Visited Links"
             End If
@@ -909,10 +984,12 @@ Partial Public Class CleaningCodeFile
 
             If CleanOrAnalyze = "Clean" Then
                 Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Cleaning: Vivaldi Browser Cache"
             ElseIf CleanOrAnalyze = "Analyze" Then
                 Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Analyzing: Vivaldi Browser Cache"
             End If
@@ -927,10 +1004,12 @@ Partial Public Class CleaningCodeFile
 
             If CleanOrAnalyze = "Clean" Then
                 Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Cleaning: Vivaldi Browser Session History"
             ElseIf CleanOrAnalyze = "Analyze" Then
                 Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Analyzing: Vivaldi Browser Session History"
             End If
@@ -944,10 +1023,12 @@ Partial Public Class CleaningCodeFile
             Dim FoldersToClean As New List(Of String) From {globalvariables.localappdata & "\Vivaldi\User Data\Default\Login Data"}
             If CleanOrAnalyze = "Clean" Then
                 Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Cleaning: Vivaldi Browser Login Data"
             ElseIf CleanOrAnalyze = "Analyze" Then
                 Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Analyzing: Vivaldi Browser Login Data"
             End If
@@ -961,10 +1042,12 @@ Partial Public Class CleaningCodeFile
             Dim FoldersToClean As New List(Of String) From {globalvariables.localappdata & "\Vivaldi\User Data\Default\Top Sites"}
             If CleanOrAnalyze = "Clean" Then
                 Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Cleaning: Vivaldi Browser Top Sites"
             ElseIf CleanOrAnalyze = "Analyze" Then
                 Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Analyzing: Vivaldi Browser Top Sites"
             End If
@@ -977,10 +1060,12 @@ Partial Public Class CleaningCodeFile
             Dim FoldersToClean As New List(Of String) From {globalvariables.localappdata & "\Vivaldi\User Data\Default\Visited Links"}
             If CleanOrAnalyze = "Clean" Then
                 Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Cleaning: Vivaldi Browser Visited Links"
             ElseIf CleanOrAnalyze = "Analyze" Then
                 Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Analyzing: Vivaldi Browser Visited Links"
             End If
@@ -996,10 +1081,12 @@ Partial Public Class CleaningCodeFile
 
             If CleanOrAnalyze = "Clean" Then
                 Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Cleaning: Discord Cache"
             ElseIf CleanOrAnalyze = "Analyze" Then
                 Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Analyzing: Discord Cache"
             End If
@@ -1016,10 +1103,12 @@ Partial Public Class CleaningCodeFile
 
             If CleanOrAnalyze = "Clean" Then
                 Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Cleaning: Microsoft Office Recent Files"
             ElseIf CleanOrAnalyze = "Analyze" Then
                 Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Analyzing: Microsoft Office Recent Files"
             End If
@@ -1037,10 +1126,12 @@ Partial Public Class CleaningCodeFile
 
             If CleanOrAnalyze = "Clean" Then
                 Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Cleaning: Microsoft OneDrive Cache"
             ElseIf CleanOrAnalyze = "Analyze" Then
                 Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Analyzing: Microsoft OneDrive Cache"
             End If
@@ -1054,10 +1145,12 @@ Partial Public Class CleaningCodeFile
             Dim FoldersToClean As New List(Of String) From {globalvariables.localappdata & "\Microsoft\OneDrive\logs", globalvariables.localappdata & "\Microsoft\OneDrive\setup\logs"}
             If CleanOrAnalyze = "Clean" Then
                 Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Cleaning: Microsoft OneDrive Logs"
             ElseIf CleanOrAnalyze = "Analyze" Then
                 Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Analyzing: Microsoft OneDrive Logs"
             End If
@@ -1072,10 +1165,12 @@ Partial Public Class CleaningCodeFile
 
             If CleanOrAnalyze = "Clean" Then
                 Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Cleaning: OBS Studio"
             ElseIf CleanOrAnalyze = "Analyze" Then
                 Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Analyzing: OBS Studio"
             End If
@@ -1091,10 +1186,12 @@ Partial Public Class CleaningCodeFile
             Dim FoldersToClean As New List(Of String) From {globalvariables.userappdataroaming & "\LibreOffice\4\cache"}
             If CleanOrAnalyze = "Clean" Then
                 Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Cleaning: LibreOffice"
             ElseIf CleanOrAnalyze = "Analyze" Then
                 Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Analyzing: LibreOffice"
             End If
@@ -1111,10 +1208,12 @@ Partial Public Class CleaningCodeFile
 
             If CleanOrAnalyze = "Clean" Then
                 Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Cleaning: Razer Software"
             ElseIf CleanOrAnalyze = "Analyze" Then
                 Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Analyzing: Razer Software"
             End If
@@ -1128,10 +1227,12 @@ Partial Public Class CleaningCodeFile
             Dim FoldersToClean As New List(Of String) From {globalvariables.localappdata & "\Blender Foundation\Blender\Cache"}
             If CleanOrAnalyze = "Clean" Then
                 Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Cleaning: Blender"
             ElseIf CleanOrAnalyze = "Analyze" Then
                 Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Analyzing: Blender"
             End If
@@ -1147,10 +1248,12 @@ Partial Public Class CleaningCodeFile
             Dim FoldersToClean As New List(Of String) From {globalvariables.programdata & "\Blizzard Entertainment\Battle.net\Cache", globalvariables.programdata & "\Battle.net\Agent\Logs"}
             If CleanOrAnalyze = "Clean" Then
                 Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Cleaning: Battle.net"
             ElseIf CleanOrAnalyze = "Analyze" Then
                 Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Analyzing: Battle.net"
             End If

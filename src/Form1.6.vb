@@ -19,6 +19,9 @@ Partial Public Class Form1
         ' Windows starts the program with -wstart when "Start with Windows" is ticked.
         If Environment.GetCommandLineArgs().Contains("-wstart") Then
             ESUStartedWithWindows = "True"
+            If Settings_Clean_On_Windows_Startup_CheckBox.Checked Then
+                Dim startupClean As Task = Clean_Saved_Selection_Async()
+            End If
         End If
 
         If ESUUsingAdmin() Then

@@ -28,12 +28,14 @@ Public Class SettingsCodeFile
                     ' The date is written and read back (CDate) in the current culture's format,
                     ' so the file must be read under the same culture it was written in.
                     outputFile.WriteLine("Auto-Clean-Task-Time=" & dt)
+                    GlobalVariables.GlobalAutoCleanTaskTime = CStr(dt)
                 End If
                 If Form1.Settings_AutoClean_Task_ComboBox.Text = "Weekly" Then
                     outputFile.WriteLine("Auto-Clean-Task-ComboBox=Weekly")
                     Dim wt As DateTime = Form1.Settings_AutoClean_DateTimePicker.Value
                     wt = wt.AddDays(7)
                     outputFile.WriteLine("Auto-Clean-Task-Time=" & wt)
+                    GlobalVariables.GlobalAutoCleanTaskTime = CStr(wt)
                 End If
                 If Form1.Settings_AutoClean_Task_ComboBox.Text = "Monthly" Then
                     outputFile.WriteLine("Auto-Clean-Task-ComboBox=Monthly")

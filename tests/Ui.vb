@@ -8,7 +8,16 @@ Imports System.Threading
 ''' </summary>
 Public Module Ui
     Public ReadOnly Messages As New List(Of String)
+    ' A new working folder, whose "C:" folder stands in for drive C: as it does for the program.
+    Private ReadOnly Work_Folder As String = Enter_Work_Folder()
     Private ReadOnly Marshal As Control = Start_Ui_Thread()
+
+    Private Function Enter_Work_Folder() As String
+        Dim folder = New_Folder()
+        Directory.CreateDirectory(Path.Combine(folder, "C:"))
+        Directory.SetCurrentDirectory(folder)
+        Return folder
+    End Function
 
     Private Function Start_Ui_Thread() As Control
         Dim ready As New ManualResetEventSlim()
