@@ -238,6 +238,61 @@ Partial Public Class Form1
         ToolStripMenuItem2.Visible = Settings_Quick_Clean_System_Tray_CheckBox.Checked
         Settings_Save_Button_Saved_Label.Visible = True
     End Sub
+
+    Private Sub Settings_Tab_Activate_PRO_Button_Click(sender As Object, e As EventArgs) Handles Settings_Tab_Activate_PRO_Button.Click
+        ' A key is valid only when it is one of the lines of the product key labels.
+        Dim productKeys() As String = String.Join(vbLf, Productkeys_Yearly_Label.Text, Productkeys_Lifetime_Label.Text, Productkeys_CSProPlus_Label.Text).Split({vbCr, vbLf}, StringSplitOptions.RemoveEmptyEntries)
+        If productKeys.Contains(Settings_Tab_Activate_PRO_TextBox.Text.Trim()) Then
+            GlobalActivatePro = "True"
+            MsgBox("Easy System Utility PRO is activated.")
+        Else
+            MsgBox("This product key is not valid. Check the key and try again.")
+        End If
+    End Sub
+
+    Private Sub Settings_Tab_Purchase_PRO_Button_Click(sender As Object, e As EventArgs) Handles Settings_Tab_Purchase_PRO_Button.Click
+        Home_Tab_Purchase_Button_Click(sender, e)
+    End Sub
+#End Region
+#Region "Launch tab"
+    Private Sub Launch_Tab_Browse_Button_Click(sender As Object, e As EventArgs) Handles Launch_Tab_Browse_Button.Click
+        If Launch_Tab_Browse_ComboBox.Text = "Folder" Then
+            If FolderBrowserDialog.ShowDialog() = DialogResult.OK Then Launch_Tab_Browse_TextBox.Text = FolderBrowserDialog.SelectedPath
+        Else
+            OpenFileDialog1.Filter = If(Launch_Tab_Browse_ComboBox.Text = "Program", "Programs|*.exe", "All files|*.*")
+            If OpenFileDialog1.ShowDialog() = DialogResult.OK Then Launch_Tab_Browse_TextBox.Text = OpenFileDialog1.FileName
+        End If
+    End Sub
+
+    Private Sub Launch_Tab_Add_Button_Click(sender As Object, e As EventArgs) Handles Launch_Tab_Add_Button.Click
+        If Launch_Tab_Browse_TextBox.Text.Trim() = "" Then
+            MsgBox("Browse for a program, file or folder to add.")
+            Exit Sub
+        End If
+        ' The tray menu lists each launch item too, as LoadSettingsSub puts them there.
+        Launch_Tab_ListBox.Items.Add(Launch_Tab_Browse_TextBox.Text.Trim())
+        ContextMenuStrip1.Items.Insert(0, New ToolStripMenuItem(Launch_Tab_Browse_TextBox.Text.Trim()))
+    End Sub
+
+    Private Sub Launch_Tab_Remove_Button_Click(sender As Object, e As EventArgs) Handles Launch_Tab_Remove_Button.Click
+        If Launch_Tab_ListBox.SelectedItem Is Nothing Then
+            MsgBox("Select an item to remove.")
+            Exit Sub
+        End If
+        Remove_Launch_Item(Launch_Tab_ListBox.SelectedItem)
+    End Sub
+
+    Private Sub Launch_Tab_Clear_List_Button_Click(sender As Object, e As EventArgs) Handles Launch_Tab_Clear_List_Button.Click
+        For Each launchItem In Launch_Tab_ListBox.Items.Cast(Of Object).ToList()
+            Remove_Launch_Item(launchItem)
+        Next
+    End Sub
+
+    Private Sub Remove_Launch_Item(launchItem As Object)
+        Launch_Tab_ListBox.Items.Remove(launchItem)
+        Dim trayItem = ContextMenuStrip1.Items.Cast(Of ToolStripItem).FirstOrDefault(Function(item) item.Text = launchItem.ToString())
+        If trayItem IsNot Nothing Then ContextMenuStrip1.Items.Remove(trayItem)
+    End Sub
 #End Region
 
 End Class

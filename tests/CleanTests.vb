@@ -79,7 +79,7 @@ Public Class CleanTests
                 Dim binFile = Make_File(Path.Combine("C:", "$Recycle.bin", "S-1-5", "$R1.txt"), 100)
                 Run_Clean_Tab(mainForm, mainForm.Clean_Tab_Clean_Button, "Recycle Bin")
                 Assert.False(Directory.Exists(Path.Combine("C:", "$Recycle.bin")))
-                Assert.Contains("cmd /c rd /s /q C:", Host_Log)
+                Assert_Host_Logged("cmd /c rd /s /q C:")
             End Sub)
     End Sub
 

@@ -103,10 +103,10 @@ Public Module Ui
         End Get
     End Property
 
-    Public ReadOnly Property Host_Log As String
-        Get
-            Dim logPath = Path.Combine(Environment.GetEnvironmentVariable("HOME"), "esu-host.log")
-            Return If(File.Exists(logPath), File.ReadAllText(logPath), "")
-        End Get
-    End Property
+    ''' <summary>Asserts that a stand-in logged the text; the programs they stand for run on their own, so it waits.</summary>
+    Public Sub Assert_Host_Logged(expected As String)
+        Dim logPath = Path.Combine(Environment.GetEnvironmentVariable("HOME"), "esu-host.log")
+        Pump_Until(Function() File.Exists(logPath) AndAlso File.ReadAllText(logPath).Contains(expected), 10)
+        Assert.Contains(expected, If(File.Exists(logPath), File.ReadAllText(logPath), ""))
+    End Sub
 End Module
