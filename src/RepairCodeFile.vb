@@ -324,6 +324,9 @@ Public Class RepairCodeFile
                                       .CreateNoWindow = False
                                   }
                                   DCIMcmd.StartInfo = psi
+                                  ' The output lines arrive on another thread, where Form1 would be another
+                                  ' default instance, so the shown form is kept here.
+                                  Dim shownForm As Form1 = Form1
 
                                   ' Attach the output event
                                   AddHandler DCIMcmd.OutputDataReceived, Sub(sender, e)
@@ -335,7 +338,7 @@ Public Class RepairCodeFile
                                                                                  Dim match = Text.RegularExpressions.Regex.Match(e.Data, "Verification\s+(\d+)%\s+complete")
                                                                                  If match.Success Then
                                                                                      Dim percent As Integer = Integer.Parse(match.Groups(1).Value) ' Get the percentage
-                                                                                     Form1.Invoke(Sub() Form1.Repair_Tab_Attempt_Repair_ProgressBar.Value = percent) ' Update ProgressBar
+                                                                                     shownForm.Invoke(Sub() shownForm.Repair_Tab_Attempt_Repair_ProgressBar.Value = percent) ' Update ProgressBar
                                                                                  End If
                                                                              End If
                                                                          End Sub
