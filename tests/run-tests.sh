@@ -12,7 +12,7 @@ mkdir -p "$work/home" "$work/C:"
 cd "$work"
 set +e
 HOME="$work/home" MONO_IOMAP=all MONO_REGISTRY_PATH="$work/registry" PATH="$here/../stubs:$PATH" \
-  xvfb-run -a -s "-screen 0 1280x1024x24" mono "$runner" "$here/bin/Debug/net48/EasySystemUtility.Tests.dll" -parallel none -noshadow "$@" | tee "$work/result.txt"
+  xvfb-run -a -s "-screen 0 1280x1024x24" mono "$runner" "$here/bin/Debug/net48/EasySystemUtility.Tests.dll" -parallel none -noappdomain "$@" | tee "$work/result.txt"
 status=${PIPESTATUS[0]}
 set -e
 total=$(grep -o 'Total: [0-9]*' "$work/result.txt" | tail -1 | grep -o '[0-9]*' || echo 0)
