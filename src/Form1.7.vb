@@ -14,7 +14,13 @@ Partial Public Class Form1
         Clean_Tab_ProgressBar.Maximum = Clean_Tab_CheckedListBox.CheckedItems.Count + Clean_Tab_Software_CheckedListBox.CheckedItems.Count
         Rename_File_Before_Clean = CStr(Settings_Rename_Files_Before_Removing_CheckBox.Checked)
         Clean_And_Analyze_Info = ""
+        ' The run rewrites each entry's text with its size, and Mono drops an entry's tick when
+        ' its text is replaced, so the ticks are put back afterwards.
+        Dim tickedEntries As List(Of Integer) = Clean_Tab_CheckedListBox.CheckedIndices.Cast(Of Integer).ToList()
         Await CleaningCodeFile.Clean_And_Analyze_Async(CleanOrAnalyze)
+        For Each tickedEntry In tickedEntries
+            Clean_Tab_CheckedListBox.SetItemChecked(tickedEntry, True)
+        Next
         Clean_Tab_RichTextBox.Text = If(Clean_And_Analyze_Info = "", "Nothing To Show", Clean_And_Analyze_Info)
         Analytics.SendEvent("Clean - Run " & CleanOrAnalyze & " Button Completed")
     End Function

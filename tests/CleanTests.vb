@@ -32,7 +32,7 @@ Public Class CleanTests
                 Dim mainForm = Main_Form()
                 Dim tempFile = Make_File(Path.Combine(Local, "Temp", "analyze", "big.tmp"), 1572864)
                 Run_Clean_Tab(mainForm, mainForm.Clean_Tab_Analyze_Button, "Temporary Files")
-                Assert.Contains("Temporary Files 1.50 MB", mainForm.Clean_Tab_CheckedListBox.Items.Cast(Of String))
+                Assert.Contains("Temporary Files 1.50 MB", mainForm.Clean_Tab_CheckedListBox.CheckedItems.Cast(Of String))
                 Assert.True(File.Exists(tempFile))
                 Assert.Contains("big.tmp", mainForm.Clean_Tab_RichTextBox.Text)
                 File.Delete(tempFile)

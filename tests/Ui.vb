@@ -16,6 +16,8 @@ Public Module Ui
         Dim folder = New_Folder()
         Directory.CreateDirectory(Path.Combine(folder, "C:"))
         Directory.SetCurrentDirectory(folder)
+        ' Mono reads a bare "C:\" as a name, so a link of that name leads there too.
+        Diagnostics.Process.Start("ln", "-s C: ""C:\\""").WaitForExit()
         Return folder
     End Function
 
