@@ -1,4 +1,3 @@
-Imports System.Diagnostics
 
 Public Class StartTests
 
