@@ -17,13 +17,31 @@ Public Class RepairTests
                                     (mainForm.Repair_Tab_Attempt_Repair_Internet_Button, 8, "netsh winsock reset"),
                                     (mainForm.Repair_Tab_Attempt_Repair_Windows_Updates_Button, 5, "net start bits"),
                                     (mainForm.Repair_Tab_Attempt_Repair_Graphical_Glitches_Button, 4, "cmd /c start C:"),
-                                    (mainForm.Repair_Tab_Attempt_Repair_System_Files_Button, 100, "sfc /scannow"),
                                     (mainForm.Repair_Tab_Attempt_Repair_Edge_Button, 3, "cmd /c start msedge")}
                     Assert.Equal("Finished", Run_Repair(mainForm, repair.Item1))
                     Assert.Equal(repair.Item2, mainForm.Repair_Tab_Attempt_Repair_ProgressBar.Maximum)
                     Assert.Equal(repair.Item2, mainForm.Repair_Tab_Attempt_Repair_ProgressBar.Value)
                     Assert_Host_Logged(repair.Item3)
                 Next
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub System_Files_Moves_The_Bar_With_The_Scan_Percentages()
+        Run(Sub()
+                Dim mainForm = Main_Form()
+                Raise(mainForm.Main_TabControl_Repair_Label, "Click")
+                mainForm.Repair_Tab_Attempt_Repair_Button_Label.Visible = False
+                Dim barValues As New HashSet(Of Integer)
+                Raise(mainForm.Repair_Tab_Attempt_Repair_System_Files_Button, "Click")
+                Assert.True(Pump_Until(Function()
+                                           barValues.Add(mainForm.Repair_Tab_Attempt_Repair_ProgressBar.Value)
+                                           Return mainForm.Repair_Tab_Attempt_Repair_Button_Label.Visible
+                                       End Function))
+                Assert.Equal("Finished", mainForm.Repair_Tab_Attempt_Repair_Button_Label.Text)
+                Assert.Equal(100, mainForm.Repair_Tab_Attempt_Repair_ProgressBar.Maximum)
+                Assert.Equal(100, mainForm.Repair_Tab_Attempt_Repair_ProgressBar.Value)
+                Assert.Superset(New HashSet(Of Integer) From {25, 50, 75}, barValues)
             End Sub)
     End Sub
 
