@@ -190,9 +190,8 @@ Partial Public Class Form1
 
     Private Sub Unlock_Pro_Version_Label_Click(sender As Object, e As EventArgs) Handles Unlock_Pro_Version_Label.Click
 
-        ' The current tab name is passed as the source value. With no explorer.exe, the address
-        ' opens through the shell.
-        Process.Start("https://www.softvendor.example/software/easy-gamer-utility-pro-checkout/?source=" & CurrentTab)
+        ' The current tab name is passed as the source value.
+        Process.Start("explorer.exe", "https://www.softvendor.example/software/easy-system-utility-pro-checkout/?source=" & CurrentTab)
 
     End Sub
 

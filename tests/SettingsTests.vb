@@ -54,6 +54,16 @@ Public Class SettingsTests
     End Sub
 
     <Fact>
+    Public Sub Unlock_PRO_Version_Opens_This_Products_Checkout_From_The_Open_Tab()
+        Run(Sub()
+                Dim mainForm = Main_Form()
+                Raise(mainForm.Main_TabControl_Home_Label, "Click")
+                Raise(mainForm.Unlock_Pro_Version_Label, "Click")
+                Assert_Host_Logged("explorer.exe https://www.softvendor.example/software/easy-system-utility-pro-checkout/?source=Home")
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Start_With_Windows_Adds_And_Removes_The_Run_Value()
         Run(Sub()
                 Dim mainForm = Main_Form()
