@@ -48,18 +48,16 @@ Partial Public Class CleaningCodeFile
             ' text covers only that category.
             Analyze_Total_Option_File_Size_Info = 0
             If CleanOrAnalyze = "Clean" Then
+                Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Cleaning: Custom Locations"
                 Await Task.Run(Sub()
                                    CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
-                ' The label is set only after the awaited work returns, so it names the category
-                ' that has just finished.
-                Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Cleaning: Custom Locations"
             End If
             If CleanOrAnalyze = "Analyze" Then
+                Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Analyzing: Custom Locations"
                 Await Task.Run(Sub()
                                    CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
-                Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Analyzing: Custom Locations"
             End If
             ' Formatted with two decimals in the current culture. A total of 12.3456 becomes
             ' "Custom Locations 12.35 MB", or "12,35 MB" under a culture that uses a decimal
@@ -82,16 +80,16 @@ Partial Public Class CleaningCodeFile
 
             Analyze_Total_Option_File_Size_Info = 0
             If CleanOrAnalyze = "Clean" Then
+                Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Cleaning: Prefetch Files"
                 Await Task.Run(Sub()
                                    CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
-                Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Cleaning: Prefetch Files"
             End If
             If CleanOrAnalyze = "Analyze" Then
+                Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Analyzing: Prefetch Files"
                 Await Task.Run(Sub()
                                    CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
-                Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Analyzing: Prefetch Files"
             End If
             Form1.Clean_Tab_CheckedListBox.Items(index) = "Prefetch Files " & CDbl(Analyze_Total_Option_File_Size_Info).ToString("0.00") & " MB"
             Form1.Clean_Tab_ProgressBar.Value += 1
@@ -105,6 +103,7 @@ Partial Public Class CleaningCodeFile
 
             Analyze_Total_Option_File_Size_Info = 0
             If CleanOrAnalyze = "Clean" Then
+                Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Cleaning: Recycle Bin Files"
                 Dim RecycleBinCleanProcess As New Process
                 ' rd /s /q removes the whole C:\$Recycle.bin tree without prompting, as far as
                 ' this process's rights allow. Recycle bins on other drives are not touched by
@@ -126,14 +125,13 @@ Partial Public Class CleaningCodeFile
                                    RecycleBinCleanProcess.Start()
                                    RecycleBinCleanProcess.WaitForExit()
                                End Sub)
-                Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Cleaning: Recycle Bin Files"
             End If
 
             If CleanOrAnalyze = "Analyze" Then
+                Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Analyzing: Recycle Bin Files"
                 Await Task.Run(Sub()
                                    CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
-                Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Analyzing: Recycle Bin Files"
             End If
             Form1.Clean_Tab_CheckedListBox.Items(index) = "Recycle Bin " & CDbl(Analyze_Total_Option_File_Size_Info).ToString("0.00") & " MB"
             Form1.Clean_Tab_ProgressBar.Value += 1
@@ -147,6 +145,7 @@ Partial Public Class CleaningCodeFile
             ' MB.
             Analyze_Total_Option_File_Size_Info = 0
             If CleanOrAnalyze = "Clean" Then
+                Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Cleaning: DNS Cache"
                 Dim FlushDNSCacheProcess As New Process
                 ' ipconfig /flushdns empties the Windows DNS resolver cache. It is started through
                 ' cmd /c with the same hidden-window settings, and its exit code is not checked.
@@ -159,7 +158,6 @@ Partial Public Class CleaningCodeFile
                                    FlushDNSCacheProcess.Start()
                                    FlushDNSCacheProcess.WaitForExit()
                                End Sub)
-                Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Cleaning: DNS Cache"
             End If
             If CleanOrAnalyze = "Analyze" Then
                 ' Analyze only updates the label because there is no file size to measure for the
@@ -178,6 +176,7 @@ Partial Public Class CleaningCodeFile
             Analyze_Total_Option_File_Size_Info = 0
 
             If CleanOrAnalyze = "Clean" Then
+                Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Cleaning: Clipboard"
                 Dim CleanClipboardProcess As New Process
                 ' echo. writes an empty line and clip copies its standard input to the clipboard.
                 ' The clipboard therefore ends up holding a line break rather than nothing. The
@@ -191,7 +190,6 @@ Partial Public Class CleaningCodeFile
                                    CleanClipboardProcess.Start()
                                    CleanClipboardProcess.WaitForExit()
                                End Sub)
-                Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Cleaning: Clipboard"
             End If
             If CleanOrAnalyze = "Analyze" Then
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Analyzing: Clipboard"
@@ -209,17 +207,17 @@ Partial Public Class CleaningCodeFile
 
             Analyze_Total_Option_File_Size_Info = 0
             If CleanOrAnalyze = "Clean" Then
+                Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Cleaning: Downloaded Program Files"
 
                 Await Task.Run(Sub()
                                    CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
-                Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Cleaning: Downloaded Program Files"
             End If
             If CleanOrAnalyze = "Analyze" Then
+                Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Analyzing: Downloaded Program Files"
                 Await Task.Run(Sub()
                                    CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
-                Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Analyzing: Downloaded Program Files"
             End If
             Form1.Clean_Tab_CheckedListBox.Items(index) = "Downloaded Program Files " & CDbl(Analyze_Total_Option_File_Size_Info).ToString("0.00") & " MB"
             Form1.Clean_Tab_ProgressBar.Value += 1
@@ -235,16 +233,16 @@ Partial Public Class CleaningCodeFile
 
             Analyze_Total_Option_File_Size_Info = 0
             If CleanOrAnalyze = "Clean" Then
+                Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Cleaning: Temporary Files"
                 Await Task.Run(Sub()
                                    CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
-                Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Cleaning: Temporary Files"
             End If
             If CleanOrAnalyze = "Analyze" Then
+                Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Analyzing: Temporary Files"
                 Await Task.Run(Sub()
                                    CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
-                Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Analyzing: Temporary Files"
             End If
             Form1.Clean_Tab_CheckedListBox.Items(index) = "Temporary Files " & CDbl(Analyze_Total_Option_File_Size_Info).ToString("0.00") & " MB"
             Form1.Clean_Tab_ProgressBar.Value += 1
@@ -276,15 +274,15 @@ Partial Public Class CleaningCodeFile
 
             Analyze_Total_Option_File_Size_Info = 0
             If CleanOrAnalyze = "Clean" Then
-                Await Task.Run(Sub()
-                                   CleanOrAnalyzePaths(ThumbnailFiles, CleanOrAnalyze)
-                               End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Cleaning: Thumbnail Cache Files"
-            ElseIf CleanOrAnalyze = "Analyze" Then
                 Await Task.Run(Sub()
                                    CleanOrAnalyzePaths(ThumbnailFiles, CleanOrAnalyze)
                                End Sub)
+            ElseIf CleanOrAnalyze = "Analyze" Then
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Analyzing: Thumbnail Cache Files"
+                Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(ThumbnailFiles, CleanOrAnalyze)
+                               End Sub)
             End If
             Form1.Clean_Tab_CheckedListBox.Items(index) = "Thumbnail Cache " & CDbl(Analyze_Total_Option_File_Size_Info).ToString("0.00") & " MB"
             Form1.Clean_Tab_ProgressBar.Value += 1
@@ -298,15 +296,15 @@ Partial Public Class CleaningCodeFile
 
             Analyze_Total_Option_File_Size_Info = 0
             If CleanOrAnalyze = "Clean" Then
-                Await Task.Run(Sub()
-                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
-                               End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Cleaning: DirectX Shader Cache Files"
-            ElseIf CleanOrAnalyze = "Analyze" Then
                 Await Task.Run(Sub()
                                    CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
+            ElseIf CleanOrAnalyze = "Analyze" Then
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Analyzing: DirectX Shader Cache Files"
+                Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
+                               End Sub)
             End If
             Form1.Clean_Tab_CheckedListBox.Items(index) = "DirectX Shader Cache " & CDbl(Analyze_Total_Option_File_Size_Info).ToString("0.00") & " MB"
             Form1.Clean_Tab_ProgressBar.Value += 1
@@ -322,15 +320,15 @@ Partial Public Class CleaningCodeFile
 
             Analyze_Total_Option_File_Size_Info = 0
             If CleanOrAnalyze = "Clean" Then
-                Await Task.Run(Sub()
-                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
-                               End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Cleaning: Windows Log Files"
-            ElseIf CleanOrAnalyze = "Analyze" Then
                 Await Task.Run(Sub()
                                    CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
+            ElseIf CleanOrAnalyze = "Analyze" Then
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Analyzing: Windows Log Files"
+                Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
+                               End Sub)
             End If
             Form1.Clean_Tab_CheckedListBox.Items(index) = "Windows Log Files " & CDbl(Analyze_Total_Option_File_Size_Info).ToString("0.00") & " MB"
             Form1.Clean_Tab_ProgressBar.Value += 1
@@ -345,15 +343,15 @@ Partial Public Class CleaningCodeFile
 
             Analyze_Total_Option_File_Size_Info = 0
             If CleanOrAnalyze = "Clean" Then
-                Await Task.Run(Sub()
-                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
-                               End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Cleaning: Windows Recent Files"
-            ElseIf CleanOrAnalyze = "Analyze" Then
                 Await Task.Run(Sub()
                                    CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
+            ElseIf CleanOrAnalyze = "Analyze" Then
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Analyzing: Windows Recent Files"
+                Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
+                               End Sub)
             End If
             Form1.Clean_Tab_CheckedListBox.Items(index) = "Recent Files " & CDbl(Analyze_Total_Option_File_Size_Info).ToString("0.00") & " MB"
             Form1.Clean_Tab_ProgressBar.Value += 1
@@ -370,15 +368,15 @@ Partial Public Class CleaningCodeFile
 
             Analyze_Total_Option_File_Size_Info = 0
             If CleanOrAnalyze = "Clean" Then
-                Await Task.Run(Sub()
-                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
-                               End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Cleaning: Windows Delivery Optimisation Files"
-            ElseIf CleanOrAnalyze = "Analyze" Then
                 Await Task.Run(Sub()
                                    CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
+            ElseIf CleanOrAnalyze = "Analyze" Then
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Analyzing: Windows Delivery Optimisation Files"
+                Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
+                               End Sub)
             End If
 
             Form1.Clean_Tab_CheckedListBox.Items(index) = "Delivery Optimisation Files " & CDbl(Analyze_Total_Option_File_Size_Info).ToString("0.00") & " MB"
@@ -393,15 +391,15 @@ Partial Public Class CleaningCodeFile
 
             Analyze_Total_Option_File_Size_Info = 0
             If CleanOrAnalyze = "Clean" Then
-                Await Task.Run(Sub()
-                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
-                               End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Cleaning: Windows Crash Dump Files"
-            ElseIf CleanOrAnalyze = "Analyze" Then
                 Await Task.Run(Sub()
                                    CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
+            ElseIf CleanOrAnalyze = "Analyze" Then
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Analyzing: Windows Crash Dump Files"
+                Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
+                               End Sub)
             End If
             Form1.Clean_Tab_CheckedListBox.Items(index) = "Crash Dump Files " & CDbl(Analyze_Total_Option_File_Size_Info).ToString("0.00") & " MB"
             Form1.Clean_Tab_ProgressBar.Value += 1
@@ -419,15 +417,15 @@ Partial Public Class CleaningCodeFile
 
 
             If CleanOrAnalyze = "Clean" Then
-                Await Task.Run(Sub()
-                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
-                               End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Cleaning: Windows Error Report Archive"
-            ElseIf CleanOrAnalyze = "Analyze" Then
                 Await Task.Run(Sub()
                                    CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
+            ElseIf CleanOrAnalyze = "Analyze" Then
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Analyzing: Windows Error Report Archive"
+                Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
+                               End Sub)
             End If
             Form1.Clean_Tab_CheckedListBox.Items(index) = "Windows Error Report Archive " & CDbl(Analyze_Total_Option_File_Size_Info).ToString("0.00") & " MB"
             Form1.Clean_Tab_ProgressBar.Value += 1
@@ -444,15 +442,15 @@ Partial Public Class CleaningCodeFile
             Analyze_Total_Option_File_Size_Info = 0
 
             If CleanOrAnalyze = "Clean" Then
-                Await Task.Run(Sub()
-                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
-                               End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Cleaning: Windows Cryptnet Url Cache"
-            ElseIf CleanOrAnalyze = "Analyze" Then
                 Await Task.Run(Sub()
                                    CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
+            ElseIf CleanOrAnalyze = "Analyze" Then
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Analyzing: Windows Cryptnet Url Cache"
+                Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
+                               End Sub)
             End If
             Form1.Clean_Tab_CheckedListBox.Items(index) = "Windows Cryptnet Url Cache " & CDbl(Analyze_Total_Option_File_Size_Info).ToString("0.00") & " MB"
             Form1.Clean_Tab_ProgressBar.Value += 1
@@ -466,15 +464,15 @@ Partial Public Class CleaningCodeFile
 
             Analyze_Total_Option_File_Size_Info = 0
             If CleanOrAnalyze = "Clean" Then
-                Await Task.Run(Sub()
-                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
-                               End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Cleaning: Windows Defender Backup Files"
-            ElseIf CleanOrAnalyze = "Analyze" Then
                 Await Task.Run(Sub()
                                    CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
+            ElseIf CleanOrAnalyze = "Analyze" Then
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Analyzing: Windows Defender Backup Files"
+                Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
+                               End Sub)
             End If
             Form1.Clean_Tab_CheckedListBox.Items(index) = "Windows Defender Backup Files " & CDbl(Analyze_Total_Option_File_Size_Info).ToString("0.00") & " MB"
             Form1.Clean_Tab_ProgressBar.Value += 1
@@ -489,15 +487,15 @@ Partial Public Class CleaningCodeFile
 
             Analyze_Total_Option_File_Size_Info = 0
             If CleanOrAnalyze = "Clean" Then
-                Await Task.Run(Sub()
-                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
-                               End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Cleaning: Windows Data Usage"
-            ElseIf CleanOrAnalyze = "Analyze" Then
                 Await Task.Run(Sub()
                                    CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
+            ElseIf CleanOrAnalyze = "Analyze" Then
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Analyzing: Windows Data Usage"
+                Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
+                               End Sub)
             End If
             Form1.Clean_Tab_CheckedListBox.Items(index) = "Windows Data Usage " & CDbl(Analyze_Total_Option_File_Size_Info).ToString("0.00") & " MB"
             Form1.Clean_Tab_ProgressBar.Value += 1
@@ -517,17 +515,17 @@ Partial Public Class CleaningCodeFile
             Dim FoldersToClean As New List(Of String) From {globalvariables.localappdata & "\Microsoft\Edge\User Data\Default\Cache", globalvariables.localappdata & "\Microsoft\Edge\User Data\Default\Code Cache", globalvariables.localappdata & "\Microsoft\Edge\User Data\Default\GPUCache"}
 
             If CleanOrAnalyze = "Clean" Then
-
-
-                Await Task.Run(Sub()
-                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
-                               End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Cleaning: Microsoft Edge Cache"
-            ElseIf CleanOrAnalyze = "Analyze" Then
+
+
                 Await Task.Run(Sub()
                                    CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
+            ElseIf CleanOrAnalyze = "Analyze" Then
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Analyzing: Microsoft Edge Cache"
+                Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
+                               End Sub)
             End If
             Form1.Clean_Tab_ProgressBar.Value += 1
         End If
@@ -541,15 +539,15 @@ Partial Public Class CleaningCodeFile
 
 
             If CleanOrAnalyze = "Clean" Then
-                Await Task.Run(Sub()
-                                   CleanOrAnalyzePaths(FilesToClean, CleanOrAnalyze)
-                               End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Cleaning: Microsoft Edge Visited Links"
-            ElseIf CleanOrAnalyze = "Analyze" Then
                 Await Task.Run(Sub()
                                    CleanOrAnalyzePaths(FilesToClean, CleanOrAnalyze)
                                End Sub)
+            ElseIf CleanOrAnalyze = "Analyze" Then
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Analyzing: Microsoft Edge Visited Links"
+                Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FilesToClean, CleanOrAnalyze)
+                               End Sub)
             End If
             Form1.Clean_Tab_ProgressBar.Value += 1
         End If
@@ -560,15 +558,15 @@ Partial Public Class CleaningCodeFile
 
             Dim FilesToClean As New List(Of String) From {globalvariables.localappdata & "\Microsoft\Edge\User Data\Default\Top Sites"}
             If CleanOrAnalyze = "Clean" Then
-                Await Task.Run(Sub()
-                                   CleanOrAnalyzePaths(FilesToClean, CleanOrAnalyze)
-                               End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Cleaning: Microsoft Edge Top Sites"
-            ElseIf CleanOrAnalyze = "Analyze" Then
                 Await Task.Run(Sub()
                                    CleanOrAnalyzePaths(FilesToClean, CleanOrAnalyze)
                                End Sub)
+            ElseIf CleanOrAnalyze = "Analyze" Then
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Analyzing: Microsoft Edge Top Sites"
+                Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FilesToClean, CleanOrAnalyze)
+                               End Sub)
             End If
             Form1.Clean_Tab_ProgressBar.Value += 1
         End If
@@ -578,15 +576,15 @@ Partial Public Class CleaningCodeFile
 
             Dim FoldersToClean As New List(Of String) From {globalvariables.localappdata & "\Microsoft\Edge\User Data\Default\Session Storage", globalvariables.localappdata & "\Microsoft\Edge\User Data\Default\Sessions"}
             If CleanOrAnalyze = "Clean" Then
-                Await Task.Run(Sub()
-                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
-                               End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Cleaning: Microsoft Edge Session History"
-            ElseIf CleanOrAnalyze = "Analyze" Then
                 Await Task.Run(Sub()
                                    CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
+            ElseIf CleanOrAnalyze = "Analyze" Then
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Analyzing: Microsoft Edge Session History"
+                Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
+                               End Sub)
             End If
             Form1.Clean_Tab_ProgressBar.Value += 1
         End If
@@ -597,15 +595,15 @@ Partial Public Class CleaningCodeFile
 
             Dim FoldersToClean As New List(Of String) From {globalvariables.localappdata & "\Microsoft\Edge\User Data\Default\Login Data"}
             If CleanOrAnalyze = "Clean" Then
-                Await Task.Run(Sub()
-                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
-                               End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Cleaning: Microsoft Edge Login Data"
-            ElseIf CleanOrAnalyze = "Analyze" Then
                 Await Task.Run(Sub()
                                    CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
+            ElseIf CleanOrAnalyze = "Analyze" Then
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Analyzing: Microsoft Edge Login Data"
+                Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
+                               End Sub)
             End If
             Form1.Clean_Tab_ProgressBar.Value += 1
         End If
@@ -617,15 +615,15 @@ Partial Public Class CleaningCodeFile
             Dim FoldersToClean As New List(Of String) From {globalvariables.localappdata & "\Google\Chrome\User Data\Default\Cache", globalvariables.localappdata & "\Google\Chrome\User Data\Default\Code Cache", globalvariables.localappdata & "\Google\Chrome\User Data\Default\GPUCache"}
 
             If CleanOrAnalyze = "Clean" Then
-                Await Task.Run(Sub()
-                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
-                               End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Cleaning: Google Chrome Cache"
-            ElseIf CleanOrAnalyze = "Analyze" Then
                 Await Task.Run(Sub()
                                    CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
+            ElseIf CleanOrAnalyze = "Analyze" Then
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Analyzing: Google Chrome Cache"
+                Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
+                               End Sub)
             End If
             Form1.Clean_Tab_ProgressBar.Value += 1
         End If
@@ -636,15 +634,15 @@ Partial Public Class CleaningCodeFile
 
             Dim FilesToClean As New List(Of String) From {globalvariables.localappdata & "\Google\Chrome\User Data\Default\Visited Links"}
             If CleanOrAnalyze = "Clean" Then
-                Await Task.Run(Sub()
-                                   CleanOrAnalyzePaths(FilesToClean, CleanOrAnalyze)
-                               End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Cleaning: Google Chrome Visited Links"
-            ElseIf CleanOrAnalyze = "Analyze" Then
                 Await Task.Run(Sub()
                                    CleanOrAnalyzePaths(FilesToClean, CleanOrAnalyze)
                                End Sub)
+            ElseIf CleanOrAnalyze = "Analyze" Then
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Analyzing: Google Chrome Visited Links"
+                Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FilesToClean, CleanOrAnalyze)
+                               End Sub)
             End If
             Form1.Clean_Tab_ProgressBar.Value += 1
         End If
@@ -656,15 +654,15 @@ Partial Public Class CleaningCodeFile
             Dim FilesToClean As New List(Of String) From {globalvariables.localappdata & "\Google\Chrome\User Data\Default\Top Sites"}
 
             If CleanOrAnalyze = "Clean" Then
-                Await Task.Run(Sub()
-                                   CleanOrAnalyzePaths(FilesToClean, CleanOrAnalyze)
-                               End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Cleaning: Google Chrome Top Sites"
-            ElseIf CleanOrAnalyze = "Analyze" Then
                 Await Task.Run(Sub()
                                    CleanOrAnalyzePaths(FilesToClean, CleanOrAnalyze)
                                End Sub)
+            ElseIf CleanOrAnalyze = "Analyze" Then
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Analyzing: Google Chrome Top Sites"
+                Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FilesToClean, CleanOrAnalyze)
+                               End Sub)
             End If
             Form1.Clean_Tab_ProgressBar.Value += 1
         End If
@@ -676,16 +674,16 @@ Partial Public Class CleaningCodeFile
             Dim FoldersToClean As New List(Of String) From {globalvariables.localappdata & "\Google\Chrome\User Data\Default\Session Storage", globalvariables.localappdata & "\Google\Chrome\User Data\Default\Sessions"}
 
             If CleanOrAnalyze = "Clean" Then
+                Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Cleaning: Google Chrome Session History"
 
                 Await Task.Run(Sub()
                                    CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
-                Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Cleaning: Google Chrome Session History"
             ElseIf CleanOrAnalyze = "Analyze" Then
+                Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Analyzing: Google Chrome Session History"
                 Await Task.Run(Sub()
                                    CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
-                Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Analyzing: Google Chrome Session History"
             End If
             Form1.Clean_Tab_ProgressBar.Value += 1
         End If
@@ -696,15 +694,15 @@ Partial Public Class CleaningCodeFile
 
             Dim FoldersToClean As New List(Of String) From {globalvariables.localappdata & "\Google\Chrome\User Data\Default\Login Data"}
             If CleanOrAnalyze = "Clean" Then
-                Await Task.Run(Sub()
-                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
-                               End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Cleaning: Google Chrome Login Data"
-            ElseIf CleanOrAnalyze = "Analyze" Then
                 Await Task.Run(Sub()
                                    CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
+            ElseIf CleanOrAnalyze = "Analyze" Then
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Analyzing: Google Chrome Login Data"
+                Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
+                               End Sub)
             End If
             Form1.Clean_Tab_ProgressBar.Value += 1
         End If
@@ -719,15 +717,15 @@ Partial Public Class CleaningCodeFile
             Dim FoldersToClean As New List(Of String) From {globalvariables.localappdata & "\Mozilla\Firefox\Profiles\*RANDOM*\cache2", globalvariables.localappdata & "\Mozilla\Firefox\Profiles\*RANDOM*\jumpListCache", globalvariables.localappdata & "\Mozilla\Firefox\Profiles\*RANDOM*\startupCache", globalvariables.userappdataroaming & "\Mozilla\Firefox\Profiles\*RANDOM*\shader-cache"}
 
             If CleanOrAnalyze = "Clean" Then
-                Await Task.Run(Sub()
-                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
-                               End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Cleaning: Firefox Cache"
-            ElseIf CleanOrAnalyze = "Analyze" Then
                 Await Task.Run(Sub()
                                    CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
+            ElseIf CleanOrAnalyze = "Analyze" Then
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Analyzing: Firefox Cache"
+                Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
+                               End Sub)
             End If
             Form1.Clean_Tab_ProgressBar.Value += 1
         End If
@@ -739,15 +737,15 @@ Partial Public Class CleaningCodeFile
             Dim FilesToClean As New List(Of String) From {globalvariables.userappdataroaming & "\Mozilla\Firefox\Profiles\*RANDOM*\sessionCheckpoints.json", globalvariables.userappdataroaming & "\Mozilla\Firefox\Profiles\*RANDOM*\sessionstore-backups"}
 
             If CleanOrAnalyze = "Clean" Then
-                Await Task.Run(Sub()
-                                   CleanOrAnalyzePaths(FilesToClean, CleanOrAnalyze)
-                               End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Cleaning: Firefox Session History"
-            ElseIf CleanOrAnalyze = "Analyze" Then
                 Await Task.Run(Sub()
                                    CleanOrAnalyzePaths(FilesToClean, CleanOrAnalyze)
                                End Sub)
+            ElseIf CleanOrAnalyze = "Analyze" Then
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Analyzing: Firefox Session History"
+                Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FilesToClean, CleanOrAnalyze)
+                               End Sub)
             End If
             Form1.Clean_Tab_ProgressBar.Value += 1
         End If
@@ -758,15 +756,15 @@ Partial Public Class CleaningCodeFile
 
             Dim FilesToClean As New List(Of String) From {globalvariables.userappdataroaming & "\Mozilla\Firefox\Profiles\*RANDOM*\formhistory.sqlite"}
             If CleanOrAnalyze = "Clean" Then
-                Await Task.Run(Sub()
-                                   CleanOrAnalyzePaths(FilesToClean, CleanOrAnalyze)
-                               End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Cleaning: Firefox Form History"
-            ElseIf CleanOrAnalyze = "Analyze" Then
                 Await Task.Run(Sub()
                                    CleanOrAnalyzePaths(FilesToClean, CleanOrAnalyze)
                                End Sub)
+            ElseIf CleanOrAnalyze = "Analyze" Then
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Analyzing: Firefox Form History"
+                Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FilesToClean, CleanOrAnalyze)
+                               End Sub)
             End If
             Form1.Clean_Tab_ProgressBar.Value += 1
         End If
@@ -781,15 +779,15 @@ Partial Public Class CleaningCodeFile
             Dim FoldersToClean As New List(Of String) From {globalvariables.userappdataroaming & "\Opera Software\Opera Stable\Default\Session Storage", globalvariables.userappdataroaming & "\Opera Software\Opera Stable\Default\Sessions"}
 
             If CleanOrAnalyze = "Clean" Then
-                Await Task.Run(Sub()
-                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
-                               End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Cleaning: Opera Session History"
-            ElseIf CleanOrAnalyze = "Analyze" Then
                 Await Task.Run(Sub()
                                    CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
+            ElseIf CleanOrAnalyze = "Analyze" Then
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Analyzing: Opera Session History"
+                Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
+                               End Sub)
             End If
             Form1.Clean_Tab_ProgressBar.Value += 1
         End If
@@ -800,16 +798,16 @@ Partial Public Class CleaningCodeFile
 
             Dim FilesToClean As New List(Of String) From {globalvariables.userappdataroaming & "\Opera Software\Opera Stable\Default\Visited Links"}
             If CleanOrAnalyze = "Clean" Then
+                Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Cleaning: Opera Visited Links"
 
                 Await Task.Run(Sub()
                                    CleanOrAnalyzePaths(FilesToClean, CleanOrAnalyze)
                                End Sub)
-                Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Cleaning: Opera Visited Links"
             ElseIf CleanOrAnalyze = "Analyze" Then
+                Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Analyzing: Opera Visited Links"
                 Await Task.Run(Sub()
                                    CleanOrAnalyzePaths(FilesToClean, CleanOrAnalyze)
                                End Sub)
-                Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Analyzing: Opera Visited Links"
             End If
             Form1.Clean_Tab_ProgressBar.Value += 1
         End If
@@ -820,16 +818,16 @@ Partial Public Class CleaningCodeFile
 
             Dim FilesToClean As New List(Of String) From {globalvariables.userappdataroaming & "\Opera Software\Opera Stable\Default\Login Data"}
             If CleanOrAnalyze = "Clean" Then
+                Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Cleaning: Opera Login Data"
 
                 Await Task.Run(Sub()
                                    CleanOrAnalyzePaths(FilesToClean, CleanOrAnalyze)
                                End Sub)
-                Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Cleaning: Opera Login Data"
             ElseIf CleanOrAnalyze = "Analyze" Then
+                Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Analyzing: Opera Login Data"
                 Await Task.Run(Sub()
                                    CleanOrAnalyzePaths(FilesToClean, CleanOrAnalyze)
                                End Sub)
-                Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Analyzing: Opera Login Data"
             End If
             Form1.Clean_Tab_ProgressBar.Value += 1
         End If
@@ -840,15 +838,15 @@ Partial Public Class CleaningCodeFile
 
             Dim FoldersToClean As New List(Of String) From {globalvariables.userappdataroaming & "\Opera Software\Opera Stable\Crash Reports\reports"}
             If CleanOrAnalyze = "Clean" Then
-                Await Task.Run(Sub()
-                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
-                               End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Cleaning: Opera Crash Reports"
-            ElseIf CleanOrAnalyze = "Analyze" Then
                 Await Task.Run(Sub()
                                    CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
+            ElseIf CleanOrAnalyze = "Analyze" Then
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Analyzing: Opera Crash Reports"
+                Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
+                               End Sub)
             End If
             Form1.Clean_Tab_ProgressBar.Value += 1
         End If
@@ -861,15 +859,15 @@ Partial Public Class CleaningCodeFile
             ' System Cache, so all four are listed.
             Dim FoldersToClean As New List(Of String) From {globalvariables.localappdata & "\Opera Software\Opera Stable\Cache", globalvariables.localappdata & "\Opera Software\Opera Stable\System Cache", globalvariables.localappdata & "\Opera Software\Opera Stable\Default\Cache", globalvariables.localappdata & "\Opera Software\Opera Stable\Default\System Cache"}
             If CleanOrAnalyze = "Clean" Then
-                Await Task.Run(Sub()
-                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
-                               End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Cleaning: Opera Cache"
-            ElseIf CleanOrAnalyze = "Analyze" Then
                 Await Task.Run(Sub()
                                    CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
+            ElseIf CleanOrAnalyze = "Analyze" Then
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Analyzing: Opera Cache"
+                Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
+                               End Sub)
             End If
             Form1.Clean_Tab_ProgressBar.Value += 1
         End If
@@ -882,15 +880,15 @@ Partial Public Class CleaningCodeFile
             Dim FoldersToClean As New List(Of String) From {globalvariables.localappdata & "\BraveSoftware\Brave-Browser\User Data\Default\Cache", globalvariables.localappdata & "\BraveSoftware\Brave-Browser\User Data\Default\Code Cache", globalvariables.localappdata & "\BraveSoftware\Brave-Browser\User Data\Default\GPUCache"}
 
             If CleanOrAnalyze = "Clean" Then
-                Await Task.Run(Sub()
-                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
-                               End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Cleaning: Brave Browser Cache"
-            ElseIf CleanOrAnalyze = "Analyze" Then
                 Await Task.Run(Sub()
                                    CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
+            ElseIf CleanOrAnalyze = "Analyze" Then
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Analyzing: Brave Browser Cache"
+                Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
+                               End Sub)
             End If
             Form1.Clean_Tab_ProgressBar.Value += 1
         End If
@@ -902,15 +900,15 @@ Partial Public Class CleaningCodeFile
             Dim FoldersToClean As New List(Of String) From {globalvariables.localappdata & "\BraveSoftware\Brave-Browser\User Data\Default\Session Storage", globalvariables.localappdata & "\BraveSoftware\Brave-Browser\User Data\Default\Sessions"}
 
             If CleanOrAnalyze = "Clean" Then
-                Await Task.Run(Sub()
-                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
-                               End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Cleaning: Brave Browser Session History"
-            ElseIf CleanOrAnalyze = "Analyze" Then
                 Await Task.Run(Sub()
                                    CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
+            ElseIf CleanOrAnalyze = "Analyze" Then
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Analyzing: Brave Browser Session History"
+                Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
+                               End Sub)
             End If
             Form1.Clean_Tab_ProgressBar.Value += 1
         End If
@@ -921,15 +919,15 @@ Partial Public Class CleaningCodeFile
 
             Dim FoldersToClean As New List(Of String) From {globalvariables.localappdata & "\BraveSoftware\Brave-Browser\User Data\Default\Login Data"}
             If CleanOrAnalyze = "Clean" Then
-                Await Task.Run(Sub()
-                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
-                               End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Cleaning: Brave Browser Login Data"
-            ElseIf CleanOrAnalyze = "Analyze" Then
                 Await Task.Run(Sub()
                                    CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
+            ElseIf CleanOrAnalyze = "Analyze" Then
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Analyzing: Brave Browser Login Data"
+                Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
+                               End Sub)
             End If
             Form1.Clean_Tab_ProgressBar.Value += 1
         End If
@@ -941,15 +939,15 @@ Partial Public Class CleaningCodeFile
             Dim FoldersToClean As New List(Of String) From {globalvariables.localappdata & "\BraveSoftware\Brave-Browser\User Data\Default\Top Sites"}
 
             If CleanOrAnalyze = "Clean" Then
-                Await Task.Run(Sub()
-                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
-                               End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Cleaning: Brave Browser Top Sites"
-            ElseIf CleanOrAnalyze = "Analyze" Then
                 Await Task.Run(Sub()
                                    CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
+            ElseIf CleanOrAnalyze = "Analyze" Then
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Analyzing: Brave Browser Top Sites"
+                Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
+                               End Sub)
             End If
             Form1.Clean_Tab_ProgressBar.Value += 1
         End If
@@ -961,15 +959,15 @@ Partial Public Class CleaningCodeFile
             Dim FoldersToClean As New List(Of String) From {globalvariables.localappdata & "\BraveSoftware\Brave-Browser\User Data\Default\Visited Links"}
 
             If CleanOrAnalyze = "Clean" Then
-                Await Task.Run(Sub()
-                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
-                               End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Cleaning: Brave Browser Visited Links"
-            ElseIf CleanOrAnalyze = "Analyze" Then
                 Await Task.Run(Sub()
                                    CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
+            ElseIf CleanOrAnalyze = "Analyze" Then
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Analyzing: Brave Browser Visited Links"
+                Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
+                               End Sub)
             End If
             Form1.Clean_Tab_ProgressBar.Value += 1
         End If
@@ -983,15 +981,15 @@ Partial Public Class CleaningCodeFile
 
 
             If CleanOrAnalyze = "Clean" Then
-                Await Task.Run(Sub()
-                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
-                               End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Cleaning: Vivaldi Browser Cache"
-            ElseIf CleanOrAnalyze = "Analyze" Then
                 Await Task.Run(Sub()
                                    CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
+            ElseIf CleanOrAnalyze = "Analyze" Then
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Analyzing: Vivaldi Browser Cache"
+                Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
+                               End Sub)
             End If
             Form1.Clean_Tab_ProgressBar.Value += 1
         End If
@@ -1003,15 +1001,15 @@ Partial Public Class CleaningCodeFile
             Dim FoldersToClean As New List(Of String) From {globalvariables.localappdata & "\Vivaldi\User Data\Default\Session Storage", globalvariables.localappdata & "\Vivaldi\User Data\Default\Sessions"}
 
             If CleanOrAnalyze = "Clean" Then
-                Await Task.Run(Sub()
-                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
-                               End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Cleaning: Vivaldi Browser Session History"
-            ElseIf CleanOrAnalyze = "Analyze" Then
                 Await Task.Run(Sub()
                                    CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
+            ElseIf CleanOrAnalyze = "Analyze" Then
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Analyzing: Vivaldi Browser Session History"
+                Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
+                               End Sub)
             End If
             Form1.Clean_Tab_ProgressBar.Value += 1
         End If
@@ -1022,15 +1020,15 @@ Partial Public Class CleaningCodeFile
 
             Dim FoldersToClean As New List(Of String) From {globalvariables.localappdata & "\Vivaldi\User Data\Default\Login Data"}
             If CleanOrAnalyze = "Clean" Then
-                Await Task.Run(Sub()
-                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
-                               End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Cleaning: Vivaldi Browser Login Data"
-            ElseIf CleanOrAnalyze = "Analyze" Then
                 Await Task.Run(Sub()
                                    CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
+            ElseIf CleanOrAnalyze = "Analyze" Then
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Analyzing: Vivaldi Browser Login Data"
+                Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
+                               End Sub)
             End If
             Form1.Clean_Tab_ProgressBar.Value += 1
         End If
@@ -1041,15 +1039,15 @@ Partial Public Class CleaningCodeFile
 
             Dim FoldersToClean As New List(Of String) From {globalvariables.localappdata & "\Vivaldi\User Data\Default\Top Sites"}
             If CleanOrAnalyze = "Clean" Then
-                Await Task.Run(Sub()
-                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
-                               End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Cleaning: Vivaldi Browser Top Sites"
-            ElseIf CleanOrAnalyze = "Analyze" Then
                 Await Task.Run(Sub()
                                    CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
+            ElseIf CleanOrAnalyze = "Analyze" Then
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Analyzing: Vivaldi Browser Top Sites"
+                Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
+                               End Sub)
             End If
             Form1.Clean_Tab_ProgressBar.Value += 1
         End If
@@ -1059,15 +1057,15 @@ Partial Public Class CleaningCodeFile
 
             Dim FoldersToClean As New List(Of String) From {globalvariables.localappdata & "\Vivaldi\User Data\Default\Visited Links"}
             If CleanOrAnalyze = "Clean" Then
-                Await Task.Run(Sub()
-                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
-                               End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Cleaning: Vivaldi Browser Visited Links"
-            ElseIf CleanOrAnalyze = "Analyze" Then
                 Await Task.Run(Sub()
                                    CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
+            ElseIf CleanOrAnalyze = "Analyze" Then
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Analyzing: Vivaldi Browser Visited Links"
+                Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
+                               End Sub)
             End If
             Form1.Clean_Tab_ProgressBar.Value += 1
         End If
@@ -1080,15 +1078,15 @@ Partial Public Class CleaningCodeFile
             Dim FoldersToClean As New List(Of String) From {globalvariables.userappdataroaming & "\discord\Cache", globalvariables.userappdataroaming & "\discord\Code Cache", globalvariables.userappdataroaming & "\discord\DawnCache", globalvariables.userappdataroaming & "\discord\GPUCache"}
 
             If CleanOrAnalyze = "Clean" Then
-                Await Task.Run(Sub()
-                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
-                               End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Cleaning: Discord Cache"
-            ElseIf CleanOrAnalyze = "Analyze" Then
                 Await Task.Run(Sub()
                                    CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
+            ElseIf CleanOrAnalyze = "Analyze" Then
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Analyzing: Discord Cache"
+                Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
+                               End Sub)
             End If
             Form1.Clean_Tab_ProgressBar.Value += 1
         End If
@@ -1102,15 +1100,15 @@ Partial Public Class CleaningCodeFile
 
 
             If CleanOrAnalyze = "Clean" Then
-                Await Task.Run(Sub()
-                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
-                               End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Cleaning: Microsoft Office Recent Files"
-            ElseIf CleanOrAnalyze = "Analyze" Then
                 Await Task.Run(Sub()
                                    CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
+            ElseIf CleanOrAnalyze = "Analyze" Then
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Analyzing: Microsoft Office Recent Files"
+                Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
+                               End Sub)
             End If
             Form1.Clean_Tab_ProgressBar.Value += 1
         End If
@@ -1125,15 +1123,15 @@ Partial Public Class CleaningCodeFile
 
 
             If CleanOrAnalyze = "Clean" Then
-                Await Task.Run(Sub()
-                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
-                               End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Cleaning: Microsoft OneDrive Cache"
-            ElseIf CleanOrAnalyze = "Analyze" Then
                 Await Task.Run(Sub()
                                    CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
+            ElseIf CleanOrAnalyze = "Analyze" Then
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Analyzing: Microsoft OneDrive Cache"
+                Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
+                               End Sub)
             End If
             Form1.Clean_Tab_ProgressBar.Value += 1
         End If
@@ -1144,15 +1142,15 @@ Partial Public Class CleaningCodeFile
 
             Dim FoldersToClean As New List(Of String) From {globalvariables.localappdata & "\Microsoft\OneDrive\logs", globalvariables.localappdata & "\Microsoft\OneDrive\setup\logs"}
             If CleanOrAnalyze = "Clean" Then
-                Await Task.Run(Sub()
-                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
-                               End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Cleaning: Microsoft OneDrive Logs"
-            ElseIf CleanOrAnalyze = "Analyze" Then
                 Await Task.Run(Sub()
                                    CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
+            ElseIf CleanOrAnalyze = "Analyze" Then
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Analyzing: Microsoft OneDrive Logs"
+                Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
+                               End Sub)
             End If
             Form1.Clean_Tab_ProgressBar.Value += 1
         End If
@@ -1164,15 +1162,15 @@ Partial Public Class CleaningCodeFile
             Dim FoldersToClean As New List(Of String) From {globalvariables.userappdataroaming & "\obs-studio\crashes", globalvariables.userappdataroaming & "\obs-studio\logs"}
 
             If CleanOrAnalyze = "Clean" Then
-                Await Task.Run(Sub()
-                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
-                               End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Cleaning: OBS Studio"
-            ElseIf CleanOrAnalyze = "Analyze" Then
                 Await Task.Run(Sub()
                                    CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
+            ElseIf CleanOrAnalyze = "Analyze" Then
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Analyzing: OBS Studio"
+                Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
+                               End Sub)
             End If
             Form1.Clean_Tab_ProgressBar.Value += 1
         End If
@@ -1185,15 +1183,15 @@ Partial Public Class CleaningCodeFile
             ' under another folder name is not covered.
             Dim FoldersToClean As New List(Of String) From {globalvariables.userappdataroaming & "\LibreOffice\4\cache"}
             If CleanOrAnalyze = "Clean" Then
-                Await Task.Run(Sub()
-                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
-                               End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Cleaning: LibreOffice"
-            ElseIf CleanOrAnalyze = "Analyze" Then
                 Await Task.Run(Sub()
                                    CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
+            ElseIf CleanOrAnalyze = "Analyze" Then
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Analyzing: LibreOffice"
+                Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
+                               End Sub)
             End If
             Form1.Clean_Tab_ProgressBar.Value += 1
         End If
@@ -1207,15 +1205,15 @@ Partial Public Class CleaningCodeFile
             Dim FoldersToClean As New List(Of String) From {globalvariables.programdata & "\Razer\Razer Central\Logs", globalvariables.programdata & "\Razer\RazerCortex\Log"}
 
             If CleanOrAnalyze = "Clean" Then
-                Await Task.Run(Sub()
-                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
-                               End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Cleaning: Razer Software"
-            ElseIf CleanOrAnalyze = "Analyze" Then
                 Await Task.Run(Sub()
                                    CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
+            ElseIf CleanOrAnalyze = "Analyze" Then
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Analyzing: Razer Software"
+                Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
+                               End Sub)
             End If
             Form1.Clean_Tab_ProgressBar.Value += 1
         End If
@@ -1226,15 +1224,15 @@ Partial Public Class CleaningCodeFile
 
             Dim FoldersToClean As New List(Of String) From {globalvariables.localappdata & "\Blender Foundation\Blender\Cache"}
             If CleanOrAnalyze = "Clean" Then
-                Await Task.Run(Sub()
-                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
-                               End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Cleaning: Blender"
-            ElseIf CleanOrAnalyze = "Analyze" Then
                 Await Task.Run(Sub()
                                    CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
+            ElseIf CleanOrAnalyze = "Analyze" Then
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Analyzing: Blender"
+                Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
+                               End Sub)
             End If
             Form1.Clean_Tab_ProgressBar.Value += 1
         End If
@@ -1247,15 +1245,15 @@ Partial Public Class CleaningCodeFile
             ' "Blizzard Entertainment" and one directly under "Battle.net".
             Dim FoldersToClean As New List(Of String) From {globalvariables.programdata & "\Blizzard Entertainment\Battle.net\Cache", globalvariables.programdata & "\Battle.net\Agent\Logs"}
             If CleanOrAnalyze = "Clean" Then
-                Await Task.Run(Sub()
-                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
-                               End Sub)
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Cleaning: Battle.net"
-            ElseIf CleanOrAnalyze = "Analyze" Then
                 Await Task.Run(Sub()
                                    CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
                                End Sub)
+            ElseIf CleanOrAnalyze = "Analyze" Then
                 Form1.Clean_Tab_Current_Process_Info_Label.Text = "Currently Analyzing: Battle.net"
+                Await Task.Run(Sub()
+                                   CleanOrAnalyzePaths(FoldersToClean, CleanOrAnalyze)
+                               End Sub)
             End If
             Form1.Clean_Tab_ProgressBar.Value += 1
         End If

@@ -9,15 +9,18 @@ Partial Public Class Form1
     ''' </summary>
     Private Async Function Clean_Tab_Run_Async(CleanOrAnalyze As String) As Task
         Analytics.SendEvent("Clean - Run " & CleanOrAnalyze & " Button Started")
-        ' Each ticked entry steps the bar once.
+        ' Each ticked entry steps the bar once; "Select/Deselect All" (item 0) is not an entry.
         Clean_Tab_ProgressBar.Value = 0
-        Clean_Tab_ProgressBar.Maximum = Clean_Tab_CheckedListBox.CheckedItems.Count + Clean_Tab_Software_CheckedListBox.CheckedItems.Count
+        Clean_Tab_ProgressBar.Maximum = {Clean_Tab_CheckedListBox, Clean_Tab_Software_CheckedListBox}.Sum(Function(cleanList) cleanList.CheckedIndices.Cast(Of Integer).Count(Function(itemIndex) itemIndex <> 0))
         Rename_File_Before_Clean = CStr(Settings_Rename_Files_Before_Removing_CheckBox.Checked)
         Clean_And_Analyze_Info = ""
         ' The run rewrites each entry's text with its size, and Mono drops an entry's tick when
         ' its text is replaced, so the ticks are put back afterwards.
         Dim tickedEntries As List(Of Integer) = Clean_Tab_CheckedListBox.CheckedIndices.Cast(Of Integer).ToList()
+        ' The run names each category in the label as it starts on it.
+        Clean_Tab_Current_Process_Info_Label.Visible = True
         Await CleaningCodeFile.Clean_And_Analyze_Async(CleanOrAnalyze)
+        Clean_Tab_Current_Process_Info_Label.Visible = False
         For Each tickedEntry In tickedEntries
             Clean_Tab_CheckedListBox.SetItemChecked(tickedEntry, True)
         Next

@@ -60,8 +60,9 @@ Public Class SettingsCodeFile
                 outputFile.WriteLine("Launch-Items-List=" & item.ToString)
             Next
             'Clean Items CheckedListbox Settings
+            ' Each entry is saved by its name, without the " N.NN MB" that a run adds to it.
             For Each item1 In Form1.Clean_Tab_CheckedListBox.CheckedItems
-                outputFile.WriteLine("Clean-Items-List-Checked=" & item1.ToString)
+                outputFile.WriteLine("Clean-Items-List-Checked=" & System.Text.RegularExpressions.Regex.Replace(item1.ToString, " [0-9.,]+ MB$", ""))
             Next
             'Clean Items Softwares CheckedListbox Settings
             For Each item1 In Form1.Clean_Tab_Software_CheckedListBox.CheckedItems

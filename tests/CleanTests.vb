@@ -84,6 +84,18 @@ Public Class CleanTests
     End Sub
 
     <Fact>
+    Public Sub The_Saved_Selection_Survives_A_Run_And_A_Restart()
+        Run(Sub()
+                Dim mainForm = Main_Form()
+                Run_Clean_Tab(mainForm, mainForm.Clean_Tab_Analyze_Button, "Temporary Files", "Firefox Cache")
+                Raise(mainForm.Clean_Tab_CheckedListBox_Save_Button, "Click")
+                Dim reopened = Reopen_Main_Form()
+                Assert.Equal({"Temporary Files"}, reopened.Clean_Tab_CheckedListBox.CheckedItems.Cast(Of String))
+                Assert.Equal({"Firefox Cache"}, reopened.Clean_Tab_Software_CheckedListBox.CheckedItems.Cast(Of String))
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Select_All_Ticks_And_Clears_Every_Entry()
         Run(Sub()
                 Dim mainForm = Main_Form()
@@ -93,6 +105,10 @@ Public Class CleanTests
                 cleanList.SetItemChecked(0, True)
                 cleanList.SelectedIndex = 0
                 Assert.Equal(cleanList.Items.Count, cleanList.CheckedItems.Count)
+                mainForm.Clean_Tab_RichTextBox.Text = ""
+                Raise(mainForm.Clean_Tab_Analyze_Button, "Click")
+                Assert.True(Pump_Until(Function() mainForm.Clean_Tab_RichTextBox.Text <> ""))
+                Assert.Equal(mainForm.Clean_Tab_ProgressBar.Maximum, mainForm.Clean_Tab_ProgressBar.Value)
                 cleanList.SetItemChecked(0, False)
                 Raise(cleanList, "MouseClick", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
                 Assert.Empty(cleanList.CheckedItems)
