@@ -27,6 +27,30 @@ Partial Public Class Form1
         Return String.Concat(From randomByte In randomBytes Select allowedCharacters(randomByte Mod allowedCharacters.Length))
     End Function
 
+    ''' <summary>
+    ''' The slider and the number box give the length together: each follows the other, and the
+    ''' number box shows a new password when the length changes, as opening the tab does.
+    ''' </summary>
+    Private Sub Generator_Tab_TrackBar_ValueChanged(sender As Object, e As EventArgs) Handles Generator_Tab_TrackBar.ValueChanged
+        Generator_Tab_NumericUpDown.Value = Generator_Tab_TrackBar.Value
+    End Sub
+
+    Private Sub Generator_Tab_NumericUpDown_ValueChanged(sender As Object, e As EventArgs) Handles Generator_Tab_NumericUpDown.ValueChanged
+        ' A value the slider already has raises no new change, so the two stop there.
+        Generator_Tab_TrackBar.Value = CInt(Generator_Tab_NumericUpDown.Value)
+        Show_New_Password()
+    End Sub
+
+    Private Sub Generator_Tab_CheckedListBox_ItemCheck(sender As Object, e As ItemCheckEventArgs) Handles Generator_Tab_CheckedListBox.ItemCheck
+        ' The list takes the new tick after this event, so the password is made just after it.
+        BeginInvoke(New Action(AddressOf Show_New_Password))
+    End Sub
+
+    Private Sub Show_New_Password()
+        ' The designer sets the length while it builds the form, before a password is wanted.
+        If Visible Then Generator_Tab_Single_TextBox.Text = Generate_Password()
+    End Sub
+
     Private Sub Generator_Tab_Single_Copy_Password_Button_Click(sender As Object, e As EventArgs) Handles Generator_Tab_Single_Copy_Password_Button.Click
         If Generator_Tab_Single_TextBox.Text <> "" Then Clipboard.SetText(Generator_Tab_Single_TextBox.Text)
     End Sub

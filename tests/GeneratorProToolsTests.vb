@@ -19,7 +19,17 @@ Public Class GeneratorProToolsTests
                 Raise(mainForm.Generator_Tab_Single_Copy_Password_Button, "Click")
                 Assert.Equal(mainForm.Generator_Tab_Single_TextBox.Text, Clipboard.GetText())
 
+                mainForm.Generator_Tab_TrackBar.Value = 35
+                Assert.Equal(35, mainForm.Generator_Tab_NumericUpDown.Value)
+                Assert.Equal(35, mainForm.Generator_Tab_Single_TextBox.Text.Length)
+                mainForm.Generator_Tab_NumericUpDown.Value = 7
+                Assert.Equal(7, mainForm.Generator_Tab_TrackBar.Value)
+                Tick_Kinds(mainForm, "Lowercase")
+                Assert.True(Pump_Until(Function() Text.RegularExpressions.Regex.IsMatch(mainForm.Generator_Tab_Single_TextBox.Text, "^[a-z]{7}$")))
+
+                Messages.Clear()
                 Tick_Kinds(mainForm)
+                Assert.True(Pump_Until(Function() Messages.Count = 1))
                 Messages.Clear()
                 Raise(mainForm.Home_Tab_Quick_Link_Label5, "Click")
                 Assert.Equal("", mainForm.Generator_Tab_Single_TextBox.Text)
