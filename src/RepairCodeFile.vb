@@ -419,6 +419,9 @@ Public Class RepairCodeFile
     ''' </summary>
     Public Shared Async Function Repair_Tab_Attempt_Deep_Repair_Software_Async() As Task
         Dim checkSystem = Async Function()
+                              ' The Task.Run steps run on other threads, where Form1 would be another
+                              ' default instance, so they write to the shown form kept here.
+                              Dim shownForm As Form1 = Form1
                               Dim rundll32 As New Process
                               Dim psi As New ProcessStartInfo("cmd.exe", " /c net user " & SystemInformation.UserName) With {
                                   .UseShellExecute = False,
@@ -490,7 +493,7 @@ Public Class RepairCodeFile
 
                                           ' Compare the GPU driver date with the threshold date
                                           If driverDate <= thresholdDate Then
-                                              Form1.Info_RichTextBox.Text += gpuName & " - Update your GPU driver, it's a bit out of date." & Environment.NewLine
+                                              shownForm.Invoke(Sub() shownForm.Info_RichTextBox.Text += gpuName & " - Update your GPU driver, it's a bit out of date." & Environment.NewLine)
                                           End If
                                       Next
                                   End Sub)
@@ -509,11 +512,11 @@ Public Class RepairCodeFile
                                           ' 1024 / 1024 / 1024 = 50 GB.
                                           Dim freeSpaceInGB As Double = windowsDrive.AvailableFreeSpace / 1024 / 1024 / 1024
                                           If freeSpaceInGB < "40" Then
-                                              Form1.Info_RichTextBox.Text += "Disk space low on your Windows Drive, free up some space as this could be the reason your game keeps crashing." & Environment.NewLine
+                                              shownForm.Invoke(Sub() shownForm.Info_RichTextBox.Text += "Disk space low on your Windows Drive, free up some space as this could be the reason your game keeps crashing." & Environment.NewLine)
 
                                           End If
                                           If freeSpaceInGB > "40" Then
-                                              Form1.Info_RichTextBox.Text += "Windows Drive Disk Space: Good :)" & Environment.NewLine
+                                              shownForm.Invoke(Sub() shownForm.Info_RichTextBox.Text += "Windows Drive Disk Space: Good :)" & Environment.NewLine)
                                           End If
                                       End If
                                   End Sub)
@@ -528,11 +531,11 @@ Public Class RepairCodeFile
                                       If gameDrive.IsReady Then
                                           Dim freeSpaceInGB As Double = gameDrive.AvailableFreeSpace / 1024 / 1024 / 1024
                                           If freeSpaceInGB < "40" Then
-                                              Form1.Info_RichTextBox.Text += "Disk space low on the drive the game is installed on, free up some up as this could be the reason your game keeps crashing." & Environment.NewLine
+                                              shownForm.Invoke(Sub() shownForm.Info_RichTextBox.Text += "Disk space low on the drive the game is installed on, free up some up as this could be the reason your game keeps crashing." & Environment.NewLine)
 
                                           End If
                                           If freeSpaceInGB > "40" Then
-                                              Form1.Info_RichTextBox.Text += "Game Drive Disk Space: Good :)" & Environment.NewLine
+                                              shownForm.Invoke(Sub() shownForm.Info_RichTextBox.Text += "Game Drive Disk Space: Good :)" & Environment.NewLine)
                                           End If
                                       End If
                                   End Sub)
@@ -623,7 +626,7 @@ Public Class RepairCodeFile
                                           ' More than one running instance still gives a single
                                           ' message per entry.
                                           If System.Diagnostics.Process.GetProcessesByName(Process_Name).Length > 0 Then
-                                              Form1.Info_RichTextBox.Text += Antivirus_Name & " is running and could be causing problems, put " & Antivirus_Name & " into a silent/game mode or make sure the game is added to the allow list."
+                                              shownForm.Invoke(Sub() shownForm.Info_RichTextBox.Text += Antivirus_Name & " is running and could be causing problems, put " & Antivirus_Name & " into a silent/game mode or make sure the game is added to the allow list.")
                                           End If
                                       Next
                                   End Sub)

@@ -22,4 +22,22 @@ Public Class FinderTests
             End Sub)
     End Sub
 
+    <Fact>
+    Public Sub Largest_User_Profile_Lists_Each_Account_With_Its_Profile_Size()
+        Run(Sub()
+                Dim mainForm = Main_Form()
+                Dim profile = Path.Combine("C:", "Users", Environment.UserName)
+                Using sparse = File.Create(Path.Combine(Directory.CreateDirectory(Path.Combine(profile, "Documents")).FullName, "disk.img"))
+                    sparse.SetLength(1536L * 1024 * 1024)
+                End Using
+                ' Mono reads C:\Users\name as one name, so a link of that name leads to the folder.
+                Diagnostics.Process.Start("ln", "-s " & profile & " ""C:\\Users\\" & Environment.UserName & """").WaitForExit()
+                Raise(mainForm.Main_TabControl_Finder_Label, "Click")
+                Raise(mainForm.Finder_Tab_Large_User_Profile_Menu_Label, "Click")
+                Dim profiles = mainForm.User_Profile_Storage_Space_ListBox.Items.Cast(Of String).Select(Function(item) item.Trim()).ToList()
+                Assert.Contains("User: " & Environment.UserName & " - Profile size: 1.50 GB", profiles)
+                Assert.All(profiles.Where(Function(item) Not item.StartsWith("User: " & Environment.UserName & " ")), Sub(item) Assert.EndsWith(" - Failed to load profile size restart as admin to view size", item))
+            End Sub)
+    End Sub
+
 End Class

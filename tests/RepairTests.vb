@@ -78,16 +78,23 @@ Public Class RepairTests
     End Sub
 
     <Fact>
-    Public Sub Deep_Analyze_Reports_An_Administrator_And_Says_When_It_Fails()
+    Public Sub Deep_Analyze_Runs_Its_Steps_Into_The_Shown_Window()
         Run(Sub()
                 Dim mainForm = Main_Form()
                 mainForm.Repair_Tab_Browse_Repair_TextBox.Text = "/usr/bin/env"
+                ' Mono has no Windows folder; Windows gives a full path, as this one is.
+                Dim windowsFolder = Easy_System_Utility.windowsfolder
+                Easy_System_Utility.windowsfolder = Path.Combine(Directory.GetCurrentDirectory(), "C:", "Windows")
                 Dim result = Run_Repair(mainForm, mainForm.Repair_Tab_Deep_Attempt_Repair_Button)
+                Easy_System_Utility.windowsfolder = windowsFolder
+                Assert.Equal("Finished", result)
+                Assert.Equal(8, mainForm.Repair_Tab_Attempt_Repair_ProgressBar.Value)
                 Assert.True(mainForm.Info_RichTextBox.Visible)
                 Assert.True(mainForm.ClientRectangle.Contains(mainForm.Info_RichTextBox.Bounds))
                 Assert.StartsWith("You are an admin which is a good thing.", mainForm.Info_RichTextBox.Text)
-                ' Mono has no WMI, so the graphics driver step fails and the window says so.
-                Assert.StartsWith("Failed", result)
+                Assert.Matches("Windows Drive Disk Space: Good|Disk space low on your Windows Drive", mainForm.Info_RichTextBox.Text)
+                Assert.Matches("Game Drive Disk Space: Good|Disk space low on the drive the game", mainForm.Info_RichTextBox.Text)
+                Assert.Matches("Secure Boot|as an administrator for best results", mainForm.Info_RichTextBox.Text)
                 Raise(mainForm.Info_RichTextBox_Label, "Click")
                 Assert.False(mainForm.Info_RichTextBox.Visible)
             End Sub)
