@@ -28,8 +28,8 @@ Partial Public Class Form1
     End Function
 
     ''' <summary>
-    ''' The slider and the number box give the length together: each follows the other, and the
-    ''' number box shows a new password when the length changes, as opening the tab does.
+    ''' The slider and the number box give the length together: each follows the other, and a new
+    ''' length shows a new password, as opening the tab does.
     ''' </summary>
     Private Sub Generator_Tab_TrackBar_ValueChanged(sender As Object, e As EventArgs) Handles Generator_Tab_TrackBar.ValueChanged
         Generator_Tab_NumericUpDown.Value = Generator_Tab_TrackBar.Value

@@ -37,6 +37,7 @@ Public Class FinderTests
                 Dim profiles = mainForm.User_Profile_Storage_Space_ListBox.Items.Cast(Of String).Select(Function(item) item.Trim()).ToList()
                 Assert.Contains("User: " & Environment.UserName & " - Profile size: 1.50 GB", profiles)
                 Assert.All(profiles.Where(Function(item) Not item.StartsWith("User: " & Environment.UserName & " ")), Sub(item) Assert.EndsWith(" - Failed to load profile size restart as admin to view size", item))
+                Directory.Delete(profile, True)
             End Sub)
     End Sub
 
