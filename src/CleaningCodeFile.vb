@@ -124,6 +124,7 @@ Partial Public Class CleaningCodeFile
                 Await Task.Run(Sub()
                                    RecycleBinCleanProcess.Start()
                                    RecycleBinCleanProcess.WaitForExit()
+                                   RecycleBinCleanProcess.Dispose()
                                End Sub)
             End If
 

@@ -55,6 +55,8 @@ Public Class DeadPixelsForm
 
             Next
 
+            ' The last frame is disposed as the new one takes its place, so no frame is left behind.
+            If Dead_Pixel_Fixer_PictureBox.Image IsNot Nothing Then Dead_Pixel_Fixer_PictureBox.Image.Dispose()
             Dead_Pixel_Fixer_PictureBox.Image = MyBitmapDeadPixelFixer
         Catch ex As Exception
         End Try
@@ -182,10 +184,12 @@ Public Class DeadPixelsForm
     End Sub
 
     ''' <summary>
-    ''' Steps ColorCount back, 0 wrapping to 8, and paints that colour at once without advancing.
+    ''' Paints the colour before the one shown at once, 0 wrapping to 8. ColorCount holds the next
+    ''' colour, so it first steps back to the shown one, and after the paint on past the painted one.
     ''' </summary>
     Private Sub Dead_Pixel_Fixer_Back_Button_Click(sender As Object, e As EventArgs) Handles Dead_Pixel_Fixer_Back_Button.Click
         DeadPixelPreviousorNext = "True"
+        ColorCount = (ColorCount + 8) Mod 9
         If ColorCount = "0" Then
             ColorCount = "8"
             Dead_Pixel_Test_Timer_Tick(Dead_Pixel_Test_Timer, Nothing)
@@ -193,6 +197,7 @@ Public Class DeadPixelsForm
             ColorCount -= 1
             Dead_Pixel_Test_Timer_Tick(Dead_Pixel_Test_Timer, Nothing)
         End If
+        ColorCount = (ColorCount + 1) Mod 9
     End Sub
 
     Private Sub Dead_Pixel_Fixer_Pause_Button_Click(sender As Object, e As EventArgs) Handles Dead_Pixel_Fixer_Pause_Button.Click
@@ -208,10 +213,12 @@ Public Class DeadPixelsForm
     End Sub
 
     ''' <summary>
-    ''' Steps ColorCount forward, 8 wrapping to 0, and paints it at once.
+    ''' Paints the colour after the one shown at once, 8 wrapping to 0. As in Back, ColorCount first
+    ''' steps back to the shown colour, and after the paint on past the painted one.
     ''' </summary>
     Private Sub Dead_Pixel_Fixer_Next_Button_Click(sender As Object, e As EventArgs) Handles Dead_Pixel_Fixer_Next_Button.Click
         DeadPixelPreviousorNext = "True"
+        ColorCount = (ColorCount + 8) Mod 9
         If ColorCount = "8" Then
             ColorCount = "0"
             Dead_Pixel_Test_Timer_Tick(Dead_Pixel_Test_Timer, Nothing)
@@ -219,6 +226,7 @@ Public Class DeadPixelsForm
             ColorCount += 1
             Dead_Pixel_Test_Timer_Tick(Dead_Pixel_Test_Timer, Nothing)
         End If
+        ColorCount = (ColorCount + 1) Mod 9
     End Sub
 
     Private Sub Dead_Pixel_Fixer_Close_Button_Click(sender As Object, e As EventArgs) Handles Dead_Pixel_Fixer_Close_Button.Click

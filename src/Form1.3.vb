@@ -74,8 +74,9 @@ Partial Public Class Form1
             output = reader.ReadToEnd()
         End Using
 
-        ' Success means only that dns1 appears in the netsh listing; dns2 is not checked.
-        If output.Contains(dns1) Then
+        ' Success means only that dns1 appears in the netsh listing; dns2 is not checked. With no
+        ' provider chosen dns1 is empty, which any listing contains, so that is a failure.
+        If dns1 <> "" AndAlso output.Contains(dns1) Then
             Pro_Tools_Tab_DNS_Changer_Button_Label.Text = "Successfully Finished"
             Pro_Tools_Tab_DNS_Changer_Button_Label.Visible = True
         Else
@@ -152,7 +153,9 @@ Partial Public Class Form1
                 If displayName IsNot Nothing And uninstallString IsNot Nothing Then
                     Pro_Tools_Tab_Bulk_Uninstaller_CheckedListBox.Items.Add(displayName.ToString())
                 End If
+                appKey.Close()
             Next
+            baseKey.Close()
         End If
     End Sub
 #End Region

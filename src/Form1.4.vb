@@ -20,8 +20,12 @@ Partial Public Class Form1
         Analytics.SendEvent("Finder - Run a Largest Files Button Started")
 
         ' The scan root is the last three characters of the combo text, so the text must end in a
-        ' drive root. For example, "Data D:\" gives "D:\". Text shorter than three characters
-        ' throws before any scanning starts.
+        ' drive root. For example, "Data D:\" gives "D:\". Nothing is chosen at first, and then
+        ' the scan asks for a drive.
+        If Finder_Tab_Large_Files_DriveLetter_Scan_ComboBox.Text = "" Then
+            MsgBox("Choose a drive to scan first.")
+            Exit Sub
+        End If
         Dim selectedDrive As String = Finder_Tab_Large_Files_DriveLetter_Scan_ComboBox.Text.Substring(Finder_Tab_Large_Files_DriveLetter_Scan_ComboBox.Text.Length - 3)
         ' A ConcurrentBag is used because the parallel pass below adds from several threads at
         ' once. It keeps no order, so the results are sorted afterwards.
@@ -65,10 +69,15 @@ Partial Public Class Form1
                                                    Try
                                                        Dim currentFiles = Directory.GetFiles(currentPath)
                                                        For Each file In currentFiles
-                                                           Dim fi As New FileInfo(file)
-                                                           If fi.Length >= minFileSize Then
-                                                               files.Add(fi)
-                                                           End If
+                                                           ' As in the folder scan, one file that goes or cannot be
+                                                           ' read is skipped without dropping the rest of the folder.
+                                                           Try
+                                                               Dim fi As New FileInfo(file)
+                                                               If fi.Length >= minFileSize Then
+                                                                   files.Add(fi)
+                                                               End If
+                                                           Catch
+                                                           End Try
                                                        Next
                                                    Catch
                                                    End Try
@@ -130,6 +139,10 @@ Partial Public Class Form1
 
         Analytics.SendEvent("Finder - Run a Largest Folders Button Started")
 
+        If Finder_Tab_Large_Folders_DriveLetter_Scan_ComboBox.Text = "" Then
+            MsgBox("Choose a drive to scan first.")
+            Exit Sub
+        End If
         Dim selectedDrive As String = Finder_Tab_Large_Folders_DriveLetter_Scan_ComboBox.Text.Substring(Finder_Tab_Large_Folders_DriveLetter_Scan_ComboBox.Text.Length - 3)
         Dim folderSizes As New System.Collections.Concurrent.ConcurrentDictionary(Of String, Long)
         Dim directories As New List(Of String)()

@@ -13,10 +13,11 @@ Public Class NewUpdateForm
                                     My.Application.Info.Version.Minor,
                                     My.Application.Info.Version.Build + 4,
                                     My.Application.Info.Version.Revision)
-        Dim convertedVersion As String = versionBeforeUpdate.ToString
-        ' Compared as text, not as Version values, against the label's text. When it passes, the
-        ' main form is hidden, so this dialog is the only way out.
-        If Needs_To_Update_Label.Text >= convertedVersion Then
+        ' Compared as Version values, part by part, so a build of 10 comes after a build of 4; a
+        ' label that holds no version requires nothing. When it passes, the main form is hidden, so
+        ' this dialog is the only way out.
+        Dim latestVersion As Version = Nothing
+        If Version.TryParse(Needs_To_Update_Label.Text, latestVersion) AndAlso latestVersion >= versionBeforeUpdate Then
             MustUpdateESU = "True"
             Update_Required_Label.Visible = True
             Form1.Hide()

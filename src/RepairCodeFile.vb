@@ -423,7 +423,8 @@ Public Class RepairCodeFile
                               ' default instance, so they write to the shown form kept here.
                               Dim shownForm As Form1 = Form1
                               Dim rundll32 As New Process
-                              Dim psi As New ProcessStartInfo("cmd.exe", " /c net user " & SystemInformation.UserName) With {
+                              ' The name is quoted, so a name with a space stays one argument.
+                              Dim psi As New ProcessStartInfo("cmd.exe", " /c net user """ & SystemInformation.UserName & """") With {
                                   .UseShellExecute = False,
                                   .RedirectStandardOutput = True,
                                   .CreateNoWindow = True
@@ -475,6 +476,8 @@ Public Class RepairCodeFile
                                       Dim searcher As New ManagementObjectSearcher(query)
                                       For Each queryObject As ManagementObject In searcher.Get()
                                           Dim gpuName As String = queryObject("Caption").ToString()
+                                          ' An adapter with no driver date, such as a virtual one, has no age to check.
+                                          If queryObject("DriverDate") Is Nothing Then Continue For
                                           ' DriverDate is a WMI datetime string, where the first
                                           ' eight characters are year, month and day, followed by
                                           ' time and offset.
@@ -595,8 +598,9 @@ Public Class RepairCodeFile
 
                               Dim resyncwindowstime As New Process
                               ' Each command runs only if the one before it succeeded, so the
-                              ' first failure in the chain ends the rest.
-                              Dim timePsi As New ProcessStartInfo("cmd.exe", " /c w32tm /config /syncfromflags:manual /manualpeerlist:time.windows.com /reliable:YES /update && sc config w32time start= auto && net start w32time && net start w32tm") With {
+                              ' first failure in the chain ends the rest. Starting the time service
+                              ' fails when it already runs, so the resync follows the start either way.
+                              Dim timePsi As New ProcessStartInfo("cmd.exe", " /c w32tm /config /syncfromflags:manual /manualpeerlist:time.windows.com /reliable:YES /update && sc config w32time start= auto && (net start w32time & w32tm /resync)") With {
                                   .UseShellExecute = False,
                                   .RedirectStandardOutput = True,
                                   .CreateNoWindow = True
@@ -626,7 +630,7 @@ Public Class RepairCodeFile
                                           ' More than one running instance still gives a single
                                           ' message per entry.
                                           If System.Diagnostics.Process.GetProcessesByName(Process_Name).Length > 0 Then
-                                              shownForm.Invoke(Sub() shownForm.Info_RichTextBox.Text += Antivirus_Name & " is running and could be causing problems, put " & Antivirus_Name & " into a silent/game mode or make sure the game is added to the allow list.")
+                                              shownForm.Invoke(Sub() shownForm.Info_RichTextBox.Text += Antivirus_Name & " is running and could be causing problems, put " & Antivirus_Name & " into a silent/game mode or make sure the game is added to the allow list." & Environment.NewLine)
                                           End If
                                       Next
                                   End Sub)

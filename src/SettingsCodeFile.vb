@@ -135,9 +135,9 @@ Public Class SettingsCodeFile
                 Dim registryKey As Microsoft.Win32.RegistryKey
                 registryKey = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run", True)
                 If registryKey IsNot Nothing Then
-                    ' DeleteValue throws when the value does not exist. The empty Catch absorbs
-                    ' this, along with any access error.
-                    registryKey.DeleteValue("Easy System Utility")
+                    ' A value that does not exist is no error here, so the key is still closed. The
+                    ' empty Catch absorbs any access error.
+                    registryKey.DeleteValue("Easy System Utility", False)
                     registryKey.Close()
                 End If
             Catch ex As Exception
@@ -149,119 +149,123 @@ Public Class SettingsCodeFile
         Dim checkconfigcontents As String = "False"
         Try
             For Each line As String In System.IO.File.ReadLines(GlobalVariables.localappdata & "\ValdaNix\Easy System Utility\config.txt")
-                Dim stringFilePath As String = line
-                Dim stringFileName As String = System.IO.Path.GetFileNameWithoutExtension(stringFilePath)
-                checkconfigcontents = "True"
-                If line.Contains("Minimise-System-Tray=") Then
-                    stringFilePath = stringFilePath.Replace("Minimise-System-Tray=", "")
-                    Form1.Settings_Minimise_System_Tray_CheckBox.Checked = CBool(stringFilePath)
-                End If
-                ' The auto-clean and clean-on-startup keys are applied only when GlobalActivatePro
-                ' is "True". Otherwise the form keeps its current values, and the next save writes
-                ' those instead of the file's.
-                If GlobalVariables.GlobalActivatePro = "True" Then
-                    If line.Contains("Auto-Clean-Enabled=") Then
-                        stringFilePath = stringFilePath.Replace("Auto-Clean-Enabled=", "")
-                        Form1.Settings_AutoClean_CheckBox.Checked = CBool(stringFilePath)
+                Try
+                    Dim stringFilePath As String = line
+                    Dim stringFileName As String = System.IO.Path.GetFileNameWithoutExtension(stringFilePath)
+                    checkconfigcontents = "True"
+                    If line.Contains("Minimise-System-Tray=") Then
+                        stringFilePath = stringFilePath.Replace("Minimise-System-Tray=", "")
+                        Form1.Settings_Minimise_System_Tray_CheckBox.Checked = CBool(stringFilePath)
                     End If
-                    If line.Contains("Auto-Clean-Task-ComboBox=") Then
-                        stringFilePath = stringFilePath.Replace("Auto-Clean-Task-ComboBox=", "")
-                        Form1.Settings_AutoClean_Task_ComboBox.Text = stringFilePath
+                    ' The auto-clean and clean-on-startup keys are applied only when GlobalActivatePro
+                    ' is "True". Otherwise the form keeps its current values, and the next save writes
+                    ' those instead of the file's.
+                    If GlobalVariables.GlobalActivatePro = "True" Then
+                        If line.Contains("Auto-Clean-Enabled=") Then
+                            stringFilePath = stringFilePath.Replace("Auto-Clean-Enabled=", "")
+                            Form1.Settings_AutoClean_CheckBox.Checked = CBool(stringFilePath)
+                        End If
+                        If line.Contains("Auto-Clean-Task-ComboBox=") Then
+                            stringFilePath = stringFilePath.Replace("Auto-Clean-Task-ComboBox=", "")
+                            Form1.Settings_AutoClean_Task_ComboBox.Text = stringFilePath
+                        End If
+                        If line.Contains("Auto-Clean-Task-Time=") Then
+                            stringFilePath = stringFilePath.Replace("Auto-Clean-Task-Time=", "")
+                            Form1.Settings_AutoClean_DateTimePicker.Value = CDate(stringFilePath)
+                            GlobalVariables.GlobalAutoCleanTaskTime = stringFilePath
+                        End If
+                        If line.Contains("Run-Clean-On-Windows-Startup=") Then
+                            stringFilePath = stringFilePath.Replace("Run-Clean-On-Windows-Startup=", "")
+                            Form1.Settings_Clean_On_Windows_Startup_CheckBox.Checked = CBool(stringFilePath)
+                        End If
                     End If
-                    If line.Contains("Auto-Clean-Task-Time=") Then
-                        stringFilePath = stringFilePath.Replace("Auto-Clean-Task-Time=", "")
-                        Form1.Settings_AutoClean_DateTimePicker.Value = CDate(stringFilePath)
-                        GlobalVariables.GlobalAutoCleanTaskTime = stringFilePath
+                    If line.Contains("Launch-Items-List=") Then
+                        stringFilePath = stringFilePath.Replace("Launch-Items-List=", "")
+                        ' Items are appended without clearing the list first, so a second load adds
+                        ' duplicates.
+                        Form1.Launch_Tab_ListBox.Items.Add(stringFilePath)
+                        ' Each item is inserted at index 0, so the menu shows launch items in the
+                        ' reverse of file order.
+                        Form1.ContextMenuStrip1.Items.Insert(0, New ToolStripMenuItem(stringFilePath))
                     End If
-                    If line.Contains("Run-Clean-On-Windows-Startup=") Then
-                        stringFilePath = stringFilePath.Replace("Run-Clean-On-Windows-Startup=", "")
-                        Form1.Settings_Clean_On_Windows_Startup_CheckBox.Checked = CBool(stringFilePath)
+                    If line.Contains("Clean-Items-List-Checked=") Then
+                        stringFilePath = stringFilePath.Replace("Clean-Items-List-Checked=", "")
+                        ' FindString matches the first item starting with the text, ignoring case, not
+                        ' only an exact name.
+                        Dim targetIndex As Integer = Form1.Clean_Tab_CheckedListBox.FindString(stringFilePath)
+                        Dim targetIndex2 As Integer = Form1.Clean_Tab_Software_CheckedListBox.FindString(stringFilePath)
+                        If targetIndex <> -1 Then
+                            Form1.Clean_Tab_CheckedListBox.SetItemChecked(targetIndex, True) ' Sets the item as checked
+                        End If
+                        If targetIndex2 <> -1 Then
+                            Form1.Clean_Tab_Software_CheckedListBox.SetItemChecked(targetIndex2, True) ' Sets the item as checked
+                        End If
                     End If
-                End If
-                If line.Contains("Launch-Items-List=") Then
-                    stringFilePath = stringFilePath.Replace("Launch-Items-List=", "")
-                    ' Items are appended without clearing the list first, so a second load adds
-                    ' duplicates.
-                    Form1.Launch_Tab_ListBox.Items.Add(stringFilePath)
-                    ' Each item is inserted at index 0, so the menu shows launch items in the
-                    ' reverse of file order.
-                    Form1.ContextMenuStrip1.Items.Insert(0, New ToolStripMenuItem(stringFilePath))
-                End If
-                If line.Contains("Clean-Items-List-Checked=") Then
-                    stringFilePath = stringFilePath.Replace("Clean-Items-List-Checked=", "")
-                    ' FindString matches the first item starting with the text, ignoring case, not
-                    ' only an exact name.
-                    Dim targetIndex As Integer = Form1.Clean_Tab_CheckedListBox.FindString(stringFilePath)
-                    Dim targetIndex2 As Integer = Form1.Clean_Tab_Software_CheckedListBox.FindString(stringFilePath)
-                    If targetIndex <> -1 Then
-                        Form1.Clean_Tab_CheckedListBox.SetItemChecked(targetIndex, True) ' Sets the item as checked
+                    If line.Contains("ESU-Start-With-Windows=") Then
+                        stringFilePath = stringFilePath.Replace("ESU-Start-With-Windows=", "")
+                        Form1.Settings_Start_With_Windows_CheckBox.Checked = CBool(stringFilePath)
                     End If
-                    If targetIndex2 <> -1 Then
-                        Form1.Clean_Tab_Software_CheckedListBox.SetItemChecked(targetIndex2, True) ' Sets the item as checked
+                    If line.Contains("Quick-Clean-System-Tray=") Then
+                        stringFilePath = stringFilePath.Replace("Quick-Clean-System-Tray=", "")
+                        Form1.Settings_Quick_Clean_System_Tray_CheckBox.Checked = CBool(stringFilePath)
                     End If
-                End If
-                If line.Contains("ESU-Start-With-Windows=") Then
-                    stringFilePath = stringFilePath.Replace("ESU-Start-With-Windows=", "")
-                    Form1.Settings_Start_With_Windows_CheckBox.Checked = CBool(stringFilePath)
-                End If
-                If line.Contains("Quick-Clean-System-Tray=") Then
-                    stringFilePath = stringFilePath.Replace("Quick-Clean-System-Tray=", "")
-                    Form1.Settings_Quick_Clean_System_Tray_CheckBox.Checked = CBool(stringFilePath)
-                End If
-                If line.Contains("Settings-ESU-Language=") Then
-                    stringFilePath = stringFilePath.Replace("Settings-ESU-Language=", "")
-                    Form1.Settings_Language_ComboBox.Text = stringFilePath
-                    ' Unlisted language names leave the two-letter combo unchanged.
-                    If stringFilePath = "English" Then
-                        Form1.Settings_Language_ComboBox1.Text = "EN"
+                    If line.Contains("Settings-ESU-Language=") Then
+                        stringFilePath = stringFilePath.Replace("Settings-ESU-Language=", "")
+                        Form1.Settings_Language_ComboBox.Text = stringFilePath
+                        ' Unlisted language names leave the two-letter combo unchanged.
+                        If stringFilePath = "English" Then
+                            Form1.Settings_Language_ComboBox1.Text = "EN"
+                        End If
+                        If stringFilePath = "Arabic" Then
+                            Form1.Settings_Language_ComboBox1.Text = "AR"
+                        End If
+                        If stringFilePath = "Italian" Then
+                            Form1.Settings_Language_ComboBox1.Text = "IT"
+                        End If
+                        If stringFilePath = "Polish" Then
+                            Form1.Settings_Language_ComboBox1.Text = "PL"
+                        End If
+                        If stringFilePath = "French" Then
+                            Form1.Settings_Language_ComboBox1.Text = "FR"
+                        End If
+                        If stringFilePath = "German" Then
+                            Form1.Settings_Language_ComboBox1.Text = "DE"
+                        End If
+                        If stringFilePath = "Spanish" Then
+                            Form1.Settings_Language_ComboBox1.Text = "ES"
+                        End If
                     End If
-                    If stringFilePath = "Arabic" Then
-                        Form1.Settings_Language_ComboBox1.Text = "AR"
+                    If line.Contains("Custom-Include-Items-List=") Then
+                        stringFilePath = stringFilePath.Replace("Custom-Include-Items-List=", "")
+                        Form1.Settings_Tab_Custom_Include_Custom_Paths_ListBox.Items.Add(stringFilePath)
                     End If
-                    If stringFilePath = "Italian" Then
-                        Form1.Settings_Language_ComboBox1.Text = "IT"
+                    If line.Contains("Custom-Exclude-Items-List=") Then
+                        stringFilePath = stringFilePath.Replace("Custom-Exclude-Items-List=", "")
+                        Form1.Settings_Tab_Custom_Exclude_Custom_Paths_ListBox.Items.Add(stringFilePath)
                     End If
-                    If stringFilePath = "Polish" Then
-                        Form1.Settings_Language_ComboBox1.Text = "PL"
+                    If line.Contains("EnableAnalytics=") Then
+                        stringFilePath = stringFilePath.Replace("EnableAnalytics=", "")
+                        Form1.Settings_Share_Usage_Analytics_CheckBox.Checked = CBool(stringFilePath)
                     End If
-                    If stringFilePath = "French" Then
-                        Form1.Settings_Language_ComboBox1.Text = "FR"
+                    If line.Contains("APU=") Then
+                        stringFilePath = stringFilePath.Replace("APU=", "")
+                        GlobalVariables.adpopupdate = stringFilePath
                     End If
-                    If stringFilePath = "German" Then
-                        Form1.Settings_Language_ComboBox1.Text = "DE"
+                    If line.Contains("APU2=") Then
+                        stringFilePath = stringFilePath.Replace("APU2=", "")
+                        GlobalVariables.feedbackpopupdate = stringFilePath
                     End If
-                    If stringFilePath = "Spanish" Then
-                        Form1.Settings_Language_ComboBox1.Text = "ES"
+                    If line.Contains("APU3=") Then
+                        stringFilePath = stringFilePath.Replace("APU3=", "")
+                        GlobalVariables.pushadpopup = stringFilePath
                     End If
-                End If
-                If line.Contains("Custom-Include-Items-List=") Then
-                    stringFilePath = stringFilePath.Replace("Custom-Include-Items-List=", "")
-                    Form1.Settings_Tab_Custom_Include_Custom_Paths_ListBox.Items.Add(stringFilePath)
-                End If
-                If line.Contains("Custom-Exclude-Items-List=") Then
-                    stringFilePath = stringFilePath.Replace("Custom-Exclude-Items-List=", "")
-                    Form1.Settings_Tab_Custom_Exclude_Custom_Paths_ListBox.Items.Add(stringFilePath)
-                End If
-                If line.Contains("EnableAnalytics=") Then
-                    stringFilePath = stringFilePath.Replace("EnableAnalytics=", "")
-                    Form1.Settings_Share_Usage_Analytics_CheckBox.Checked = CBool(stringFilePath)
-                End If
-                If line.Contains("APU=") Then
-                    stringFilePath = stringFilePath.Replace("APU=", "")
-                    GlobalVariables.adpopupdate = stringFilePath
-                End If
-                If line.Contains("APU2=") Then
-                    stringFilePath = stringFilePath.Replace("APU2=", "")
-                    GlobalVariables.feedbackpopupdate = stringFilePath
-                End If
-                If line.Contains("APU3=") Then
-                    stringFilePath = stringFilePath.Replace("APU3=", "")
-                    GlobalVariables.pushadpopup = stringFilePath
-                End If
+                Catch ex As Exception
+                    ' A line that cannot be read is skipped, and the lines after it still load.
+                End Try
             Next
         Catch ex As Exception
             ' Only a failure before the first line is read (for example, a missing file) writes a
-            ' fresh config from the current form state. A failure on a later line leaves the file
+            ' fresh config from the current form state. A failure to read on from the file leaves it
             ' as it is.
             If checkconfigcontents = "False" Then
                 SaveSettingsSub()

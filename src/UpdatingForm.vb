@@ -35,6 +35,9 @@ Public Class UpdatingForm
             downloadClient.DownloadFile(fileUrl, localPath) 'Download the file from the server to the local path
         Catch ex As Exception
             Update_Message_Label.Text = "The update encountered an error! Wait a moment to allow the update to run again. If you see this error message again then please download the latest update manually from our website. Please contact our support email for further assistance if neeeded. ERROR CODE: 01"
+            ' Nothing was downloaded, so nothing is installed and the program stays open; the timer
+            ' runs on and tries the download again.
+            Exit Sub
         End Try
 
         Dim updated_client_app_file As String = Application.StartupPath + "\ESU.exe" 'For after update complete relaunch of app

@@ -10,6 +10,13 @@ Public Class FinderTests
                     sparse.SetLength(150L * 1024 * 1024)
                 End Using
                 Raise(mainForm.Main_TabControl_Finder_Label, "Click")
+                For Each scan In {(mainForm.Finder_Tab_Large_Files_DriveLetter_Scan_ComboBox, mainForm.Finder_Tab_Large_Files_Scan_Button),
+                                  (mainForm.Finder_Tab_Large_Folders_DriveLetter_Scan_ComboBox, mainForm.Finder_Tab_Large_Folders_Scan_Button)}
+                    Messages.Clear()
+                    scan.Item1.SelectedIndex = -1
+                    Raise(scan.Item2, "Click")
+                    Assert.Equal({"Choose a drive to scan first."}, Messages)
+                Next
                 mainForm.Finder_Tab_Large_Files_DriveLetter_Scan_ComboBox.SelectedItem = "Scan: C:\"
                 Raise(mainForm.Finder_Tab_Large_Files_Scan_Button, "Click")
                 Assert.Equal({"film.mkv - 150.00 MB"}, mainForm.Finder_Tab_Large_Files_ListBox.Items.Cast(Of String).Select(Function(item) Path.GetFileName(item)))

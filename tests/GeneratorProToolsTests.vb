@@ -70,6 +70,11 @@ Public Class GeneratorProToolsTests
                 Assert.Equal("Successfully Finished", result.Text)
                 Assert.DoesNotContain("8.8.8.8", mainForm.Read_Cmd_Output("/c netsh interface ip show dnsservers lo"))
 
+                mainForm.Pro_Tools_Tab_DNS_Changer_ListBox.ClearSelected()
+                Raise(mainForm.Pro_Tools_Tab_DNS_Changer_Button, "Click")
+                Assert.Equal("Failed", result.Text)
+
+                mainForm.Pro_Tools_Tab_DNS_Changer_ListBox.SelectedItem = "Google"
                 mainForm.Pro_Tools_Tab_DNS_Changer_InterfaceName_Label.Text = "No Such Adapter"
                 Raise(mainForm.Pro_Tools_Tab_DNS_Changer_Button, "Click")
                 Assert.Equal("Failed", result.Text)

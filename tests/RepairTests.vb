@@ -82,11 +82,18 @@ Public Class RepairTests
         Run(Sub()
                 Dim mainForm = Main_Form()
                 mainForm.Repair_Tab_Browse_Repair_TextBox.Text = "/usr/bin/env"
+                Dim antiviruses = {"mcshield", "AvastUI"}.Select(Function(name)
+                                                                    Dim copy = Path.Combine(New_Folder(), name)
+                                                                    File.Copy("/bin/sleep", copy)
+                                                                    Diagnostics.Process.Start("chmod", "+x " & copy).WaitForExit()
+                                                                    Return Diagnostics.Process.Start(copy, "60")
+                                                                End Function).ToList()
                 ' Mono has no Windows folder; Windows gives a full path, as this one is.
                 Dim windowsFolder = Easy_System_Utility.windowsfolder
                 Easy_System_Utility.windowsfolder = Path.Combine(Directory.GetCurrentDirectory(), "C:", "Windows")
                 Dim result = Run_Repair(mainForm, mainForm.Repair_Tab_Deep_Attempt_Repair_Button)
                 Easy_System_Utility.windowsfolder = windowsFolder
+                antiviruses.ForEach(Sub(antivirus) antivirus.Kill())
                 Assert.Equal("Finished", result)
                 Assert.Equal(8, mainForm.Repair_Tab_Attempt_Repair_ProgressBar.Value)
                 Assert.True(mainForm.Info_RichTextBox.Visible)
@@ -95,6 +102,8 @@ Public Class RepairTests
                 Assert.Matches("Windows Drive Disk Space: Good|Disk space low on your Windows Drive", mainForm.Info_RichTextBox.Text)
                 Assert.Matches("Game Drive Disk Space: Good|Disk space low on the drive the game", mainForm.Info_RichTextBox.Text)
                 Assert.Matches("Secure Boot|as an administrator for best results", mainForm.Info_RichTextBox.Text)
+                Assert.Contains(mainForm.Info_RichTextBox.Lines, Function(line) line.StartsWith("MCAfee is running"))
+                Assert.Contains(mainForm.Info_RichTextBox.Lines, Function(line) line.StartsWith("Avast is running"))
                 Raise(mainForm.Info_RichTextBox_Label, "Click")
                 Assert.False(mainForm.Info_RichTextBox.Visible)
             End Sub)
@@ -126,6 +135,16 @@ Public Class RepairTests
                 Dim deadPixels = Easy_System_Utility.My.MyProject.Forms.DeadPixelsForm
                 Assert.True(deadPixels.Visible)
                 Assert.True(deadPixels.Dead_Pixel_Test_Timer.Enabled)
+                Raise(deadPixels.Dead_Pixel_Test_Timer, "Tick")
+                Assert.Equal(Color.White, deadPixels.BackColor)
+                Raise(deadPixels.Dead_Pixel_Fixer_Next_Button, "Click")
+                Assert.Equal(Color.Black, deadPixels.BackColor)
+                Raise(mainForm.Dead_PixelTab_Run_Fixer_Button, "Click")
+                deadPixels.Size = New Size(120, 90)
+                Raise(deadPixels.Dead_Pixel_Fixer_Timer, "Tick")
+                Dim firstNoise = deadPixels.Dead_Pixel_Fixer_PictureBox.Image
+                Raise(deadPixels.Dead_Pixel_Fixer_Timer, "Tick")
+                Assert.Throws(Of ArgumentException)(Function() firstNoise.Width)
                 deadPixels.Close()
                 Raise(mainForm.Dead_PixelTab_Close_Label, "Click")
                 Assert.False(mainForm.Dead_PixelTab_Main_Panel.Visible)
