@@ -213,20 +213,17 @@ Public Class DeadPixelsForm
     End Sub
 
     ''' <summary>
-    ''' Paints the colour after the one shown at once, 8 wrapping to 0. As in Back, ColorCount first
-    ''' steps back to the shown colour, and after the paint on past the painted one.
+    ''' Paints the colour after the one shown at once, which ColorCount already holds, then steps
+    ''' ColorCount past it, 8 wrapping to 0.
     ''' </summary>
     Private Sub Dead_Pixel_Fixer_Next_Button_Click(sender As Object, e As EventArgs) Handles Dead_Pixel_Fixer_Next_Button.Click
         DeadPixelPreviousorNext = "True"
-        ColorCount = (ColorCount + 8) Mod 9
+        Dead_Pixel_Test_Timer_Tick(Dead_Pixel_Test_Timer, Nothing)
         If ColorCount = "8" Then
             ColorCount = "0"
-            Dead_Pixel_Test_Timer_Tick(Dead_Pixel_Test_Timer, Nothing)
         Else
             ColorCount += 1
-            Dead_Pixel_Test_Timer_Tick(Dead_Pixel_Test_Timer, Nothing)
         End If
-        ColorCount = (ColorCount + 1) Mod 9
     End Sub
 
     Private Sub Dead_Pixel_Fixer_Close_Button_Click(sender As Object, e As EventArgs) Handles Dead_Pixel_Fixer_Close_Button.Click

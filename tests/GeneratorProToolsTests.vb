@@ -100,7 +100,7 @@ Public Class GeneratorProToolsTests
                 Registry.LocalMachine.DeleteSubKeyTree(uninstallKey & "\OtherApp")
                 Raise(mainForm.Pro_Tools_Tab_Bulk_Uninstaller_Uninstall_Button, "Click")
                 Assert_Host_Logged("cmd /c msiexec /x {1234-ABCD} /qn")
-                Assert.DoesNotContain("other-uninstall.exe", File.ReadAllText(Path.Combine(Environment.GetEnvironmentVariable("HOME"), "esu-host.log")))
+                Assert.DoesNotContain("other-uninstall.exe", Host_Log())
                 Assert.Equal({"Demo App"}, programs.Items.Cast(Of String))
                 Registry.LocalMachine.DeleteSubKeyTree(uninstallKey & "\DemoApp")
             End Sub)

@@ -107,8 +107,13 @@ Public Module Ui
 
     ''' <summary>Asserts that a stand-in logged the text; the programs they stand for run on their own, so it waits.</summary>
     Public Sub Assert_Host_Logged(expected As String)
-        Dim logPath = Path.Combine(Environment.GetEnvironmentVariable("HOME"), "esu-host.log")
-        Pump_Until(Function() File.Exists(logPath) AndAlso File.ReadAllText(logPath).Contains(expected), 10)
-        Assert.Contains(expected, If(File.Exists(logPath), File.ReadAllText(logPath), ""))
+        Pump_Until(Function() Host_Log().Contains(expected), 10)
+        Assert.Contains(expected, Host_Log())
     End Sub
+
+    ''' <summary>What the stand-ins have logged so far; empty before the first one runs.</summary>
+    Public Function Host_Log() As String
+        Dim logPath = Path.Combine(Environment.GetEnvironmentVariable("HOME"), "esu-host.log")
+        Return If(File.Exists(logPath), File.ReadAllText(logPath), "")
+    End Function
 End Module

@@ -32,8 +32,7 @@ Public Class UpdateTests
                 updating.Close()
                 mainForm.Show()
                 Assert.True(failed)
-                Dim logPath = Path.Combine(Environment.GetEnvironmentVariable("HOME"), "esu-host.log")
-                Assert.DoesNotContain("msiexec /i", If(File.Exists(logPath), File.ReadAllText(logPath), ""))
+                Assert.DoesNotContain("msiexec /i", Host_Log())
             End Sub)
     End Sub
 
