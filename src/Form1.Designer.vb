@@ -909,11 +909,11 @@ Partial Class Form1
         Me.Clean_Tab_Automatic_Clean_Detection_Label.Location = New System.Drawing.Point(209, 448)
         Me.Clean_Tab_Automatic_Clean_Detection_Label.Name = "Clean_Tab_Automatic_Clean_Detection_Label"
 
-        InitializeComponentPart2
-        InitializeComponentPart3
-        InitializeComponentPart4
-        InitializeComponentPart5
-        InitializeComponentPart6
+        InitializeCleanAndFilesTabs
+        InitializeFilesAndProToolsTabs
+        InitializeFinderGeneratorLaunchTabs
+        InitializeSettingsRepairHomeTabs
+        InitializeTitleBarTrayAndDeadPixelTab
     End Sub
 
 End Class

@@ -13,7 +13,6 @@ Imports Microsoft.Win32
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    'Required by the Windows Form Designer
 
     Private Sub Finder_Tab_Large_Files_Scan_Button_Click(sender As Object, e As EventArgs) Handles Finder_Tab_Large_Files_Scan_Button.Click
 

@@ -2,7 +2,7 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
     <System.Diagnostics.DebuggerStepThrough()>
-    Private Sub InitializeComponentPart3()
+    Private Sub InitializeFilesAndProToolsTabs()
         Me.Unlocker_Tab_Image_Reduce_Size_Button.UseVisualStyleBackColor = False
         Me.Label47.AutoSize = True
         Me.Label47.Location = New System.Drawing.Point(13, 43)

@@ -5,7 +5,7 @@ Partial Class Form1
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()>
-    Private Sub InitializeComponentPart2()
+    Private Sub InitializeCleanAndFilesTabs()
         Me.Clean_Tab_Automatic_Clean_Detection_Label.Size = New System.Drawing.Size(135, 13)
         Me.Clean_Tab_Automatic_Clean_Detection_Label.TabIndex = 13
         Me.Clean_Tab_Automatic_Clean_Detection_Label.Text = "Automatic Cleaning: OFF"

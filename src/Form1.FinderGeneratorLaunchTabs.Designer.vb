@@ -5,7 +5,7 @@ Partial Class Form1
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()>
-    Private Sub InitializeComponentPart4()
+    Private Sub InitializeFinderGeneratorLaunchTabs()
         '
         'Pro_Tools_Tab_DNS_Changer_InterfaceName_Label
         '

@@ -5,7 +5,7 @@ Partial Class Form1
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()>
-    Private Sub InitializeComponentPart6()
+    Private Sub InitializeTitleBarTrayAndDeadPixelTab()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Form1))
         '
         'Easy_System_Utility_Title_Label

@@ -2,7 +2,7 @@ Partial Class Form1
     Inherits System.Windows.Forms.Form
 
     <System.Diagnostics.DebuggerStepThrough()>
-    Private Sub InitializeComponentPart5()
+    Private Sub InitializeSettingsRepairHomeTabs()
         '
         'Settings_Minimise_System_Tray_CheckBox
         '
