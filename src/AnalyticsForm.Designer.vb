@@ -27,7 +27,7 @@ Partial Class AnalyticsForm
         Me.Label1 = New System.Windows.Forms.Label()
         Me.Label2 = New System.Windows.Forms.Label()
         Me.Enable_Analytics_Button = New System.Windows.Forms.Button()
-        Me.Button1 = New System.Windows.Forms.Button()
+        Me.Disable_Analytics_Button = New System.Windows.Forms.Button()
         Me.Close_Label = New System.Windows.Forms.Label()
         CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
@@ -76,20 +76,20 @@ Partial Class AnalyticsForm
         Me.Enable_Analytics_Button.Text = "Enable Analytics"
         Me.Enable_Analytics_Button.UseVisualStyleBackColor = False
         '
-        'Button1
+        'Disable_Analytics_Button
         '
-        Me.Button1.BackColor = System.Drawing.Color.White
-        Me.Button1.FlatAppearance.BorderColor = System.Drawing.Color.WhiteSmoke
-        Me.Button1.FlatAppearance.BorderSize = 2
-        Me.Button1.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Button1.Font = New System.Drawing.Font("Segoe UI", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Button1.ForeColor = System.Drawing.Color.Black
-        Me.Button1.Location = New System.Drawing.Point(338, 430)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(300, 79)
-        Me.Button1.TabIndex = 34
-        Me.Button1.Text = "No Thanks"
-        Me.Button1.UseVisualStyleBackColor = False
+        Me.Disable_Analytics_Button.BackColor = System.Drawing.Color.White
+        Me.Disable_Analytics_Button.FlatAppearance.BorderColor = System.Drawing.Color.WhiteSmoke
+        Me.Disable_Analytics_Button.FlatAppearance.BorderSize = 2
+        Me.Disable_Analytics_Button.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Disable_Analytics_Button.Font = New System.Drawing.Font("Segoe UI", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Disable_Analytics_Button.ForeColor = System.Drawing.Color.Black
+        Me.Disable_Analytics_Button.Location = New System.Drawing.Point(338, 430)
+        Me.Disable_Analytics_Button.Name = "Disable_Analytics_Button"
+        Me.Disable_Analytics_Button.Size = New System.Drawing.Size(300, 79)
+        Me.Disable_Analytics_Button.TabIndex = 34
+        Me.Disable_Analytics_Button.Text = "No Thanks"
+        Me.Disable_Analytics_Button.UseVisualStyleBackColor = False
         '
         'Close_Label
         '
@@ -109,7 +109,7 @@ Partial Class AnalyticsForm
         Me.BackColor = System.Drawing.Color.White
         Me.ClientSize = New System.Drawing.Size(650, 524)
         Me.Controls.Add(Me.Close_Label)
-        Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.Disable_Analytics_Button)
         Me.Controls.Add(Me.Enable_Analytics_Button)
         Me.Controls.Add(Me.Label2)
         Me.Controls.Add(Me.Label1)
@@ -129,6 +129,6 @@ Partial Class AnalyticsForm
     Friend WithEvents Label1 As Label
     Friend WithEvents Label2 As Label
     Friend WithEvents Enable_Analytics_Button As Button
-    Friend WithEvents Button1 As Button
+    Friend WithEvents Disable_Analytics_Button As Button
     Friend WithEvents Close_Label As Label
 End Class

@@ -4,13 +4,13 @@ Public Class AnalyticsForm
 
     Private startPoint As Point
 
-    Private Sub Pricing_MouseDown(sender As Object, e As MouseEventArgs) Handles Me.MouseDown
+    Private Sub AnalyticsForm_MouseDown(sender As Object, e As MouseEventArgs) Handles Me.MouseDown
 
         startPoint = e.Location
 
     End Sub
 
-    Private Sub Pricing_MouseMove(sender As Object, e As MouseEventArgs) Handles Me.MouseMove
+    Private Sub AnalyticsForm_MouseMove(sender As Object, e As MouseEventArgs) Handles Me.MouseMove
 
         If e.Button = Windows.Forms.MouseButtons.Left Then
 
@@ -22,7 +22,7 @@ Public Class AnalyticsForm
 
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+    Private Sub Disable_Analytics_Button_Click(sender As Object, e As EventArgs) Handles Disable_Analytics_Button.Click
 
         Dim AppDataFolder As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData), "ValdaNix\Easy System Utility")
 

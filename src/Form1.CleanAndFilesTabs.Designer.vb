@@ -118,18 +118,18 @@ Partial Class Form1
         Me.Clean_Tab_RichTextBox.Text = ""
         Me.Clean_Tab_RichTextBox.WordWrap = False
         'Clean_Tab_RichTextBox_ContextMenuStrip
-        Me.Clean_Tab_RichTextBox_ContextMenuStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem3, Me.ToolStripMenuItem4})
+        Me.Clean_Tab_RichTextBox_ContextMenuStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.OpenLocationToolStripMenuItem, Me.CopyLocationToolStripMenuItem})
         Me.Clean_Tab_RichTextBox_ContextMenuStrip.Name = "Clean_Tab_RichTextBox_ContextMenuStrip"
         Me.Clean_Tab_RichTextBox_ContextMenuStrip.ShowImageMargin = False
         Me.Clean_Tab_RichTextBox_ContextMenuStrip.Size = New System.Drawing.Size(128, 48)
-        'ToolStripMenuItem3
-        Me.ToolStripMenuItem3.Name = "ToolStripMenuItem3"
-        Me.ToolStripMenuItem3.Size = New System.Drawing.Size(127, 22)
-        Me.ToolStripMenuItem3.Text = "Open Location"
-        'ToolStripMenuItem4
-        Me.ToolStripMenuItem4.Name = "ToolStripMenuItem4"
-        Me.ToolStripMenuItem4.Size = New System.Drawing.Size(127, 22)
-        Me.ToolStripMenuItem4.Text = "Copy Location"
+        'OpenLocationToolStripMenuItem
+        Me.OpenLocationToolStripMenuItem.Name = "OpenLocationToolStripMenuItem"
+        Me.OpenLocationToolStripMenuItem.Size = New System.Drawing.Size(127, 22)
+        Me.OpenLocationToolStripMenuItem.Text = "Open Location"
+        'CopyLocationToolStripMenuItem
+        Me.CopyLocationToolStripMenuItem.Name = "CopyLocationToolStripMenuItem"
+        Me.CopyLocationToolStripMenuItem.Size = New System.Drawing.Size(127, 22)
+        Me.CopyLocationToolStripMenuItem.Text = "Copy Location"
         'TabPage3
         Me.TabPage3.BackColor = System.Drawing.Color.DarkGray
         Me.TabPage3.Controls.Add(Me.Unlocker_Tab_Top_Menu_Panel)
@@ -239,12 +239,12 @@ Partial Class Form1
         Me.TabPage12.Controls.Add(Me.Unlocker_Tab_UnlockFolder_Bulk_Manually_Add_Folder_Button)
         Me.TabPage12.Controls.Add(Me.Unlocker_Tab_UnlockFolder_Bulk_Remove_Folder_Button)
         Me.TabPage12.Controls.Add(Me.Panel7)
-        Me.TabPage12.Controls.Add(Me.Unlocker_Tab_Finished_Label2)
+        Me.TabPage12.Controls.Add(Me.Unlocker_Tab_Bulk_Finished_Label)
         Me.TabPage12.Controls.Add(Me.Label5)
         Me.TabPage12.Controls.Add(Me.Unlocker_Tab_TextBox)
         Me.TabPage12.Controls.Add(Me.Unlocker_Tab_Browse_Button)
         Me.TabPage12.Controls.Add(Me.Unlocker_Tab_Unlock_Button)
-        Me.TabPage12.Controls.Add(Me.Unlocker_Tab_Unlock_Button2)
+        Me.TabPage12.Controls.Add(Me.Unlocker_Tab_Bulk_Unlock_Folders_Button)
         Me.TabPage12.Controls.Add(Me.Unlocker_Tab_Finished_Label)
         Me.TabPage12.Controls.Add(Me.Unlocker_Tab_Info_Label)
         Me.TabPage12.Controls.Add(Me.Unlocker_Tab_Add_Folder_Button)
@@ -296,16 +296,16 @@ Partial Class Form1
         Me.Panel7.Name = "Panel7"
         Me.Panel7.Size = New System.Drawing.Size(884, 30)
         Me.Panel7.TabIndex = 17
-        'Unlocker_Tab_Finished_Label2
-        Me.Unlocker_Tab_Finished_Label2.AutoSize = True
-        Me.Unlocker_Tab_Finished_Label2.Font = New System.Drawing.Font("Segoe UI", 8.25!)
-        Me.Unlocker_Tab_Finished_Label2.ForeColor = System.Drawing.Color.Black
-        Me.Unlocker_Tab_Finished_Label2.Location = New System.Drawing.Point(774, 432)
-        Me.Unlocker_Tab_Finished_Label2.Name = "Unlocker_Tab_Finished_Label2"
-        Me.Unlocker_Tab_Finished_Label2.Size = New System.Drawing.Size(51, 13)
-        Me.Unlocker_Tab_Finished_Label2.TabIndex = 15
-        Me.Unlocker_Tab_Finished_Label2.Text = "Finished"
-        Me.Unlocker_Tab_Finished_Label2.Visible = False
+        'Unlocker_Tab_Bulk_Finished_Label
+        Me.Unlocker_Tab_Bulk_Finished_Label.AutoSize = True
+        Me.Unlocker_Tab_Bulk_Finished_Label.Font = New System.Drawing.Font("Segoe UI", 8.25!)
+        Me.Unlocker_Tab_Bulk_Finished_Label.ForeColor = System.Drawing.Color.Black
+        Me.Unlocker_Tab_Bulk_Finished_Label.Location = New System.Drawing.Point(774, 432)
+        Me.Unlocker_Tab_Bulk_Finished_Label.Name = "Unlocker_Tab_Bulk_Finished_Label"
+        Me.Unlocker_Tab_Bulk_Finished_Label.Size = New System.Drawing.Size(51, 13)
+        Me.Unlocker_Tab_Bulk_Finished_Label.TabIndex = 15
+        Me.Unlocker_Tab_Bulk_Finished_Label.Text = "Finished"
+        Me.Unlocker_Tab_Bulk_Finished_Label.Visible = False
         'Label5
         Me.Label5.AutoSize = True
         Me.Label5.Font = New System.Drawing.Font("Segoe UI", 8.25!)
@@ -340,17 +340,17 @@ Partial Class Form1
         Me.Unlocker_Tab_Unlock_Button.TabIndex = 2
         Me.Unlocker_Tab_Unlock_Button.Text = "Unlock"
         Me.Unlocker_Tab_Unlock_Button.UseVisualStyleBackColor = False
-        'Unlocker_Tab_Unlock_Button2
-        Me.Unlocker_Tab_Unlock_Button2.BackColor = System.Drawing.Color.Transparent
-        Me.Unlocker_Tab_Unlock_Button2.Enabled = False
-        Me.Unlocker_Tab_Unlock_Button2.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Unlocker_Tab_Unlock_Button2.ForeColor = System.Drawing.Color.Black
-        Me.Unlocker_Tab_Unlock_Button2.Location = New System.Drawing.Point(685, 393)
-        Me.Unlocker_Tab_Unlock_Button2.Name = "Unlocker_Tab_Unlock_Button2"
-        Me.Unlocker_Tab_Unlock_Button2.Size = New System.Drawing.Size(140, 32)
-        Me.Unlocker_Tab_Unlock_Button2.TabIndex = 13
-        Me.Unlocker_Tab_Unlock_Button2.Text = "Unlock Folder(s)"
-        Me.Unlocker_Tab_Unlock_Button2.UseVisualStyleBackColor = False
+        'Unlocker_Tab_Bulk_Unlock_Folders_Button
+        Me.Unlocker_Tab_Bulk_Unlock_Folders_Button.BackColor = System.Drawing.Color.Transparent
+        Me.Unlocker_Tab_Bulk_Unlock_Folders_Button.Enabled = False
+        Me.Unlocker_Tab_Bulk_Unlock_Folders_Button.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Unlocker_Tab_Bulk_Unlock_Folders_Button.ForeColor = System.Drawing.Color.Black
+        Me.Unlocker_Tab_Bulk_Unlock_Folders_Button.Location = New System.Drawing.Point(685, 393)
+        Me.Unlocker_Tab_Bulk_Unlock_Folders_Button.Name = "Unlocker_Tab_Bulk_Unlock_Folders_Button"
+        Me.Unlocker_Tab_Bulk_Unlock_Folders_Button.Size = New System.Drawing.Size(140, 32)
+        Me.Unlocker_Tab_Bulk_Unlock_Folders_Button.TabIndex = 13
+        Me.Unlocker_Tab_Bulk_Unlock_Folders_Button.Text = "Unlock Folder(s)"
+        Me.Unlocker_Tab_Bulk_Unlock_Folders_Button.UseVisualStyleBackColor = False
         'Unlocker_Tab_Finished_Label
         Me.Unlocker_Tab_Finished_Label.AutoSize = True
         Me.Unlocker_Tab_Finished_Label.Font = New System.Drawing.Font("Segoe UI", 8.25!)
@@ -423,7 +423,7 @@ Partial Class Form1
         Me.TabPage13.Controls.Add(Me.Unlocker_Tab_UnlockFiles_Clear_List_Button)
         Me.TabPage13.Controls.Add(Me.Unlocker_Tab_Manually_Add_Files_Unlock_Files_Button)
         Me.TabPage13.Controls.Add(Me.Unlocker_Tab_Bulk_Unlock_Files_Button)
-        Me.TabPage13.Controls.Add(Me.Unlocker_Tab_Unlock_Files_Finished_Label2)
+        Me.TabPage13.Controls.Add(Me.Unlocker_Tab_Unlock_Files_Bulk_Finished_Label)
         Me.TabPage13.Controls.Add(Me.Unlocker_Tab_Add_Files_Unlock_Files_Button)
         Me.TabPage13.Controls.Add(Me.Unlocker_Tab_Files_Unlock_Files_ListBox)
         Me.TabPage13.Controls.Add(Me.Unlocker_Tab_Remove_Unlock_Files_Button)
@@ -476,16 +476,16 @@ Partial Class Form1
         Me.Unlocker_Tab_Bulk_Unlock_Files_Button.TabIndex = 67
         Me.Unlocker_Tab_Bulk_Unlock_Files_Button.Text = "Unlock File(s)"
         Me.Unlocker_Tab_Bulk_Unlock_Files_Button.UseVisualStyleBackColor = False
-        'Unlocker_Tab_Unlock_Files_Finished_Label2
-        Me.Unlocker_Tab_Unlock_Files_Finished_Label2.AutoSize = True
-        Me.Unlocker_Tab_Unlock_Files_Finished_Label2.Font = New System.Drawing.Font("Segoe UI", 8.25!)
-        Me.Unlocker_Tab_Unlock_Files_Finished_Label2.ForeColor = System.Drawing.Color.Black
-        Me.Unlocker_Tab_Unlock_Files_Finished_Label2.Location = New System.Drawing.Point(774, 432)
-        Me.Unlocker_Tab_Unlock_Files_Finished_Label2.Name = "Unlocker_Tab_Unlock_Files_Finished_Label2"
-        Me.Unlocker_Tab_Unlock_Files_Finished_Label2.Size = New System.Drawing.Size(51, 13)
-        Me.Unlocker_Tab_Unlock_Files_Finished_Label2.TabIndex = 64
-        Me.Unlocker_Tab_Unlock_Files_Finished_Label2.Text = "Finished"
-        Me.Unlocker_Tab_Unlock_Files_Finished_Label2.Visible = False
+        'Unlocker_Tab_Unlock_Files_Bulk_Finished_Label
+        Me.Unlocker_Tab_Unlock_Files_Bulk_Finished_Label.AutoSize = True
+        Me.Unlocker_Tab_Unlock_Files_Bulk_Finished_Label.Font = New System.Drawing.Font("Segoe UI", 8.25!)
+        Me.Unlocker_Tab_Unlock_Files_Bulk_Finished_Label.ForeColor = System.Drawing.Color.Black
+        Me.Unlocker_Tab_Unlock_Files_Bulk_Finished_Label.Location = New System.Drawing.Point(774, 432)
+        Me.Unlocker_Tab_Unlock_Files_Bulk_Finished_Label.Name = "Unlocker_Tab_Unlock_Files_Bulk_Finished_Label"
+        Me.Unlocker_Tab_Unlock_Files_Bulk_Finished_Label.Size = New System.Drawing.Size(51, 13)
+        Me.Unlocker_Tab_Unlock_Files_Bulk_Finished_Label.TabIndex = 64
+        Me.Unlocker_Tab_Unlock_Files_Bulk_Finished_Label.Text = "Finished"
+        Me.Unlocker_Tab_Unlock_Files_Bulk_Finished_Label.Visible = False
         'Unlocker_Tab_Add_Files_Unlock_Files_Button
         Me.Unlocker_Tab_Add_Files_Unlock_Files_Button.BackColor = System.Drawing.Color.Transparent
         Me.Unlocker_Tab_Add_Files_Unlock_Files_Button.Enabled = False
@@ -618,9 +618,9 @@ Partial Class Form1
         Me.TabPage14.Controls.Add(Me.Unlocker_Tab_Bulk_Image_Quality_TrackBar_Label)
         Me.TabPage14.Controls.Add(Me.Unlocker_Tab_Bulk_Image_Quality_TrackBar)
         Me.TabPage14.Controls.Add(Me.Panel16)
-        Me.TabPage14.Controls.Add(Me.Unlocker_Tab_Image_Reduce_Size_Finish_Label2)
+        Me.TabPage14.Controls.Add(Me.Unlocker_Tab_Image_Bulk_Reduce_Size_Finish_Label)
         Me.TabPage14.Controls.Add(Me.Label54)
-        Me.TabPage14.Controls.Add(Me.Unlocker_Tab_Image_Reduce_Size_Button2)
+        Me.TabPage14.Controls.Add(Me.Unlocker_Tab_Image_Bulk_Reduce_Size_Button)
         Me.TabPage14.Controls.Add(Me.Unlocker_Tab_Image_Add_File_Button)
         Me.TabPage14.Controls.Add(Me.Unlocker_Tab_Image_Bulk_ListBox)
         Me.TabPage14.Controls.Add(Me.Label55)
@@ -743,16 +743,16 @@ Partial Class Form1
         Me.Panel16.Name = "Panel16"
         Me.Panel16.Size = New System.Drawing.Size(948, 30)
         Me.Panel16.TabIndex = 45
-        'Unlocker_Tab_Image_Reduce_Size_Finish_Label2
-        Me.Unlocker_Tab_Image_Reduce_Size_Finish_Label2.AutoSize = True
-        Me.Unlocker_Tab_Image_Reduce_Size_Finish_Label2.Font = New System.Drawing.Font("Segoe UI", 8.25!)
-        Me.Unlocker_Tab_Image_Reduce_Size_Finish_Label2.ForeColor = System.Drawing.Color.Black
-        Me.Unlocker_Tab_Image_Reduce_Size_Finish_Label2.Location = New System.Drawing.Point(774, 341)
-        Me.Unlocker_Tab_Image_Reduce_Size_Finish_Label2.Name = "Unlocker_Tab_Image_Reduce_Size_Finish_Label2"
-        Me.Unlocker_Tab_Image_Reduce_Size_Finish_Label2.Size = New System.Drawing.Size(51, 13)
-        Me.Unlocker_Tab_Image_Reduce_Size_Finish_Label2.TabIndex = 43
-        Me.Unlocker_Tab_Image_Reduce_Size_Finish_Label2.Text = "Finished"
-        Me.Unlocker_Tab_Image_Reduce_Size_Finish_Label2.Visible = False
+        'Unlocker_Tab_Image_Bulk_Reduce_Size_Finish_Label
+        Me.Unlocker_Tab_Image_Bulk_Reduce_Size_Finish_Label.AutoSize = True
+        Me.Unlocker_Tab_Image_Bulk_Reduce_Size_Finish_Label.Font = New System.Drawing.Font("Segoe UI", 8.25!)
+        Me.Unlocker_Tab_Image_Bulk_Reduce_Size_Finish_Label.ForeColor = System.Drawing.Color.Black
+        Me.Unlocker_Tab_Image_Bulk_Reduce_Size_Finish_Label.Location = New System.Drawing.Point(774, 341)
+        Me.Unlocker_Tab_Image_Bulk_Reduce_Size_Finish_Label.Name = "Unlocker_Tab_Image_Bulk_Reduce_Size_Finish_Label"
+        Me.Unlocker_Tab_Image_Bulk_Reduce_Size_Finish_Label.Size = New System.Drawing.Size(51, 13)
+        Me.Unlocker_Tab_Image_Bulk_Reduce_Size_Finish_Label.TabIndex = 43
+        Me.Unlocker_Tab_Image_Bulk_Reduce_Size_Finish_Label.Text = "Finished"
+        Me.Unlocker_Tab_Image_Bulk_Reduce_Size_Finish_Label.Visible = False
         'Label54
         Me.Label54.AutoSize = True
         Me.Label54.Font = New System.Drawing.Font("Segoe UI", 8.25!)
@@ -762,17 +762,17 @@ Partial Class Form1
         Me.Label54.Size = New System.Drawing.Size(81, 13)
         Me.Label54.TabIndex = 42
         Me.Label54.Text = "More settings:"
-        'Unlocker_Tab_Image_Reduce_Size_Button2
-        Me.Unlocker_Tab_Image_Reduce_Size_Button2.BackColor = System.Drawing.Color.Transparent
-        Me.Unlocker_Tab_Image_Reduce_Size_Button2.Enabled = False
-        Me.Unlocker_Tab_Image_Reduce_Size_Button2.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Unlocker_Tab_Image_Reduce_Size_Button2.ForeColor = System.Drawing.Color.Black
-        Me.Unlocker_Tab_Image_Reduce_Size_Button2.Location = New System.Drawing.Point(716, 306)
-        Me.Unlocker_Tab_Image_Reduce_Size_Button2.Name = "Unlocker_Tab_Image_Reduce_Size_Button2"
-        Me.Unlocker_Tab_Image_Reduce_Size_Button2.Size = New System.Drawing.Size(109, 32)
-        Me.Unlocker_Tab_Image_Reduce_Size_Button2.TabIndex = 41
-        Me.Unlocker_Tab_Image_Reduce_Size_Button2.Text = "Reduce Image(s)"
-        Me.Unlocker_Tab_Image_Reduce_Size_Button2.UseVisualStyleBackColor = False
+        'Unlocker_Tab_Image_Bulk_Reduce_Size_Button
+        Me.Unlocker_Tab_Image_Bulk_Reduce_Size_Button.BackColor = System.Drawing.Color.Transparent
+        Me.Unlocker_Tab_Image_Bulk_Reduce_Size_Button.Enabled = False
+        Me.Unlocker_Tab_Image_Bulk_Reduce_Size_Button.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Unlocker_Tab_Image_Bulk_Reduce_Size_Button.ForeColor = System.Drawing.Color.Black
+        Me.Unlocker_Tab_Image_Bulk_Reduce_Size_Button.Location = New System.Drawing.Point(716, 306)
+        Me.Unlocker_Tab_Image_Bulk_Reduce_Size_Button.Name = "Unlocker_Tab_Image_Bulk_Reduce_Size_Button"
+        Me.Unlocker_Tab_Image_Bulk_Reduce_Size_Button.Size = New System.Drawing.Size(109, 32)
+        Me.Unlocker_Tab_Image_Bulk_Reduce_Size_Button.TabIndex = 41
+        Me.Unlocker_Tab_Image_Bulk_Reduce_Size_Button.Text = "Reduce Image(s)"
+        Me.Unlocker_Tab_Image_Bulk_Reduce_Size_Button.UseVisualStyleBackColor = False
         'Unlocker_Tab_Image_Add_File_Button
         Me.Unlocker_Tab_Image_Add_File_Button.BackColor = System.Drawing.Color.Transparent
         Me.Unlocker_Tab_Image_Add_File_Button.Enabled = False

@@ -49,7 +49,7 @@ Partial Public Class Form1
         NotificationWindowForm.Main_Notifications_Window_TabControl.SelectedIndex = 1
     End Function
 
-    Private Async Sub ToolStripMenuItem2_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem2.Click
+    Private Async Sub CleanSavedSelectionToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CleanSavedSelectionToolStripMenuItem.Click
         Await Clean_Saved_Selection_Async()
     End Sub
 
@@ -117,13 +117,13 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub ToolStripMenuItem3_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem3.Click
+    Private Sub OpenLocationToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles OpenLocationToolStripMenuItem.Click
         If Clean_Tab_RichTextBox.SelectedText.Trim() <> "" Then
             Process.Start("explorer.exe", Path.GetDirectoryName(Clean_Tab_RichTextBox.SelectedText.Trim()))
         End If
     End Sub
 
-    Private Sub ToolStripMenuItem4_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem4.Click
+    Private Sub CopyLocationToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CopyLocationToolStripMenuItem.Click
         If Clean_Tab_RichTextBox.SelectedText.Trim() <> "" Then
             Clipboard.SetText(Clean_Tab_RichTextBox.SelectedText.Trim())
         End If

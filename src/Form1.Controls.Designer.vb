@@ -32,16 +32,16 @@ Partial Class Form1
     Friend WithEvents Unlocker_Tab_Finished_Label As Label
     Friend WithEvents Unlocker_Tab_Info_Label As Label
     Friend WithEvents FolderBrowserDialog As FolderBrowserDialog
-    Friend WithEvents Home_Tab_Quick_Link_Label2 As Label
-    Friend WithEvents Home_Tab_Quick_Link_Label1 As Label
+    Friend WithEvents Home_Tab_Quick_Link_Wifi_Password_Label As Label
+    Friend WithEvents Home_Tab_Quick_Link_Key_Find_Label As Label
     Friend WithEvents Label10 As Label
     Friend WithEvents Label13 As Label
     Friend WithEvents Label12 As Label
     Friend WithEvents Label11 As Label
-    Friend WithEvents Unlocker_Tab_Unlock_Button2 As Button
+    Friend WithEvents Unlocker_Tab_Bulk_Unlock_Folders_Button As Button
     Friend WithEvents Unlocker_Tab_Add_Folder_Button As Button
     Friend WithEvents Unlocker_Tab_Folders_ListBox As ListBox
-    Friend WithEvents Unlocker_Tab_Finished_Label2 As Label
+    Friend WithEvents Unlocker_Tab_Bulk_Finished_Label As Label
     Friend WithEvents Unlocker_Tab_Info_Label2 As Label
     Friend WithEvents Panel2 As Panel
     Friend WithEvents Home_Tab_Overview_OS_Label As Label
@@ -119,8 +119,8 @@ Partial Class Form1
     Friend WithEvents Label37 As Label
     Friend WithEvents Launch_Tab_Remove_Button As Button
     Friend WithEvents Launch_Tab_Browse_ComboBox As ComboBox
-    Friend WithEvents ContextMenuStrip1 As ContextMenuStrip
-    Friend WithEvents ToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents System_Tray_ContextMenuStrip As ContextMenuStrip
+    Friend WithEvents OpenEasySystemUtilityToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents NotifyIcon1 As NotifyIcon
     Friend WithEvents Label35 As Label
     Friend WithEvents Unlocker_TabControl_Panel As Panel
@@ -157,19 +157,19 @@ Partial Class Form1
     Friend WithEvents Unlocker_TabControl_Unlock_Files_Label As Label
     Friend WithEvents Unlocker_TabControl_Unlock_Folders_Label As Label
     Friend WithEvents Unlocker_Tab_Top_Menu_Panel As Panel
-    Friend WithEvents Home_Tab_Quick_Link_Label5 As System.Windows.Forms.Label
-    Friend WithEvents Home_Tab_Quick_Link_Label4 As System.Windows.Forms.Label
-    Friend WithEvents Home_Tab_Quick_Link_Label3 As System.Windows.Forms.Label
+    Friend WithEvents Home_Tab_Quick_Link_Generator_Label As System.Windows.Forms.Label
+    Friend WithEvents Home_Tab_Quick_Link_Watermark_Label As System.Windows.Forms.Label
+    Friend WithEvents Home_Tab_Quick_Link_Image_Size_Label As System.Windows.Forms.Label
     Friend WithEvents Panel16 As System.Windows.Forms.Panel
-    Friend WithEvents Unlocker_Tab_Image_Reduce_Size_Finish_Label2 As System.Windows.Forms.Label
+    Friend WithEvents Unlocker_Tab_Image_Bulk_Reduce_Size_Finish_Label As System.Windows.Forms.Label
     Friend WithEvents Label54 As System.Windows.Forms.Label
-    Friend WithEvents Unlocker_Tab_Image_Reduce_Size_Button2 As System.Windows.Forms.Button
+    Friend WithEvents Unlocker_Tab_Image_Bulk_Reduce_Size_Button As System.Windows.Forms.Button
     Friend WithEvents Unlocker_Tab_Image_Add_File_Button As System.Windows.Forms.Button
     Friend WithEvents Unlocker_Tab_Image_Bulk_ListBox As System.Windows.Forms.ListBox
     Friend WithEvents Label55 As System.Windows.Forms.Label
     Friend WithEvents Label56 As System.Windows.Forms.Label
     Friend WithEvents Panel17 As System.Windows.Forms.Panel
-    Friend WithEvents Label52 As System.Windows.Forms.Label
+    Friend WithEvents Unlocker_Tab_Watermark_Finished_Label As System.Windows.Forms.Label
     Friend WithEvents Label58 As System.Windows.Forms.Label
     Friend WithEvents Unlocker_Tab_Watermark_Bulk_Add_Images_Button As System.Windows.Forms.Button
     Friend WithEvents Unlocker_Tab_Watermark_Bulk_Image_ListBox As System.Windows.Forms.ListBox
@@ -178,7 +178,7 @@ Partial Class Form1
     Friend WithEvents Label60 As System.Windows.Forms.Label
     Friend WithEvents Label57 As System.Windows.Forms.Label
     Friend WithEvents Label61 As System.Windows.Forms.Label
-    Friend WithEvents Unlocker_Tab_Watermark_WatermarkText_TextBox2 As System.Windows.Forms.TextBox
+    Friend WithEvents Unlocker_Tab_Watermark_Bulk_WatermarkText_TextBox As System.Windows.Forms.TextBox
     Friend WithEvents Unlocker_TabControl_RenameFiles_Label As System.Windows.Forms.Label
     Friend WithEvents Unlocker_TabControl_RenameFolders_Label As System.Windows.Forms.Label
     Friend WithEvents Settings_AutoClean_DateTimePicker As System.Windows.Forms.DateTimePicker
@@ -230,7 +230,7 @@ Partial Class Form1
     Friend WithEvents Label72 As Label
     Friend WithEvents Label73 As Label
     Friend WithEvents Unlocker_Tab_Bulk_Unlock_Files_Button As Button
-    Friend WithEvents Unlocker_Tab_Unlock_Files_Finished_Label2 As Label
+    Friend WithEvents Unlocker_Tab_Unlock_Files_Bulk_Finished_Label As Label
     Friend WithEvents Unlocker_Tab_Add_Files_Unlock_Files_Button As Button
     Friend WithEvents Unlocker_Tab_Files_Unlock_Files_ListBox As ListBox
     Friend WithEvents Unlocker_Tab_Remove_Unlock_Files_Button As Button
@@ -299,7 +299,7 @@ Partial Class Form1
     Friend WithEvents Large_Folder_Tab_Remove_Button As Button
     Friend WithEvents Large_Folder_Tab_Bulk_Delete_Folder_Button As Button
     Friend WithEvents Large_Folder_Tab_Finished_Label As Label
-    Friend WithEvents Large_Folder_Tab_Bulk_Browse_Button2 As Button
+    Friend WithEvents Large_Folder_Tab_Bulk_Add_Folder_Button As Button
     Friend WithEvents Label76 As Label
     Friend WithEvents Large_Folder_Tab_Bulk_ListBox As ListBox
     Friend WithEvents Label77 As Label
@@ -316,7 +316,7 @@ Partial Class Form1
     Friend WithEvents Updates_Timer As Timer
     Friend WithEvents Label14 As Label
     Friend WithEvents TabPage19 As TabPage
-    Friend WithEvents ToolStripMenuItem2 As ToolStripMenuItem
+    Friend WithEvents CleanSavedSelectionToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents Settings_Quick_Clean_System_Tray_CheckBox As CheckBox
     Friend WithEvents ESU_Current_Version_Label As Label
     Friend WithEvents Repair_Tab_Attempt_Repair_Graphical_Glitches_Button As Button
@@ -360,8 +360,8 @@ Partial Class Form1
     Friend WithEvents Label82 As Label
     Friend WithEvents Label86 As Label
     Friend WithEvents Clean_Tab_RichTextBox_ContextMenuStrip As ContextMenuStrip
-    Friend WithEvents ToolStripMenuItem3 As ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem4 As ToolStripMenuItem
+    Friend WithEvents OpenLocationToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents CopyLocationToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents Label87 As Label
     Friend WithEvents Finder_TabControl As TabControl
     Friend WithEvents TabPage20 As TabPage
@@ -431,9 +431,9 @@ Partial Class Form1
     Friend WithEvents Settings_Language_ComboBox As ComboBox
     Friend WithEvents Label98 As Label
     Friend WithEvents Current_Language_Label As Label
-    Friend WithEvents Button1 As Button
-    Friend WithEvents RichTextBox1 As RichTextBox
-    Friend WithEvents Settings_Language_ComboBox1 As ComboBox
+    Friend WithEvents Print_Control_Texts_Button As Button
+    Friend WithEvents Control_Texts_RichTextBox As RichTextBox
+    Friend WithEvents Settings_Language_Code_ComboBox As ComboBox
     Friend WithEvents Label101 As Label
     Friend WithEvents Repair_Tab_Attempt_Repair_Firefox_Button As Button
     Friend WithEvents Label100 As Label

@@ -32,9 +32,9 @@ Partial Public Class Form1
         Me.TabPage15.Controls.Add(Me.Unlocker_Tab_Watermark_Bulk_Opacity_TrackBar)
         Me.TabPage15.Controls.Add(Me.Unlocker_Tab_Watermark_Bulk_Add_Watermark_Button)
         Me.TabPage15.Controls.Add(Me.Label61)
-        Me.TabPage15.Controls.Add(Me.Unlocker_Tab_Watermark_WatermarkText_TextBox2)
+        Me.TabPage15.Controls.Add(Me.Unlocker_Tab_Watermark_Bulk_WatermarkText_TextBox)
         Me.TabPage15.Controls.Add(Me.Panel17)
-        Me.TabPage15.Controls.Add(Me.Label52)
+        Me.TabPage15.Controls.Add(Me.Unlocker_Tab_Watermark_Finished_Label)
         Me.TabPage15.Controls.Add(Me.Label58)
         Me.TabPage15.Controls.Add(Me.Unlocker_Tab_Watermark_Bulk_Add_Images_Button)
         Me.TabPage15.Controls.Add(Me.Unlocker_Tab_Watermark_Bulk_Colour_PictureBox)
@@ -115,24 +115,24 @@ Partial Public Class Form1
         Me.Label61.Size = New System.Drawing.Size(88, 13)
         Me.Label61.TabIndex = 57
         Me.Label61.Text = "Watermark text:"
-        Me.Unlocker_Tab_Watermark_WatermarkText_TextBox2.Enabled = False
-        Me.Unlocker_Tab_Watermark_WatermarkText_TextBox2.Location = New System.Drawing.Point(286, 295)
-        Me.Unlocker_Tab_Watermark_WatermarkText_TextBox2.Name = "Unlocker_Tab_Watermark_WatermarkText_TextBox2"
-        Me.Unlocker_Tab_Watermark_WatermarkText_TextBox2.Size = New System.Drawing.Size(166, 22)
-        Me.Unlocker_Tab_Watermark_WatermarkText_TextBox2.TabIndex = 56
+        Me.Unlocker_Tab_Watermark_Bulk_WatermarkText_TextBox.Enabled = False
+        Me.Unlocker_Tab_Watermark_Bulk_WatermarkText_TextBox.Location = New System.Drawing.Point(286, 295)
+        Me.Unlocker_Tab_Watermark_Bulk_WatermarkText_TextBox.Name = "Unlocker_Tab_Watermark_Bulk_WatermarkText_TextBox"
+        Me.Unlocker_Tab_Watermark_Bulk_WatermarkText_TextBox.Size = New System.Drawing.Size(166, 22)
+        Me.Unlocker_Tab_Watermark_Bulk_WatermarkText_TextBox.TabIndex = 56
         Me.Panel17.Location = New System.Drawing.Point(-18, 111)
         Me.Panel17.Name = "Panel17"
         Me.Panel17.Size = New System.Drawing.Size(951, 30)
         Me.Panel17.TabIndex = 55
-        Me.Label52.AutoSize = True
-        Me.Label52.Font = New System.Drawing.Font("Segoe UI", 8.25!)
-        Me.Label52.ForeColor = System.Drawing.Color.Black
-        Me.Label52.Location = New System.Drawing.Point(773, 331)
-        Me.Label52.Name = "Label52"
-        Me.Label52.Size = New System.Drawing.Size(51, 13)
-        Me.Label52.TabIndex = 54
-        Me.Label52.Text = "Finished"
-        Me.Label52.Visible = False
+        Me.Unlocker_Tab_Watermark_Finished_Label.AutoSize = True
+        Me.Unlocker_Tab_Watermark_Finished_Label.Font = New System.Drawing.Font("Segoe UI", 8.25!)
+        Me.Unlocker_Tab_Watermark_Finished_Label.ForeColor = System.Drawing.Color.Black
+        Me.Unlocker_Tab_Watermark_Finished_Label.Location = New System.Drawing.Point(773, 331)
+        Me.Unlocker_Tab_Watermark_Finished_Label.Name = "Unlocker_Tab_Watermark_Finished_Label"
+        Me.Unlocker_Tab_Watermark_Finished_Label.Size = New System.Drawing.Size(51, 13)
+        Me.Unlocker_Tab_Watermark_Finished_Label.TabIndex = 54
+        Me.Unlocker_Tab_Watermark_Finished_Label.Text = "Finished"
+        Me.Unlocker_Tab_Watermark_Finished_Label.Visible = False
         Me.Label58.AutoSize = True
         Me.Label58.Font = New System.Drawing.Font("Segoe UI", 8.25!)
         Me.Label58.ForeColor = System.Drawing.Color.Black
@@ -477,7 +477,7 @@ Partial Public Class Form1
         Me.TabPage18.Controls.Add(Me.Large_Folder_Tab_Remove_Button)
         Me.TabPage18.Controls.Add(Me.Large_Folder_Tab_Bulk_Delete_Folder_Button)
         Me.TabPage18.Controls.Add(Me.Large_Folder_Tab_Finished_Label)
-        Me.TabPage18.Controls.Add(Me.Large_Folder_Tab_Bulk_Browse_Button2)
+        Me.TabPage18.Controls.Add(Me.Large_Folder_Tab_Bulk_Add_Folder_Button)
         Me.TabPage18.Controls.Add(Me.Label76)
         Me.TabPage18.Controls.Add(Me.Large_Folder_Tab_Bulk_ListBox)
         Me.TabPage18.Controls.Add(Me.Label77)
@@ -579,16 +579,16 @@ Partial Public Class Form1
         Me.Large_Folder_Tab_Finished_Label.TabIndex = 75
         Me.Large_Folder_Tab_Finished_Label.Text = "Finished"
         Me.Large_Folder_Tab_Finished_Label.Visible = False
-        Me.Large_Folder_Tab_Bulk_Browse_Button2.BackColor = System.Drawing.Color.Transparent
-        Me.Large_Folder_Tab_Bulk_Browse_Button2.Enabled = False
-        Me.Large_Folder_Tab_Bulk_Browse_Button2.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Large_Folder_Tab_Bulk_Browse_Button2.ForeColor = System.Drawing.Color.Black
-        Me.Large_Folder_Tab_Bulk_Browse_Button2.Location = New System.Drawing.Point(455, 385)
-        Me.Large_Folder_Tab_Bulk_Browse_Button2.Name = "Large_Folder_Tab_Bulk_Browse_Button2"
-        Me.Large_Folder_Tab_Bulk_Browse_Button2.Size = New System.Drawing.Size(109, 32)
-        Me.Large_Folder_Tab_Bulk_Browse_Button2.TabIndex = 81
-        Me.Large_Folder_Tab_Bulk_Browse_Button2.Text = "Add Folder"
-        Me.Large_Folder_Tab_Bulk_Browse_Button2.UseVisualStyleBackColor = False
+        Me.Large_Folder_Tab_Bulk_Add_Folder_Button.BackColor = System.Drawing.Color.Transparent
+        Me.Large_Folder_Tab_Bulk_Add_Folder_Button.Enabled = False
+        Me.Large_Folder_Tab_Bulk_Add_Folder_Button.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Large_Folder_Tab_Bulk_Add_Folder_Button.ForeColor = System.Drawing.Color.Black
+        Me.Large_Folder_Tab_Bulk_Add_Folder_Button.Location = New System.Drawing.Point(455, 385)
+        Me.Large_Folder_Tab_Bulk_Add_Folder_Button.Name = "Large_Folder_Tab_Bulk_Add_Folder_Button"
+        Me.Large_Folder_Tab_Bulk_Add_Folder_Button.Size = New System.Drawing.Size(109, 32)
+        Me.Large_Folder_Tab_Bulk_Add_Folder_Button.TabIndex = 81
+        Me.Large_Folder_Tab_Bulk_Add_Folder_Button.Text = "Add Folder"
+        Me.Large_Folder_Tab_Bulk_Add_Folder_Button.UseVisualStyleBackColor = False
         Me.Label76.AutoSize = True
         Me.Label76.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Bold)
         Me.Label76.ForeColor = System.Drawing.Color.Black

@@ -48,7 +48,7 @@ Partial Public Class Form1
         Return DirectCast(bulkButton, Control).Parent.Controls.OfType(Of ListBox)().First()
     End Function
 
-    Private Sub Bulk_Add_Folder_Button_Click(sender As Object, e As EventArgs) Handles Unlocker_Tab_Add_Folder_Button.Click, Unlocker_Tab_RenameFolders_Bulk_Add_Folder_Button.Click, Large_Folder_Tab_Bulk_Browse_Button2.Click
+    Private Sub Bulk_Add_Folder_Button_Click(sender As Object, e As EventArgs) Handles Unlocker_Tab_Add_Folder_Button.Click, Unlocker_Tab_RenameFolders_Bulk_Add_Folder_Button.Click, Large_Folder_Tab_Bulk_Add_Folder_Button.Click
         If FolderBrowserDialog.ShowDialog() = DialogResult.OK Then
             Bulk_List_Of(sender).Items.Add(FolderBrowserDialog.SelectedPath)
         End If
@@ -119,8 +119,8 @@ Partial Public Class Form1
         Run_Files_Tool({Unlocker_Tab_TextBox.Text}, True, Sub(folderPath) Unlock_Path(folderPath, True), Unlocker_Tab_Finished_Label)
     End Sub
 
-    Private Sub Unlocker_Tab_Unlock_Button2_Click(sender As Object, e As EventArgs) Handles Unlocker_Tab_Unlock_Button2.Click
-        Run_Files_Tool(Unlocker_Tab_Folders_ListBox.Items.Cast(Of Object), True, Sub(folderPath) Unlock_Path(folderPath, True), Unlocker_Tab_Finished_Label2)
+    Private Sub Unlocker_Tab_Bulk_Unlock_Folders_Button_Click(sender As Object, e As EventArgs) Handles Unlocker_Tab_Bulk_Unlock_Folders_Button.Click
+        Run_Files_Tool(Unlocker_Tab_Folders_ListBox.Items.Cast(Of Object), True, Sub(folderPath) Unlock_Path(folderPath, True), Unlocker_Tab_Bulk_Finished_Label)
     End Sub
 
     Private Sub Unlocker_Tab_Unlock_Unlock_File_Button_Click(sender As Object, e As EventArgs) Handles Unlocker_Tab_Unlock_Unlock_File_Button.Click
@@ -128,7 +128,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Unlocker_Tab_Bulk_Unlock_Files_Button_Click(sender As Object, e As EventArgs) Handles Unlocker_Tab_Bulk_Unlock_Files_Button.Click
-        Run_Files_Tool(Unlocker_Tab_Files_Unlock_Files_ListBox.Items.Cast(Of Object), False, Sub(filePath) Unlock_Path(filePath, False), Unlocker_Tab_Unlock_Files_Finished_Label2)
+        Run_Files_Tool(Unlocker_Tab_Files_Unlock_Files_ListBox.Items.Cast(Of Object), False, Sub(filePath) Unlock_Path(filePath, False), Unlocker_Tab_Unlock_Files_Bulk_Finished_Label)
     End Sub
 #End Region
 #Region "Folders and Files tab (Image size and watermark)"
@@ -159,8 +159,8 @@ Partial Public Class Form1
         Run_Files_Tool({Unlocker_Tab_Image_Browse_TextBox.Text}, False, AddressOf Reduce_Image, Unlocker_Tab_Image_Reduce_Size_Finish_Label)
     End Sub
 
-    Private Sub Unlocker_Tab_Image_Reduce_Size_Button2_Click(sender As Object, e As EventArgs) Handles Unlocker_Tab_Image_Reduce_Size_Button2.Click
-        Run_Files_Tool(Unlocker_Tab_Image_Bulk_ListBox.Items.Cast(Of Object), False, AddressOf Reduce_Image, Unlocker_Tab_Image_Reduce_Size_Finish_Label2)
+    Private Sub Unlocker_Tab_Image_Bulk_Reduce_Size_Button_Click(sender As Object, e As EventArgs) Handles Unlocker_Tab_Image_Bulk_Reduce_Size_Button.Click
+        Run_Files_Tool(Unlocker_Tab_Image_Bulk_ListBox.Items.Cast(Of Object), False, AddressOf Reduce_Image, Unlocker_Tab_Image_Bulk_Reduce_Size_Finish_Label)
     End Sub
 
     ''' <summary>
@@ -190,15 +190,15 @@ Partial Public Class Form1
             MsgBox("Type the watermark text first.")
             Exit Sub
         End If
-        Run_Files_Tool({Unlocker_Tab_Watermark_Browse_TextBox.Text}, False, Sub(imagePath) Watermark_Image(imagePath, Unlocker_Tab_Watermark_WatermarkText_TextBox.Text), Label52)
+        Run_Files_Tool({Unlocker_Tab_Watermark_Browse_TextBox.Text}, False, Sub(imagePath) Watermark_Image(imagePath, Unlocker_Tab_Watermark_WatermarkText_TextBox.Text), Unlocker_Tab_Watermark_Finished_Label)
     End Sub
 
     Private Sub Unlocker_Tab_Watermark_Bulk_Add_Watermark_Button_Click(sender As Object, e As EventArgs) Handles Unlocker_Tab_Watermark_Bulk_Add_Watermark_Button.Click
-        If Unlocker_Tab_Watermark_WatermarkText_TextBox2.Text = "" Then
+        If Unlocker_Tab_Watermark_Bulk_WatermarkText_TextBox.Text = "" Then
             MsgBox("Type the watermark text first.")
             Exit Sub
         End If
-        Run_Files_Tool(Unlocker_Tab_Watermark_Bulk_Image_ListBox.Items.Cast(Of Object), False, Sub(imagePath) Watermark_Image(imagePath, Unlocker_Tab_Watermark_WatermarkText_TextBox2.Text), Label52)
+        Run_Files_Tool(Unlocker_Tab_Watermark_Bulk_Image_ListBox.Items.Cast(Of Object), False, Sub(imagePath) Watermark_Image(imagePath, Unlocker_Tab_Watermark_Bulk_WatermarkText_TextBox.Text), Unlocker_Tab_Watermark_Finished_Label)
     End Sub
 
     Private Sub Unlocker_Tab_Watermark_Bulk_Colour_PictureBox_Click(sender As Object, e As EventArgs) Handles Unlocker_Tab_Watermark_Bulk_Colour_PictureBox.Click

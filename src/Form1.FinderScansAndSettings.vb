@@ -376,14 +376,14 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' This walks every nested container through HasChildren and writes Name.Text for text boxes,
-    ''' labels and buttons to both the console and RichTextBox1. RichTextBox does not derive from
-    ''' TextBox, so RichTextBox1 is not listed itself.
+    ''' labels and buttons to both the console and Control_Texts_RichTextBox. RichTextBox does not derive from
+    ''' TextBox, so Control_Texts_RichTextBox is not listed itself.
     ''' </summary>
     Private Sub PrintControlTexts(ctrlCollection As Control.ControlCollection)
         For Each ctrl As Control In ctrlCollection
             If TypeOf ctrl Is TextBox OrElse TypeOf ctrl Is Label OrElse TypeOf ctrl Is Button Then
                 Console.WriteLine($"{ctrl.Name}.Text = ""{ctrl.Text}""")
-                RichTextBox1.AppendText($"{ctrl.Name}.Text = ""{ctrl.Text}""{Environment.NewLine}")
+                Control_Texts_RichTextBox.AppendText($"{ctrl.Name}.Text = ""{ctrl.Text}""{Environment.NewLine}")
             End If
             If ctrl.HasChildren Then
                 PrintControlTexts(ctrl.Controls)
@@ -391,7 +391,7 @@ Partial Public Class Form1
         Next
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+    Private Sub Print_Control_Texts_Button_Click(sender As Object, e As EventArgs) Handles Print_Control_Texts_Button.Click
         PrintControlTexts(Me.Controls)
     End Sub
 
@@ -399,27 +399,27 @@ Partial Public Class Form1
     ''' This maps a two-letter code to the name shown in the other combo. A code not listed here
     ''' leaves that name unchanged.
     ''' </summary>
-    Private Sub Settings_Language_ComboBox1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles Settings_Language_ComboBox1.SelectedIndexChanged
+    Private Sub Settings_Language_Code_ComboBox_SelectedIndexChanged(sender As Object, e As EventArgs) Handles Settings_Language_Code_ComboBox.SelectedIndexChanged
 
-        If Settings_Language_ComboBox1.Text = "EN" Then
+        If Settings_Language_Code_ComboBox.Text = "EN" Then
             Settings_Language_ComboBox.Text = "English"
         End If
-        If Settings_Language_ComboBox1.Text = "AR" Then
+        If Settings_Language_Code_ComboBox.Text = "AR" Then
             Settings_Language_ComboBox.Text = "Arabic"
         End If
-        If Settings_Language_ComboBox1.Text = "IT" Then
+        If Settings_Language_Code_ComboBox.Text = "IT" Then
             Settings_Language_ComboBox.Text = "Italian"
         End If
-        If Settings_Language_ComboBox1.Text = "PL" Then
+        If Settings_Language_Code_ComboBox.Text = "PL" Then
             Settings_Language_ComboBox.Text = "Polish"
         End If
-        If Settings_Language_ComboBox1.Text = "FR" Then
+        If Settings_Language_Code_ComboBox.Text = "FR" Then
             Settings_Language_ComboBox.Text = "French"
         End If
-        If Settings_Language_ComboBox1.Text = "DE" Then
+        If Settings_Language_Code_ComboBox.Text = "DE" Then
             Settings_Language_ComboBox.Text = "German"
         End If
-        If Settings_Language_ComboBox1.Text = "ES" Then
+        If Settings_Language_Code_ComboBox.Text = "ES" Then
             Settings_Language_ComboBox.Text = "Spanish"
         End If
         ' When ESULoadingSettings is True, changing the code only updates the name and writes

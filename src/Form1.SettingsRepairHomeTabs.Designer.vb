@@ -874,67 +874,67 @@ Partial Class Form1
         'Panel5
         '
         Me.Panel5.BackColor = System.Drawing.Color.Transparent
-        Me.Panel5.Controls.Add(Me.Home_Tab_Quick_Link_Label5)
-        Me.Panel5.Controls.Add(Me.Home_Tab_Quick_Link_Label2)
-        Me.Panel5.Controls.Add(Me.Home_Tab_Quick_Link_Label1)
-        Me.Panel5.Controls.Add(Me.Home_Tab_Quick_Link_Label4)
+        Me.Panel5.Controls.Add(Me.Home_Tab_Quick_Link_Generator_Label)
+        Me.Panel5.Controls.Add(Me.Home_Tab_Quick_Link_Wifi_Password_Label)
+        Me.Panel5.Controls.Add(Me.Home_Tab_Quick_Link_Key_Find_Label)
+        Me.Panel5.Controls.Add(Me.Home_Tab_Quick_Link_Watermark_Label)
         Me.Panel5.Controls.Add(Me.Label10)
-        Me.Panel5.Controls.Add(Me.Home_Tab_Quick_Link_Label3)
+        Me.Panel5.Controls.Add(Me.Home_Tab_Quick_Link_Image_Size_Label)
         Me.Panel5.Location = New System.Drawing.Point(1120, 77)
         Me.Panel5.Name = "Panel5"
         Me.Panel5.Size = New System.Drawing.Size(270, 443)
         Me.Panel5.TabIndex = 5
         Me.Panel5.Visible = False
         '
-        'Home_Tab_Quick_Link_Label5
+        'Home_Tab_Quick_Link_Generator_Label
         '
-        Me.Home_Tab_Quick_Link_Label5.AutoSize = True
-        Me.Home_Tab_Quick_Link_Label5.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.Home_Tab_Quick_Link_Label5.Font = New System.Drawing.Font("Segoe UI", 8.25!, System.Drawing.FontStyle.Underline)
-        Me.Home_Tab_Quick_Link_Label5.ForeColor = System.Drawing.Color.Black
-        Me.Home_Tab_Quick_Link_Label5.Location = New System.Drawing.Point(56, 120)
-        Me.Home_Tab_Quick_Link_Label5.Name = "Home_Tab_Quick_Link_Label5"
-        Me.Home_Tab_Quick_Link_Label5.Size = New System.Drawing.Size(137, 13)
-        Me.Home_Tab_Quick_Link_Label5.TabIndex = 5
-        Me.Home_Tab_Quick_Link_Label5.Text = "Generate New Passwords"
+        Me.Home_Tab_Quick_Link_Generator_Label.AutoSize = True
+        Me.Home_Tab_Quick_Link_Generator_Label.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Home_Tab_Quick_Link_Generator_Label.Font = New System.Drawing.Font("Segoe UI", 8.25!, System.Drawing.FontStyle.Underline)
+        Me.Home_Tab_Quick_Link_Generator_Label.ForeColor = System.Drawing.Color.Black
+        Me.Home_Tab_Quick_Link_Generator_Label.Location = New System.Drawing.Point(56, 120)
+        Me.Home_Tab_Quick_Link_Generator_Label.Name = "Home_Tab_Quick_Link_Generator_Label"
+        Me.Home_Tab_Quick_Link_Generator_Label.Size = New System.Drawing.Size(137, 13)
+        Me.Home_Tab_Quick_Link_Generator_Label.TabIndex = 5
+        Me.Home_Tab_Quick_Link_Generator_Label.Text = "Generate New Passwords"
         '
-        'Home_Tab_Quick_Link_Label2
+        'Home_Tab_Quick_Link_Wifi_Password_Label
         '
-        Me.Home_Tab_Quick_Link_Label2.AutoSize = True
-        Me.Home_Tab_Quick_Link_Label2.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.Home_Tab_Quick_Link_Label2.Font = New System.Drawing.Font("Segoe UI", 8.25!, System.Drawing.FontStyle.Underline)
-        Me.Home_Tab_Quick_Link_Label2.ForeColor = System.Drawing.Color.Black
-        Me.Home_Tab_Quick_Link_Label2.Location = New System.Drawing.Point(79, 362)
-        Me.Home_Tab_Quick_Link_Label2.Name = "Home_Tab_Quick_Link_Label2"
-        Me.Home_Tab_Quick_Link_Label2.Size = New System.Drawing.Size(116, 13)
-        Me.Home_Tab_Quick_Link_Label2.TabIndex = 2
-        Me.Home_Tab_Quick_Link_Label2.Text = "Wifi Password Finder"
-        Me.Home_Tab_Quick_Link_Label2.Visible = False
+        Me.Home_Tab_Quick_Link_Wifi_Password_Label.AutoSize = True
+        Me.Home_Tab_Quick_Link_Wifi_Password_Label.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Home_Tab_Quick_Link_Wifi_Password_Label.Font = New System.Drawing.Font("Segoe UI", 8.25!, System.Drawing.FontStyle.Underline)
+        Me.Home_Tab_Quick_Link_Wifi_Password_Label.ForeColor = System.Drawing.Color.Black
+        Me.Home_Tab_Quick_Link_Wifi_Password_Label.Location = New System.Drawing.Point(79, 362)
+        Me.Home_Tab_Quick_Link_Wifi_Password_Label.Name = "Home_Tab_Quick_Link_Wifi_Password_Label"
+        Me.Home_Tab_Quick_Link_Wifi_Password_Label.Size = New System.Drawing.Size(116, 13)
+        Me.Home_Tab_Quick_Link_Wifi_Password_Label.TabIndex = 2
+        Me.Home_Tab_Quick_Link_Wifi_Password_Label.Text = "Wifi Password Finder"
+        Me.Home_Tab_Quick_Link_Wifi_Password_Label.Visible = False
         '
-        'Home_Tab_Quick_Link_Label1
+        'Home_Tab_Quick_Link_Key_Find_Label
         '
-        Me.Home_Tab_Quick_Link_Label1.AutoSize = True
-        Me.Home_Tab_Quick_Link_Label1.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.Home_Tab_Quick_Link_Label1.Font = New System.Drawing.Font("Segoe UI", 8.25!, System.Drawing.FontStyle.Underline)
-        Me.Home_Tab_Quick_Link_Label1.ForeColor = System.Drawing.Color.Black
-        Me.Home_Tab_Quick_Link_Label1.Location = New System.Drawing.Point(97, 398)
-        Me.Home_Tab_Quick_Link_Label1.Name = "Home_Tab_Quick_Link_Label1"
-        Me.Home_Tab_Quick_Link_Label1.Size = New System.Drawing.Size(50, 13)
-        Me.Home_Tab_Quick_Link_Label1.TabIndex = 1
-        Me.Home_Tab_Quick_Link_Label1.Text = "Key Find"
-        Me.Home_Tab_Quick_Link_Label1.Visible = False
+        Me.Home_Tab_Quick_Link_Key_Find_Label.AutoSize = True
+        Me.Home_Tab_Quick_Link_Key_Find_Label.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Home_Tab_Quick_Link_Key_Find_Label.Font = New System.Drawing.Font("Segoe UI", 8.25!, System.Drawing.FontStyle.Underline)
+        Me.Home_Tab_Quick_Link_Key_Find_Label.ForeColor = System.Drawing.Color.Black
+        Me.Home_Tab_Quick_Link_Key_Find_Label.Location = New System.Drawing.Point(97, 398)
+        Me.Home_Tab_Quick_Link_Key_Find_Label.Name = "Home_Tab_Quick_Link_Key_Find_Label"
+        Me.Home_Tab_Quick_Link_Key_Find_Label.Size = New System.Drawing.Size(50, 13)
+        Me.Home_Tab_Quick_Link_Key_Find_Label.TabIndex = 1
+        Me.Home_Tab_Quick_Link_Key_Find_Label.Text = "Key Find"
+        Me.Home_Tab_Quick_Link_Key_Find_Label.Visible = False
         '
-        'Home_Tab_Quick_Link_Label4
+        'Home_Tab_Quick_Link_Watermark_Label
         '
-        Me.Home_Tab_Quick_Link_Label4.AutoSize = True
-        Me.Home_Tab_Quick_Link_Label4.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.Home_Tab_Quick_Link_Label4.Font = New System.Drawing.Font("Segoe UI", 8.25!, System.Drawing.FontStyle.Underline)
-        Me.Home_Tab_Quick_Link_Label4.ForeColor = System.Drawing.Color.Black
-        Me.Home_Tab_Quick_Link_Label4.Location = New System.Drawing.Point(56, 90)
-        Me.Home_Tab_Quick_Link_Label4.Name = "Home_Tab_Quick_Link_Label4"
-        Me.Home_Tab_Quick_Link_Label4.Size = New System.Drawing.Size(146, 13)
-        Me.Home_Tab_Quick_Link_Label4.TabIndex = 4
-        Me.Home_Tab_Quick_Link_Label4.Text = "Add Watermarks To Images"
+        Me.Home_Tab_Quick_Link_Watermark_Label.AutoSize = True
+        Me.Home_Tab_Quick_Link_Watermark_Label.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Home_Tab_Quick_Link_Watermark_Label.Font = New System.Drawing.Font("Segoe UI", 8.25!, System.Drawing.FontStyle.Underline)
+        Me.Home_Tab_Quick_Link_Watermark_Label.ForeColor = System.Drawing.Color.Black
+        Me.Home_Tab_Quick_Link_Watermark_Label.Location = New System.Drawing.Point(56, 90)
+        Me.Home_Tab_Quick_Link_Watermark_Label.Name = "Home_Tab_Quick_Link_Watermark_Label"
+        Me.Home_Tab_Quick_Link_Watermark_Label.Size = New System.Drawing.Size(146, 13)
+        Me.Home_Tab_Quick_Link_Watermark_Label.TabIndex = 4
+        Me.Home_Tab_Quick_Link_Watermark_Label.Text = "Add Watermarks To Images"
         '
         'Label10
         '
@@ -947,17 +947,17 @@ Partial Class Form1
         Me.Label10.TabIndex = 0
         Me.Label10.Text = "Quick Access:"
         '
-        'Home_Tab_Quick_Link_Label3
+        'Home_Tab_Quick_Link_Image_Size_Label
         '
-        Me.Home_Tab_Quick_Link_Label3.AutoSize = True
-        Me.Home_Tab_Quick_Link_Label3.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.Home_Tab_Quick_Link_Label3.Font = New System.Drawing.Font("Segoe UI", 8.25!, System.Drawing.FontStyle.Underline)
-        Me.Home_Tab_Quick_Link_Label3.ForeColor = System.Drawing.Color.Black
-        Me.Home_Tab_Quick_Link_Label3.Location = New System.Drawing.Point(56, 60)
-        Me.Home_Tab_Quick_Link_Label3.Name = "Home_Tab_Quick_Link_Label3"
-        Me.Home_Tab_Quick_Link_Label3.Size = New System.Drawing.Size(128, 13)
-        Me.Home_Tab_Quick_Link_Label3.TabIndex = 3
-        Me.Home_Tab_Quick_Link_Label3.Text = "Reduce Image File Sizes"
+        Me.Home_Tab_Quick_Link_Image_Size_Label.AutoSize = True
+        Me.Home_Tab_Quick_Link_Image_Size_Label.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Home_Tab_Quick_Link_Image_Size_Label.Font = New System.Drawing.Font("Segoe UI", 8.25!, System.Drawing.FontStyle.Underline)
+        Me.Home_Tab_Quick_Link_Image_Size_Label.ForeColor = System.Drawing.Color.Black
+        Me.Home_Tab_Quick_Link_Image_Size_Label.Location = New System.Drawing.Point(56, 60)
+        Me.Home_Tab_Quick_Link_Image_Size_Label.Name = "Home_Tab_Quick_Link_Image_Size_Label"
+        Me.Home_Tab_Quick_Link_Image_Size_Label.Size = New System.Drawing.Size(128, 13)
+        Me.Home_Tab_Quick_Link_Image_Size_Label.TabIndex = 3
+        Me.Home_Tab_Quick_Link_Image_Size_Label.Text = "Reduce Image File Sizes"
         '
         'Main_TabControl_Home_Label
         '

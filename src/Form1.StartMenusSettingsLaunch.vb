@@ -13,7 +13,7 @@ Partial Public Class Form1
         LoadSettingsSub()
         ESULoadingSettings = False
         AutoCleanTimer.Enabled = Settings_AutoClean_CheckBox.Checked
-        ToolStripMenuItem2.Visible = Settings_Quick_Clean_System_Tray_CheckBox.Checked
+        CleanSavedSelectionToolStripMenuItem.Visible = Settings_Quick_Clean_System_Tray_CheckBox.Checked
         Main_Menu_Label_Click(Main_TabControl_Home_Label, EventArgs.Empty)
 
         ' Windows starts the program with -wstart when "Start with Windows" is ticked.
@@ -146,13 +146,13 @@ Partial Public Class Form1
         DirectCast(sender, Label).BackColor = Color.Transparent
     End Sub
 
-    Private Sub ToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem1.Click
+    Private Sub OpenEasySystemUtilityToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles OpenEasySystemUtilityToolStripMenuItem.Click
         Me.Show()
         Me.WindowState = FormWindowState.Normal
         Me.ShowInTaskbar = True
     End Sub
 
-    Private Sub ContextMenuStrip1_ItemClicked(sender As Object, e As ToolStripItemClickedEventArgs) Handles ContextMenuStrip1.ItemClicked
+    Private Sub System_Tray_ContextMenuStrip_ItemClicked(sender As Object, e As ToolStripItemClickedEventArgs) Handles System_Tray_ContextMenuStrip.ItemClicked
         ' The launch items that LoadSettingsSub and the Launch tab put in the tray menu.
         If Launch_Tab_ListBox.Items.Contains(e.ClickedItem.Text) Then
             Process.Start("explorer.exe", e.ClickedItem.Text)
@@ -218,24 +218,24 @@ Partial Public Class Form1
         Select_Menu_Label(menuLabels, sender, Color.Black, "PRO Tools - " & sender.Text)
     End Sub
 
-    Private Sub Home_Tab_Quick_Link_Label3_Click(sender As Object, e As EventArgs) Handles Home_Tab_Quick_Link_Label3.Click
+    Private Sub Home_Tab_Quick_Link_Image_Size_Label_Click(sender As Object, e As EventArgs) Handles Home_Tab_Quick_Link_Image_Size_Label.Click
         Main_Menu_Label_Click(Main_TabControl_Unlocker_Label, e)
         Unlocker_Menu_Label_Click(Unlocker_TabControl_Image_Size_Label, e)
     End Sub
 
-    Private Sub Home_Tab_Quick_Link_Label4_Click(sender As Object, e As EventArgs) Handles Home_Tab_Quick_Link_Label4.Click
+    Private Sub Home_Tab_Quick_Link_Watermark_Label_Click(sender As Object, e As EventArgs) Handles Home_Tab_Quick_Link_Watermark_Label.Click
         Main_Menu_Label_Click(Main_TabControl_Unlocker_Label, e)
         Unlocker_Menu_Label_Click(Unlocker_TabControl_Watermark_Label, e)
     End Sub
 
-    Private Sub Home_Tab_Quick_Link_Label5_Click(sender As Object, e As EventArgs) Handles Home_Tab_Quick_Link_Label5.Click
+    Private Sub Home_Tab_Quick_Link_Generator_Label_Click(sender As Object, e As EventArgs) Handles Home_Tab_Quick_Link_Generator_Label.Click
         Main_Menu_Label_Click(Main_TabControl_Generator_Label, e)
     End Sub
 #End Region
 #Region "Settings tab"
     Private Sub Settings_Save_Button_Click(sender As Object, e As EventArgs) Handles Settings_Save_Button.Click
         SaveSettingsSub()
-        ToolStripMenuItem2.Visible = Settings_Quick_Clean_System_Tray_CheckBox.Checked
+        CleanSavedSelectionToolStripMenuItem.Visible = Settings_Quick_Clean_System_Tray_CheckBox.Checked
         Settings_Save_Button_Saved_Label.Visible = True
     End Sub
 
@@ -271,7 +271,7 @@ Partial Public Class Form1
         End If
         ' The tray menu lists each launch item too, as LoadSettingsSub puts them there.
         Launch_Tab_ListBox.Items.Add(Launch_Tab_Browse_TextBox.Text.Trim())
-        ContextMenuStrip1.Items.Insert(0, New ToolStripMenuItem(Launch_Tab_Browse_TextBox.Text.Trim()))
+        System_Tray_ContextMenuStrip.Items.Insert(0, New ToolStripMenuItem(Launch_Tab_Browse_TextBox.Text.Trim()))
     End Sub
 
     Private Sub Launch_Tab_Remove_Button_Click(sender As Object, e As EventArgs) Handles Launch_Tab_Remove_Button.Click
@@ -290,8 +290,8 @@ Partial Public Class Form1
 
     Private Sub Remove_Launch_Item(launchItem As Object)
         Launch_Tab_ListBox.Items.Remove(launchItem)
-        Dim trayItem = ContextMenuStrip1.Items.Cast(Of ToolStripItem).FirstOrDefault(Function(item) item.Text = launchItem.ToString())
-        If trayItem IsNot Nothing Then ContextMenuStrip1.Items.Remove(trayItem)
+        Dim trayItem = System_Tray_ContextMenuStrip.Items.Cast(Of ToolStripItem).FirstOrDefault(Function(item) item.Text = launchItem.ToString())
+        If trayItem IsNot Nothing Then System_Tray_ContextMenuStrip.Items.Remove(trayItem)
     End Sub
 #End Region
 

@@ -133,28 +133,28 @@ Partial Class Form1
         Me.Easy_System_Utility_Main_Top_Title_Label.Text = "Home"
         Me.Easy_System_Utility_Main_Top_Title_Label.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
-        'ContextMenuStrip1
+        'System_Tray_ContextMenuStrip
         '
-        Me.ContextMenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem2, Me.ToolStripSeparator1, Me.ToolStripMenuItem1, Me.ExitEasySystemUtilityToolStripMenuItem})
-        Me.ContextMenuStrip1.Name = "ContextMenuStrip1"
-        Me.ContextMenuStrip1.Size = New System.Drawing.Size(205, 76)
+        Me.System_Tray_ContextMenuStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CleanSavedSelectionToolStripMenuItem, Me.ToolStripSeparator1, Me.OpenEasySystemUtilityToolStripMenuItem, Me.ExitEasySystemUtilityToolStripMenuItem})
+        Me.System_Tray_ContextMenuStrip.Name = "System_Tray_ContextMenuStrip"
+        Me.System_Tray_ContextMenuStrip.Size = New System.Drawing.Size(205, 76)
         '
-        'ToolStripMenuItem2
+        'CleanSavedSelectionToolStripMenuItem
         '
-        Me.ToolStripMenuItem2.Name = "ToolStripMenuItem2"
-        Me.ToolStripMenuItem2.Size = New System.Drawing.Size(204, 22)
-        Me.ToolStripMenuItem2.Text = "Clean Saved Selection"
+        Me.CleanSavedSelectionToolStripMenuItem.Name = "CleanSavedSelectionToolStripMenuItem"
+        Me.CleanSavedSelectionToolStripMenuItem.Size = New System.Drawing.Size(204, 22)
+        Me.CleanSavedSelectionToolStripMenuItem.Text = "Clean Saved Selection"
         '
         'ToolStripSeparator1
         '
         Me.ToolStripSeparator1.Name = "ToolStripSeparator1"
         Me.ToolStripSeparator1.Size = New System.Drawing.Size(201, 6)
         '
-        'ToolStripMenuItem1
+        'OpenEasySystemUtilityToolStripMenuItem
         '
-        Me.ToolStripMenuItem1.Name = "ToolStripMenuItem1"
-        Me.ToolStripMenuItem1.Size = New System.Drawing.Size(204, 22)
-        Me.ToolStripMenuItem1.Text = "Open Easy System Utility"
+        Me.OpenEasySystemUtilityToolStripMenuItem.Name = "OpenEasySystemUtilityToolStripMenuItem"
+        Me.OpenEasySystemUtilityToolStripMenuItem.Size = New System.Drawing.Size(204, 22)
+        Me.OpenEasySystemUtilityToolStripMenuItem.Text = "Open Easy System Utility"
         '
         'ExitEasySystemUtilityToolStripMenuItem
         '
@@ -164,7 +164,7 @@ Partial Class Form1
         '
         'NotifyIcon1
         '
-        Me.NotifyIcon1.ContextMenuStrip = Me.ContextMenuStrip1
+        Me.NotifyIcon1.ContextMenuStrip = Me.System_Tray_ContextMenuStrip
         Me.NotifyIcon1.Icon = CType(resources.GetObject("NotifyIcon1.Icon"), System.Drawing.Icon)
         Me.NotifyIcon1.Text = "Easy System Utility"
         Me.NotifyIcon1.Visible = True
@@ -492,34 +492,34 @@ Partial Class Form1
         Me.DidYouKnowTimer.Enabled = True
         Me.DidYouKnowTimer.Interval = 10000
         '
-        'Button1
+        'Print_Control_Texts_Button
         '
-        Me.Button1.Location = New System.Drawing.Point(1029, 156)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(75, 23)
-        Me.Button1.TabIndex = 38
-        Me.Button1.Text = "translate"
-        Me.Button1.UseVisualStyleBackColor = True
-        Me.Button1.Visible = False
+        Me.Print_Control_Texts_Button.Location = New System.Drawing.Point(1029, 156)
+        Me.Print_Control_Texts_Button.Name = "Print_Control_Texts_Button"
+        Me.Print_Control_Texts_Button.Size = New System.Drawing.Size(75, 23)
+        Me.Print_Control_Texts_Button.TabIndex = 38
+        Me.Print_Control_Texts_Button.Text = "translate"
+        Me.Print_Control_Texts_Button.UseVisualStyleBackColor = True
+        Me.Print_Control_Texts_Button.Visible = False
         '
-        'RichTextBox1
+        'Control_Texts_RichTextBox
         '
-        Me.RichTextBox1.Location = New System.Drawing.Point(1426, 257)
-        Me.RichTextBox1.Name = "RichTextBox1"
-        Me.RichTextBox1.Size = New System.Drawing.Size(405, 267)
-        Me.RichTextBox1.TabIndex = 39
-        Me.RichTextBox1.Text = ""
-        Me.RichTextBox1.Visible = False
+        Me.Control_Texts_RichTextBox.Location = New System.Drawing.Point(1426, 257)
+        Me.Control_Texts_RichTextBox.Name = "Control_Texts_RichTextBox"
+        Me.Control_Texts_RichTextBox.Size = New System.Drawing.Size(405, 267)
+        Me.Control_Texts_RichTextBox.TabIndex = 39
+        Me.Control_Texts_RichTextBox.Text = ""
+        Me.Control_Texts_RichTextBox.Visible = False
         '
-        'Settings_Language_ComboBox1
+        'Settings_Language_Code_ComboBox
         '
-        Me.Settings_Language_ComboBox1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.Settings_Language_ComboBox1.FormattingEnabled = True
-        Me.Settings_Language_ComboBox1.Items.AddRange(New Object() {"EN", "AR", "IT", "PL", "FR", "DE", "ES"})
-        Me.Settings_Language_ComboBox1.Location = New System.Drawing.Point(879, 4)
-        Me.Settings_Language_ComboBox1.Name = "Settings_Language_ComboBox1"
-        Me.Settings_Language_ComboBox1.Size = New System.Drawing.Size(50, 21)
-        Me.Settings_Language_ComboBox1.TabIndex = 31
+        Me.Settings_Language_Code_ComboBox.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.Settings_Language_Code_ComboBox.FormattingEnabled = True
+        Me.Settings_Language_Code_ComboBox.Items.AddRange(New Object() {"EN", "AR", "IT", "PL", "FR", "DE", "ES"})
+        Me.Settings_Language_Code_ComboBox.Location = New System.Drawing.Point(879, 4)
+        Me.Settings_Language_Code_ComboBox.Name = "Settings_Language_Code_ComboBox"
+        Me.Settings_Language_Code_ComboBox.Size = New System.Drawing.Size(50, 21)
+        Me.Settings_Language_Code_ComboBox.TabIndex = 31
         '
         'Panel11
         '
@@ -566,9 +566,9 @@ Partial Class Form1
         Me.Controls.Add(Me.Main_Did_You_Know_Label)
         Me.Controls.Add(Me.Productkeys_CSProPlus_Label)
         Me.Controls.Add(Me.Panel11)
-        Me.Controls.Add(Me.Settings_Language_ComboBox1)
-        Me.Controls.Add(Me.RichTextBox1)
-        Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.Settings_Language_Code_ComboBox)
+        Me.Controls.Add(Me.Control_Texts_RichTextBox)
+        Me.Controls.Add(Me.Print_Control_Texts_Button)
         Me.Controls.Add(Me.Current_Language_Label)
         Me.Controls.Add(Me.Label93)
         Me.Controls.Add(Me.Dead_PixelTab_Main_Panel)
@@ -672,7 +672,7 @@ Partial Class Form1
         Me.Panel5.PerformLayout()
         Me.Panel3.ResumeLayout(False)
         Me.Panel3.PerformLayout()
-        Me.ContextMenuStrip1.ResumeLayout(False)
+        Me.System_Tray_ContextMenuStrip.ResumeLayout(False)
         Me.Dead_PixelTab_Main_Panel.ResumeLayout(False)
         Me.Dead_PixelTab_Main_Panel.PerformLayout()
         Me.Dead_PixelTab_Title_Panel.ResumeLayout(False)

@@ -29,7 +29,7 @@ Partial Class NotificationWindowForm
         Me.Cleaning_Tab_Results_Button = New System.Windows.Forms.Button()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.TabPage3 = New System.Windows.Forms.TabPage()
-        Me.AD_Popup_Button2 = New System.Windows.Forms.Button()
+        Me.AD_Popup_Dont_Show_Again_Button = New System.Windows.Forms.Button()
         Me.AD_Popup_Shown_Label = New System.Windows.Forms.Label()
         Me.AD_Popup_Button = New System.Windows.Forms.Button()
         Me.AD_Popup_Info_Label = New System.Windows.Forms.Label()
@@ -111,7 +111,7 @@ Partial Class NotificationWindowForm
         '
         Me.TabPage3.BackColor = System.Drawing.Color.MediumBlue
         Me.TabPage3.Controls.Add(Me.AD_Popup_No_Thanks_Label)
-        Me.TabPage3.Controls.Add(Me.AD_Popup_Button2)
+        Me.TabPage3.Controls.Add(Me.AD_Popup_Dont_Show_Again_Button)
         Me.TabPage3.Controls.Add(Me.AD_Popup_Shown_Label)
         Me.TabPage3.Controls.Add(Me.AD_Popup_Button)
         Me.TabPage3.Controls.Add(Me.AD_Popup_Info_Label)
@@ -122,16 +122,16 @@ Partial Class NotificationWindowForm
         Me.TabPage3.TabIndex = 2
         Me.TabPage3.Text = "AD Popup"
         '
-        'AD_Popup_Button2
+        'AD_Popup_Dont_Show_Again_Button
         '
-        Me.AD_Popup_Button2.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.AD_Popup_Button2.Location = New System.Drawing.Point(242, 96)
-        Me.AD_Popup_Button2.Name = "AD_Popup_Button2"
-        Me.AD_Popup_Button2.Size = New System.Drawing.Size(124, 39)
-        Me.AD_Popup_Button2.TabIndex = 4
-        Me.AD_Popup_Button2.Text = "Dont Show This Offer Again"
-        Me.AD_Popup_Button2.UseVisualStyleBackColor = True
-        Me.AD_Popup_Button2.Visible = False
+        Me.AD_Popup_Dont_Show_Again_Button.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.AD_Popup_Dont_Show_Again_Button.Location = New System.Drawing.Point(242, 96)
+        Me.AD_Popup_Dont_Show_Again_Button.Name = "AD_Popup_Dont_Show_Again_Button"
+        Me.AD_Popup_Dont_Show_Again_Button.Size = New System.Drawing.Size(124, 39)
+        Me.AD_Popup_Dont_Show_Again_Button.TabIndex = 4
+        Me.AD_Popup_Dont_Show_Again_Button.Text = "Dont Show This Offer Again"
+        Me.AD_Popup_Dont_Show_Again_Button.UseVisualStyleBackColor = True
+        Me.AD_Popup_Dont_Show_Again_Button.Visible = False
         '
         'AD_Popup_Shown_Label
         '
@@ -335,6 +335,6 @@ Partial Class NotificationWindowForm
     Friend WithEvents Feedback_Popup_Title_Label As Label
     Friend WithEvents AD_Popup_Shown_Label As Label
     Friend WithEvents Cleaning_Tab_Results_Button As Button
-    Friend WithEvents AD_Popup_Button2 As Button
+    Friend WithEvents AD_Popup_Dont_Show_Again_Button As Button
     Friend WithEvents AD_Popup_No_Thanks_Label As Label
 End Class

@@ -72,7 +72,7 @@ Public Class NotificationWindowForm
 
     End Sub
 
-    Private Sub AD_Popup_Button2_Click(sender As Object, e As EventArgs) Handles AD_Popup_Button2.Click
+    Private Sub AD_Popup_Dont_Show_Again_Button_Click(sender As Object, e As EventArgs) Handles AD_Popup_Dont_Show_Again_Button.Click
 
         Dim configFilePath As String = Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData) & "\ValdaNix\Easy System Utility\notificationconfig.txt"
 
@@ -90,7 +90,7 @@ Public Class NotificationWindowForm
 
     Private Sub AD_Popup_No_Thanks_Label_Click(sender As Object, e As EventArgs) Handles AD_Popup_No_Thanks_Label.Click
 
-        ' Keep this path the same as in AD_Popup_Button2_Click.
+        ' Keep this path the same as in AD_Popup_Dont_Show_Again_Button_Click.
         Dim configFilePath As String = Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData) & "\ValdaNix\Easy System Utility\notificationconfig.txt"
 
         Directory.CreateDirectory(Path.GetDirectoryName(configFilePath))

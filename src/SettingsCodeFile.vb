@@ -55,7 +55,6 @@ Public Class SettingsCodeFile
                 outputFile.WriteLine("Run-Clean-On-Windows-Startup=False")
             End If
             'Launch Items List Settings
-            Dim includedApplications As New List(Of String)
             For Each item In Form1.Launch_Tab_ListBox.Items
                 outputFile.WriteLine("Launch-Items-List=" & item.ToString)
             Next
@@ -83,12 +82,10 @@ Public Class SettingsCodeFile
             'Selected Language
             outputFile.WriteLine("Settings-ESU-Language=" & Form1.Settings_Language_ComboBox.Text)
             'Custom Include Custom Paths
-            Dim includedCustomPaths As New List(Of String)
             For Each item In Form1.Settings_Tab_Custom_Include_Custom_Paths_ListBox.Items
                 outputFile.WriteLine("Custom-Include-Items-List=" & item.ToString)
             Next
             'Custom Exclude Custom Paths
-            Dim excludedCustomPaths As New List(Of String)
             For Each item In Form1.Settings_Tab_Custom_Exclude_Custom_Paths_ListBox.Items
                 outputFile.WriteLine("Custom-Exclude-Items-List=" & item.ToString)
             Next
@@ -150,50 +147,49 @@ Public Class SettingsCodeFile
         Try
             For Each line As String In System.IO.File.ReadLines(GlobalVariables.localappdata & "\ValdaNix\Easy System Utility\config.txt")
                 Try
-                    Dim stringFilePath As String = line
-                    Dim stringFileName As String = System.IO.Path.GetFileNameWithoutExtension(stringFilePath)
+                    Dim settingValue As String = line
                     checkconfigcontents = "True"
                     If line.Contains("Minimise-System-Tray=") Then
-                        stringFilePath = stringFilePath.Replace("Minimise-System-Tray=", "")
-                        Form1.Settings_Minimise_System_Tray_CheckBox.Checked = CBool(stringFilePath)
+                        settingValue = settingValue.Replace("Minimise-System-Tray=", "")
+                        Form1.Settings_Minimise_System_Tray_CheckBox.Checked = CBool(settingValue)
                     End If
                     ' The auto-clean and clean-on-startup keys are applied only when GlobalActivatePro
                     ' is "True". Otherwise the form keeps its current values, and the next save writes
                     ' those instead of the file's.
                     If GlobalVariables.GlobalActivatePro = "True" Then
                         If line.Contains("Auto-Clean-Enabled=") Then
-                            stringFilePath = stringFilePath.Replace("Auto-Clean-Enabled=", "")
-                            Form1.Settings_AutoClean_CheckBox.Checked = CBool(stringFilePath)
+                            settingValue = settingValue.Replace("Auto-Clean-Enabled=", "")
+                            Form1.Settings_AutoClean_CheckBox.Checked = CBool(settingValue)
                         End If
                         If line.Contains("Auto-Clean-Task-ComboBox=") Then
-                            stringFilePath = stringFilePath.Replace("Auto-Clean-Task-ComboBox=", "")
-                            Form1.Settings_AutoClean_Task_ComboBox.Text = stringFilePath
+                            settingValue = settingValue.Replace("Auto-Clean-Task-ComboBox=", "")
+                            Form1.Settings_AutoClean_Task_ComboBox.Text = settingValue
                         End If
                         If line.Contains("Auto-Clean-Task-Time=") Then
-                            stringFilePath = stringFilePath.Replace("Auto-Clean-Task-Time=", "")
-                            Form1.Settings_AutoClean_DateTimePicker.Value = CDate(stringFilePath)
-                            GlobalVariables.GlobalAutoCleanTaskTime = stringFilePath
+                            settingValue = settingValue.Replace("Auto-Clean-Task-Time=", "")
+                            Form1.Settings_AutoClean_DateTimePicker.Value = CDate(settingValue)
+                            GlobalVariables.GlobalAutoCleanTaskTime = settingValue
                         End If
                         If line.Contains("Run-Clean-On-Windows-Startup=") Then
-                            stringFilePath = stringFilePath.Replace("Run-Clean-On-Windows-Startup=", "")
-                            Form1.Settings_Clean_On_Windows_Startup_CheckBox.Checked = CBool(stringFilePath)
+                            settingValue = settingValue.Replace("Run-Clean-On-Windows-Startup=", "")
+                            Form1.Settings_Clean_On_Windows_Startup_CheckBox.Checked = CBool(settingValue)
                         End If
                     End If
                     If line.Contains("Launch-Items-List=") Then
-                        stringFilePath = stringFilePath.Replace("Launch-Items-List=", "")
+                        settingValue = settingValue.Replace("Launch-Items-List=", "")
                         ' Items are appended without clearing the list first, so a second load adds
                         ' duplicates.
-                        Form1.Launch_Tab_ListBox.Items.Add(stringFilePath)
+                        Form1.Launch_Tab_ListBox.Items.Add(settingValue)
                         ' Each item is inserted at index 0, so the menu shows launch items in the
                         ' reverse of file order.
-                        Form1.ContextMenuStrip1.Items.Insert(0, New ToolStripMenuItem(stringFilePath))
+                        Form1.System_Tray_ContextMenuStrip.Items.Insert(0, New ToolStripMenuItem(settingValue))
                     End If
                     If line.Contains("Clean-Items-List-Checked=") Then
-                        stringFilePath = stringFilePath.Replace("Clean-Items-List-Checked=", "")
+                        settingValue = settingValue.Replace("Clean-Items-List-Checked=", "")
                         ' FindString matches the first item starting with the text, ignoring case, not
                         ' only an exact name.
-                        Dim targetIndex As Integer = Form1.Clean_Tab_CheckedListBox.FindString(stringFilePath)
-                        Dim targetIndex2 As Integer = Form1.Clean_Tab_Software_CheckedListBox.FindString(stringFilePath)
+                        Dim targetIndex As Integer = Form1.Clean_Tab_CheckedListBox.FindString(settingValue)
+                        Dim targetIndex2 As Integer = Form1.Clean_Tab_Software_CheckedListBox.FindString(settingValue)
                         If targetIndex <> -1 Then
                             Form1.Clean_Tab_CheckedListBox.SetItemChecked(targetIndex, True) ' Sets the item as checked
                         End If
@@ -202,62 +198,62 @@ Public Class SettingsCodeFile
                         End If
                     End If
                     If line.Contains("ESU-Start-With-Windows=") Then
-                        stringFilePath = stringFilePath.Replace("ESU-Start-With-Windows=", "")
-                        Form1.Settings_Start_With_Windows_CheckBox.Checked = CBool(stringFilePath)
+                        settingValue = settingValue.Replace("ESU-Start-With-Windows=", "")
+                        Form1.Settings_Start_With_Windows_CheckBox.Checked = CBool(settingValue)
                     End If
                     If line.Contains("Quick-Clean-System-Tray=") Then
-                        stringFilePath = stringFilePath.Replace("Quick-Clean-System-Tray=", "")
-                        Form1.Settings_Quick_Clean_System_Tray_CheckBox.Checked = CBool(stringFilePath)
+                        settingValue = settingValue.Replace("Quick-Clean-System-Tray=", "")
+                        Form1.Settings_Quick_Clean_System_Tray_CheckBox.Checked = CBool(settingValue)
                     End If
                     If line.Contains("Settings-ESU-Language=") Then
-                        stringFilePath = stringFilePath.Replace("Settings-ESU-Language=", "")
-                        Form1.Settings_Language_ComboBox.Text = stringFilePath
+                        settingValue = settingValue.Replace("Settings-ESU-Language=", "")
+                        Form1.Settings_Language_ComboBox.Text = settingValue
                         ' Unlisted language names leave the two-letter combo unchanged.
-                        If stringFilePath = "English" Then
-                            Form1.Settings_Language_ComboBox1.Text = "EN"
+                        If settingValue = "English" Then
+                            Form1.Settings_Language_Code_ComboBox.Text = "EN"
                         End If
-                        If stringFilePath = "Arabic" Then
-                            Form1.Settings_Language_ComboBox1.Text = "AR"
+                        If settingValue = "Arabic" Then
+                            Form1.Settings_Language_Code_ComboBox.Text = "AR"
                         End If
-                        If stringFilePath = "Italian" Then
-                            Form1.Settings_Language_ComboBox1.Text = "IT"
+                        If settingValue = "Italian" Then
+                            Form1.Settings_Language_Code_ComboBox.Text = "IT"
                         End If
-                        If stringFilePath = "Polish" Then
-                            Form1.Settings_Language_ComboBox1.Text = "PL"
+                        If settingValue = "Polish" Then
+                            Form1.Settings_Language_Code_ComboBox.Text = "PL"
                         End If
-                        If stringFilePath = "French" Then
-                            Form1.Settings_Language_ComboBox1.Text = "FR"
+                        If settingValue = "French" Then
+                            Form1.Settings_Language_Code_ComboBox.Text = "FR"
                         End If
-                        If stringFilePath = "German" Then
-                            Form1.Settings_Language_ComboBox1.Text = "DE"
+                        If settingValue = "German" Then
+                            Form1.Settings_Language_Code_ComboBox.Text = "DE"
                         End If
-                        If stringFilePath = "Spanish" Then
-                            Form1.Settings_Language_ComboBox1.Text = "ES"
+                        If settingValue = "Spanish" Then
+                            Form1.Settings_Language_Code_ComboBox.Text = "ES"
                         End If
                     End If
                     If line.Contains("Custom-Include-Items-List=") Then
-                        stringFilePath = stringFilePath.Replace("Custom-Include-Items-List=", "")
-                        Form1.Settings_Tab_Custom_Include_Custom_Paths_ListBox.Items.Add(stringFilePath)
+                        settingValue = settingValue.Replace("Custom-Include-Items-List=", "")
+                        Form1.Settings_Tab_Custom_Include_Custom_Paths_ListBox.Items.Add(settingValue)
                     End If
                     If line.Contains("Custom-Exclude-Items-List=") Then
-                        stringFilePath = stringFilePath.Replace("Custom-Exclude-Items-List=", "")
-                        Form1.Settings_Tab_Custom_Exclude_Custom_Paths_ListBox.Items.Add(stringFilePath)
+                        settingValue = settingValue.Replace("Custom-Exclude-Items-List=", "")
+                        Form1.Settings_Tab_Custom_Exclude_Custom_Paths_ListBox.Items.Add(settingValue)
                     End If
                     If line.Contains("EnableAnalytics=") Then
-                        stringFilePath = stringFilePath.Replace("EnableAnalytics=", "")
-                        Form1.Settings_Share_Usage_Analytics_CheckBox.Checked = CBool(stringFilePath)
+                        settingValue = settingValue.Replace("EnableAnalytics=", "")
+                        Form1.Settings_Share_Usage_Analytics_CheckBox.Checked = CBool(settingValue)
                     End If
                     If line.Contains("APU=") Then
-                        stringFilePath = stringFilePath.Replace("APU=", "")
-                        GlobalVariables.adpopupdate = stringFilePath
+                        settingValue = settingValue.Replace("APU=", "")
+                        GlobalVariables.adpopupdate = settingValue
                     End If
                     If line.Contains("APU2=") Then
-                        stringFilePath = stringFilePath.Replace("APU2=", "")
-                        GlobalVariables.feedbackpopupdate = stringFilePath
+                        settingValue = settingValue.Replace("APU2=", "")
+                        GlobalVariables.feedbackpopupdate = settingValue
                     End If
                     If line.Contains("APU3=") Then
-                        stringFilePath = stringFilePath.Replace("APU3=", "")
-                        GlobalVariables.pushadpopup = stringFilePath
+                        settingValue = settingValue.Replace("APU3=", "")
+                        GlobalVariables.pushadpopup = settingValue
                     End If
                 Catch ex As Exception
                     ' A line that cannot be read is skipped, and the lines after it still load.

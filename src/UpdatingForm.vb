@@ -86,11 +86,11 @@ Public Class UpdatingForm
         Form1.NotifyIcon1.Dispose()
         End
     End Sub
-    Private Sub NewUpdateForm_MouseDown(sender As Object, e As MouseEventArgs) Handles MyBase.MouseDown
+    Private Sub UpdatingForm_MouseDown(sender As Object, e As MouseEventArgs) Handles MyBase.MouseDown
         startPoint = e.Location
     End Sub
 
-    Private Sub NewUpdateForm_MouseMove(sender As Object, e As MouseEventArgs) Handles MyBase.MouseMove
+    Private Sub UpdatingForm_MouseMove(sender As Object, e As MouseEventArgs) Handles MyBase.MouseMove
         If e.Button = MouseButtons.Left Then
             Me.Location = New Point(Me.Left + e.X - startPoint.X, Me.Top + e.Y - startPoint.Y)
         End If

@@ -44,7 +44,7 @@ Public Class FilesTests
                 File.WriteAllText(lockedFile, "x")
                 mainForm.Unlocker_Tab_Files_Unlock_Files_ListBox.Items.Add(lockedFile)
                 Raise(mainForm.Unlocker_Tab_Bulk_Unlock_Files_Button, "Click")
-                Assert.True(mainForm.Unlocker_Tab_Unlock_Files_Finished_Label2.Visible)
+                Assert.True(mainForm.Unlocker_Tab_Unlock_Files_Bulk_Finished_Label.Visible)
                 Assert_Host_Logged("cmd /c takeown /f " & lockedFile & " && icacls " & lockedFile & " /grant " & Environment.UserName & ":F")
             End Sub)
     End Sub
@@ -102,10 +102,10 @@ Public Class FilesTests
                 mainForm.Unlocker_Tab_Bulk_Image_Dimensions_Width_TextBox.Text = "60"
                 mainForm.Unlocker_Tab_Bulk_Image_Dimensions_Height_TextBox.Text = "40"
                 mainForm.Unlocker_Tab_Bulk_Image_Resample_ComboBox.Text = "Bicubic"
-                Raise(mainForm.Unlocker_Tab_Image_Reduce_Size_Button2, "Click")
+                Raise(mainForm.Unlocker_Tab_Image_Bulk_Reduce_Size_Button, "Click")
                 mainForm.Unlocker_Tab_Bulk_Image_Dimensions_CheckBox.Checked = False
                 mainForm.Unlocker_Tab_Bulk_Image_Resample_ComboBox.Text = "Default"
-                Assert.True(mainForm.Unlocker_Tab_Image_Reduce_Size_Finish_Label2.Visible)
+                Assert.True(mainForm.Unlocker_Tab_Image_Bulk_Reduce_Size_Finish_Label.Visible)
                 Using result = Image.FromFile(reduced)
                     Assert.Equal(New Size(60, 40), result.Size)
                 End Using
@@ -126,7 +126,7 @@ Public Class FilesTests
                 mainForm.Unlocker_Tab_Watermark_Bulk_Colour_PictureBox.BackColor = Color.White
                 mainForm.Unlocker_Tab_Watermark_Bulk_Opacity_TrackBar.Value = 100
                 Raise(mainForm.Unlocker_Tab_Watermark_Apply_Button, "Click")
-                Assert.True(mainForm.Label52.Visible)
+                Assert.True(mainForm.Unlocker_Tab_Watermark_Finished_Label.Visible)
                 Using marked As New Bitmap(Path.Combine(Path.GetDirectoryName(photo), "dark-watermark.png"))
                     Dim lightPixels = Aggregate x In Enumerable.Range(100, 200), y In Enumerable.Range(50, 100) Where marked.GetPixel(x, y).R > 128 Into Count()
                     Dim cornerPixel = marked.GetPixel(2, 2)

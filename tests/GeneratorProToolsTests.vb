@@ -31,7 +31,7 @@ Public Class GeneratorProToolsTests
                 Tick_Kinds(mainForm)
                 Assert.True(Pump_Until(Function() Messages.Count = 1))
                 Messages.Clear()
-                Raise(mainForm.Home_Tab_Quick_Link_Label5, "Click")
+                Raise(mainForm.Home_Tab_Quick_Link_Generator_Label, "Click")
                 Assert.Equal("", mainForm.Generator_Tab_Single_TextBox.Text)
                 Assert.Equal({"Tick at least one kind of character to make a password."}, Messages)
             End Sub)

@@ -13,14 +13,14 @@ Public Class SettingsTests
 
                 Dim reopened = Reopen_Main_Form()
                 Assert.Contains(program, reopened.Launch_Tab_ListBox.Items.Cast(Of String))
-                Dim trayItem = reopened.ContextMenuStrip1.Items.Cast(Of ToolStripItem).Single(Function(item) item.Text = program)
-                Raise(reopened.ContextMenuStrip1, "ItemClicked", New ToolStripItemClickedEventArgs(trayItem))
+                Dim trayItem = reopened.System_Tray_ContextMenuStrip.Items.Cast(Of ToolStripItem).Single(Function(item) item.Text = program)
+                Raise(reopened.System_Tray_ContextMenuStrip, "ItemClicked", New ToolStripItemClickedEventArgs(trayItem))
                 Assert_Host_Logged("explorer.exe " & program)
 
                 reopened.Launch_Tab_ListBox.SelectedItem = program
                 Raise(reopened.Launch_Tab_Remove_Button, "Click")
                 Assert.DoesNotContain(program, reopened.Launch_Tab_ListBox.Items.Cast(Of String))
-                Assert.DoesNotContain(program, reopened.ContextMenuStrip1.Items.Cast(Of ToolStripItem).Select(Function(item) item.Text))
+                Assert.DoesNotContain(program, reopened.System_Tray_ContextMenuStrip.Items.Cast(Of ToolStripItem).Select(Function(item) item.Text))
                 Raise(reopened.Settings_Save_Button, "Click")
             End Sub)
     End Sub

@@ -42,7 +42,7 @@ Public Class StartTests
                 Dim reopened = Reopen_Main_Form()
                 Assert.NotSame(mainForm, reopened)
                 Assert.True(reopened.Settings_Minimise_System_Tray_CheckBox.Checked)
-                Assert.True(reopened.ToolStripMenuItem2.Available)
+                Assert.True(reopened.CleanSavedSelectionToolStripMenuItem.Available)
                 Assert.Contains("/kept/out", reopened.Settings_Tab_Custom_Exclude_Custom_Paths_ListBox.Items.Cast(Of String))
                 reopened.Settings_Minimise_System_Tray_CheckBox.Checked = False
                 reopened.Settings_Quick_Clean_System_Tray_CheckBox.Checked = False

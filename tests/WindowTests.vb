@@ -27,7 +27,7 @@ Public Class WindowTests
                 Assert.Equal(Color.FromArgb(60, 130, 255), mainForm.Main_TabControl_Repair_Label.ForeColor)
                 Assert.Equal(Color.White, mainForm.Main_TabControl_Home_Label.ForeColor)
 
-                Raise(mainForm.Home_Tab_Quick_Link_Label4, "Click")
+                Raise(mainForm.Home_Tab_Quick_Link_Watermark_Label, "Click")
                 Assert.Equal(3, mainForm.Main_TabControl.SelectedIndex)
                 Assert.Equal(3, mainForm.Unlocker_TabControl.SelectedIndex)
                 Assert.Equal("Folders and Files - Watermark", mainForm.Easy_System_Utility_Main_Top_Title_Label.Text)
@@ -63,7 +63,7 @@ Public Class WindowTests
                 Raise(mainForm.Main_Minimize_Label, "Click")
                 Assert.False(mainForm.Visible)
                 Assert.False(mainForm.ShowInTaskbar)
-                mainForm.ToolStripMenuItem1.PerformClick()
+                mainForm.OpenEasySystemUtilityToolStripMenuItem.PerformClick()
                 Assert.True(mainForm.Visible)
                 Assert.Equal(FormWindowState.Normal, mainForm.WindowState)
                 mainForm.Settings_Minimise_System_Tray_CheckBox.Checked = False
