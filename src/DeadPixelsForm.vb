@@ -6,7 +6,7 @@ Public Class DeadPixelsForm
     ''' <summary>
     ''' Index 0 to 8 of the nine colours in the test tick, wrapping at both ends.
     ''' </summary>
-    Private ColorCount As Integer = "0"
+    Private ColorCount As Integer = 0
 
     ''' <summary>
     ''' "True" only between a button click and the tick it calls.
@@ -82,99 +82,90 @@ Public Class DeadPixelsForm
     ''' without advancing and clears the flag, and the later blocks then fail their test.
     ''' </summary>
     Private Sub Dead_Pixel_Test_Timer_Tick(sender As Object, e As EventArgs) Handles Dead_Pixel_Test_Timer.Tick
-        If ColorCount = "0" Then
-            Dim DeadPixelWhite As Color = Color.White
-            Me.BackColor = DeadPixelWhite
+        If ColorCount = 0 Then
+            Me.BackColor = Color.White
             If DeadPixelPreviousorNext = "False" Then
-                ColorCount = "1"
+                ColorCount = 1
                 Exit Sub
             Else
                 DeadPixelPreviousorNext = "False"
             End If
         End If
 
-        If ColorCount = "1" Then
-            Dim DeadPixelBlack As Color = Color.Black
-            Me.BackColor = DeadPixelBlack
+        If ColorCount = 1 Then
+            Me.BackColor = Color.Black
             If DeadPixelPreviousorNext = "False" Then
-                ColorCount = "2"
+                ColorCount = 2
                 Exit Sub
             Else
                 DeadPixelPreviousorNext = "False"
             End If
         End If
 
-        If ColorCount = "2" Then
-            Dim DeadPixelRed As Color = Color.Red
-            Me.BackColor = DeadPixelRed
+        If ColorCount = 2 Then
+            Me.BackColor = Color.Red
             If DeadPixelPreviousorNext = "False" Then
-                ColorCount = "3"
+                ColorCount = 3
                 Exit Sub
             Else
                 DeadPixelPreviousorNext = "False"
             End If
         End If
 
-        If ColorCount = "3" Then
-            Dim DeadPixelGreen As Color = Color.GreenYellow
-            Me.BackColor = DeadPixelGreen
+        If ColorCount = 3 Then
+            Me.BackColor = Color.GreenYellow
             If DeadPixelPreviousorNext = "False" Then
-                ColorCount = "4"
+                ColorCount = 4
                 Exit Sub
             Else
                 DeadPixelPreviousorNext = "False"
             End If
         End If
 
-        If ColorCount = "4" Then
-            Dim DeadPixelBlue As Color = Color.Blue
-            Me.BackColor = DeadPixelBlue
+        If ColorCount = 4 Then
+            Me.BackColor = Color.Blue
             If DeadPixelPreviousorNext = "False" Then
-                ColorCount = "5"
+                ColorCount = 5
                 Exit Sub
             Else
                 DeadPixelPreviousorNext = "False"
             End If
         End If
 
-        If ColorCount = "5" Then
-            Dim DeadPixelYellow As Color = Color.Yellow
-            Me.BackColor = DeadPixelYellow
+        If ColorCount = 5 Then
+            Me.BackColor = Color.Yellow
             If DeadPixelPreviousorNext = "False" Then
-                ColorCount = "6"
+                ColorCount = 6
                 Exit Sub
             Else
                 DeadPixelPreviousorNext = "False"
             End If
         End If
 
-        If ColorCount = "6" Then
-            Dim DeadPixelFuchsia As Color = Color.Fuchsia
-            Me.BackColor = DeadPixelFuchsia
+        If ColorCount = 6 Then
+            Me.BackColor = Color.Fuchsia
             If DeadPixelPreviousorNext = "False" Then
-                ColorCount = "7"
+                ColorCount = 7
                 Exit Sub
             Else
                 DeadPixelPreviousorNext = "False"
             End If
         End If
 
-        If ColorCount = "7" Then
-            Dim DeadPixelOrange As Color = Color.Orange
-            Me.BackColor = DeadPixelOrange
+        If ColorCount = 7 Then
+            Me.BackColor = Color.Orange
             If DeadPixelPreviousorNext = "False" Then
-                ColorCount = "8"
+                ColorCount = 8
                 Exit Sub
             Else
                 DeadPixelPreviousorNext = "False"
             End If
         End If
 
-        If ColorCount = "8" Then
-            Dim DeadPixelAqua As Color = Color.Aqua
-            Me.BackColor = DeadPixelAqua
+        If ColorCount = 8 Then
+            Me.BackColor = Color.Aqua
             If DeadPixelPreviousorNext = "False" Then
-                ColorCount = "0"
+                ColorCount = 0
                 Exit Sub
             Else
                 DeadPixelPreviousorNext = "False"
@@ -190,8 +181,8 @@ Public Class DeadPixelsForm
     Private Sub Dead_Pixel_Fixer_Back_Button_Click(sender As Object, e As EventArgs) Handles Dead_Pixel_Fixer_Back_Button.Click
         DeadPixelPreviousorNext = "True"
         ColorCount = (ColorCount + 8) Mod 9
-        If ColorCount = "0" Then
-            ColorCount = "8"
+        If ColorCount = 0 Then
+            ColorCount = 8
             Dead_Pixel_Test_Timer_Tick(Dead_Pixel_Test_Timer, Nothing)
         Else
             ColorCount -= 1
@@ -219,8 +210,8 @@ Public Class DeadPixelsForm
     Private Sub Dead_Pixel_Fixer_Next_Button_Click(sender As Object, e As EventArgs) Handles Dead_Pixel_Fixer_Next_Button.Click
         DeadPixelPreviousorNext = "True"
         Dead_Pixel_Test_Timer_Tick(Dead_Pixel_Test_Timer, Nothing)
-        If ColorCount = "8" Then
-            ColorCount = "0"
+        If ColorCount = 8 Then
+            ColorCount = 0
         Else
             ColorCount += 1
         End If

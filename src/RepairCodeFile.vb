@@ -316,20 +316,20 @@ Public Class RepairCodeFile
     ''' </summary>
     Public Shared Async Function Repair_Tab_Attempt_Repair_System_Files_Async() As Task
         Dim scanSystemFiles = Async Function()
-                                  Dim DCIMcmd As New Process
+                                  Dim sfcCmd As New Process
                                   Dim psi As New ProcessStartInfo("cmd", "/c sfc /scannow") With {
                                       .UseShellExecute = False,
                                       .RedirectStandardOutput = True,
                                       .RedirectStandardError = True,
                                       .CreateNoWindow = False
                                   }
-                                  DCIMcmd.StartInfo = psi
+                                  sfcCmd.StartInfo = psi
                                   ' The output lines arrive on another thread, where Form1 would be another
                                   ' default instance, so the shown form is kept here.
                                   Dim shownForm As Form1 = Form1
 
                                   ' Attach the output event
-                                  AddHandler DCIMcmd.OutputDataReceived, Sub(sender, e)
+                                  AddHandler sfcCmd.OutputDataReceived, Sub(sender, e)
                                                                              If e.Data IsNot Nothing Then
                                                                                  ' Only lines shaped like "Verification 42% complete"
                                                                                  ' move the bar, which is set directly to that
@@ -344,16 +344,16 @@ Public Class RepairCodeFile
                                                                          End Sub
                                   ' The handler is empty, but BeginErrorReadLine still drains
                                   ' stderr so the scan cannot stall on a full error pipe.
-                                  AddHandler DCIMcmd.ErrorDataReceived, Sub(sender, e)
+                                  AddHandler sfcCmd.ErrorDataReceived, Sub(sender, e)
                                                                         End Sub
 
                                   ' Both handlers are attached before the Begin...ReadLine calls
                                   ' so that no early output line is missed.
-                                  DCIMcmd.Start()
-                                  DCIMcmd.BeginOutputReadLine() ' Start reading output asynchronously
-                                  DCIMcmd.BeginErrorReadLine() ' Start reading errors asynchronously
+                                  sfcCmd.Start()
+                                  sfcCmd.BeginOutputReadLine() ' Start reading output asynchronously
+                                  sfcCmd.BeginErrorReadLine() ' Start reading errors asynchronously
 
-                                  Await Task.Run(Sub() DCIMcmd.WaitForExit()) ' Wait for the process to exit
+                                  Await Task.Run(Sub() sfcCmd.WaitForExit()) ' Wait for the process to exit
 
                                   ' After process is complete, set the progress bar to 100%
                                   Form1.Invoke(Sub() Form1.Repair_Tab_Attempt_Repair_ProgressBar.Value = 100)
@@ -390,22 +390,21 @@ Public Class RepairCodeFile
                                      End Sub)
                                  Form1.Repair_Tab_Attempt_Repair_ProgressBar.Value += 1
                                  Try
-                                     Dim rundll32 As New Process With {
+                                     Dim launchProgram As New Process With {
                                          .StartInfo = New ProcessStartInfo With {
                                              .FileName = Form1.Repair_Tab_Browse_Repair_TextBox.Text,
                                              .WindowStyle = ProcessWindowStyle.Normal,
                                              .UseShellExecute = True,
                                              .Verb = "runas",
                                              .Arguments = "/user:Administrator"}}
-                                     rundll32.Start()
+                                     launchProgram.Start()
                                      Form1.Repair_Tab_Attempt_Repair_Button_Label.Visible = True
                                      Form1.Repair_Tab_Attempt_Repair_Button_Label.Text = "Almost Done. Attempting To Launch the program. Try launching it manually if it fails :)"
                                      Form1.Repair_Tab_Attempt_Repair_ProgressBar.Value += 1
                                      ' Stopping before changing Interval restarts the countdown
-                                     ' from zero. The string "15000" is converted to 15000
-                                     ' milliseconds.
+                                     ' from zero.
                                      Form1.Timer_Task.Stop()
-                                     Form1.Timer_Task.Interval = "15000"
+                                     Form1.Timer_Task.Interval = 15000
                                      Form1.Timer_Task.Start()
                                  Catch ex As Exception
                                      Form1.Info_RichTextBox.Text += "Error: Failed to launch the program. Try launching it manually and see if the fixes helped :)" & Environment.NewLine
@@ -422,23 +421,23 @@ Public Class RepairCodeFile
                               ' The Task.Run steps run on other threads, where Form1 would be another
                               ' default instance, so they write to the shown form kept here.
                               Dim shownForm As Form1 = Form1
-                              Dim rundll32 As New Process
+                              Dim netUserCmd As New Process
                               ' The name is quoted, so a name with a space stays one argument.
                               Dim psi As New ProcessStartInfo("cmd.exe", " /c net user """ & SystemInformation.UserName & """") With {
                                   .UseShellExecute = False,
                                   .RedirectStandardOutput = True,
                                   .CreateNoWindow = True
                               }
-                              rundll32.StartInfo = psi
+                              netUserCmd.StartInfo = psi
                               Await Task.Run(
                                   Sub()
-                                      rundll32.Start() : rundll32.WaitForExit()
+                                      netUserCmd.Start() : netUserCmd.WaitForExit()
                                   End Sub)
                               Form1.Repair_Tab_Attempt_Repair_ProgressBar.Value += 1
                               Dim output As String
                               ' Output is read only after exit. The reader is disposed by Using
                               ' once the text is read.
-                              Using reader As StreamReader = rundll32.StandardOutput
+                              Using reader As StreamReader = netUserCmd.StandardOutput
                                   output = reader.ReadToEnd()
                               End Using
                               ' "net user" lists local group memberships with a leading "*", so
@@ -452,7 +451,7 @@ Public Class RepairCodeFile
                               If output.Contains("Password last set") Then
                                   Dim propertyString As String = "Password last set           "
                                   Dim propertyIndex As Integer = InStr(output, propertyString)
-                                  Dim propertyValue As String = output.Substring(propertyIndex + propertyString.Length - 0)
+                                  Dim propertyValue As String = output.Substring(propertyIndex + propertyString.Length)
                                   Dim spaceIndex As Integer = propertyValue.IndexOf(" ")
                                   ' Text up to the first space keeps only the date part of the
                                   ' "Password last set" value and drops the time.
@@ -514,11 +513,11 @@ Public Class RepairCodeFile
                                           ' usable by the current user; 53,687,091,200 bytes /
                                           ' 1024 / 1024 / 1024 = 50 GB.
                                           Dim freeSpaceInGB As Double = windowsDrive.AvailableFreeSpace / 1024 / 1024 / 1024
-                                          If freeSpaceInGB < "40" Then
+                                          If freeSpaceInGB < 40 Then
                                               shownForm.Invoke(Sub() shownForm.Info_RichTextBox.Text += "Disk space low on your Windows Drive, free up some space as this could be the reason your game keeps crashing." & Environment.NewLine)
 
                                           End If
-                                          If freeSpaceInGB > "40" Then
+                                          If freeSpaceInGB > 40 Then
                                               shownForm.Invoke(Sub() shownForm.Info_RichTextBox.Text += "Windows Drive Disk Space: Good :)" & Environment.NewLine)
                                           End If
                                       End If
@@ -533,11 +532,11 @@ Public Class RepairCodeFile
                                   Sub()
                                       If gameDrive.IsReady Then
                                           Dim freeSpaceInGB As Double = gameDrive.AvailableFreeSpace / 1024 / 1024 / 1024
-                                          If freeSpaceInGB < "40" Then
+                                          If freeSpaceInGB < 40 Then
                                               shownForm.Invoke(Sub() shownForm.Info_RichTextBox.Text += "Disk space low on the drive the game is installed on, free up some up as this could be the reason your game keeps crashing." & Environment.NewLine)
 
                                           End If
-                                          If freeSpaceInGB > "40" Then
+                                          If freeSpaceInGB > 40 Then
                                               shownForm.Invoke(Sub() shownForm.Info_RichTextBox.Text += "Game Drive Disk Space: Good :)" & Environment.NewLine)
                                           End If
                                       End If
@@ -625,12 +624,10 @@ Public Class RepairCodeFile
                                           {"NortonSecurity", "Norton Security"}
                                       }
                                       For Each antivirus In antiviruses
-                                          Dim Process_Name As String = antivirus.Key
-                                          Dim Antivirus_Name As String = antivirus.Value
                                           ' More than one running instance still gives a single
                                           ' message per entry.
-                                          If System.Diagnostics.Process.GetProcessesByName(Process_Name).Length > 0 Then
-                                              shownForm.Invoke(Sub() shownForm.Info_RichTextBox.Text += Antivirus_Name & " is running and could be causing problems, put " & Antivirus_Name & " into a silent/game mode or make sure the game is added to the allow list." & Environment.NewLine)
+                                          If System.Diagnostics.Process.GetProcessesByName(antivirus.Key).Length > 0 Then
+                                              shownForm.Invoke(Sub() shownForm.Info_RichTextBox.Text += antivirus.Value & " is running and could be causing problems, put " & antivirus.Value & " into a silent/game mode or make sure the game is added to the allow list." & Environment.NewLine)
                                           End If
                                       Next
                                   End Sub)
