@@ -52,7 +52,7 @@ Public Class NotificationWindowForm
 
     Private Sub AD_Popup_PictureBox_Click(sender As Object, e As EventArgs) Handles AD_Popup_PictureBox.Click
 
-        Process.Start("explorer.exe", GlobalVariables.GlobalADSiteURL)
+        Process.Start("explorer.exe", globalvariables.GlobalADSiteURL)
 
     End Sub
 

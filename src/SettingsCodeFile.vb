@@ -2,8 +2,8 @@ Public Class SettingsCodeFile
     Public Shared Sub SaveSettingsSub()
         ' CreateDirectory does nothing if the folder already exists, so it is safe to run on every
         ' save.
-        IO.Directory.CreateDirectory(GlobalVariables.localappdata & "\ValdaNix\Easy System Utility\")
-        Dim path As String = GlobalVariables.localappdata & "\ValdaNix\Easy System Utility\config.txt"
+        IO.Directory.CreateDirectory(globalvariables.localappdata & "\ValdaNix\Easy System Utility\")
+        Dim path As String = globalvariables.localappdata & "\ValdaNix\Easy System Utility\config.txt"
         ' The StreamWriter replaces the whole file, so every setting must be written on each save.
         Using outputFile As New System.IO.StreamWriter(path)
             'Minimise to System Tray
@@ -28,21 +28,21 @@ Public Class SettingsCodeFile
                     ' The date is written and read back (CDate) in the current culture's format,
                     ' so the file must be read under the same culture it was written in.
                     outputFile.WriteLine("Auto-Clean-Task-Time=" & dt)
-                    GlobalVariables.GlobalAutoCleanTaskTime = CStr(dt)
+                    globalvariables.GlobalAutoCleanTaskTime = CStr(dt)
                 End If
                 If Form1.Settings_AutoClean_Task_ComboBox.Text = "Weekly" Then
                     outputFile.WriteLine("Auto-Clean-Task-ComboBox=Weekly")
                     Dim wt As DateTime = Form1.Settings_AutoClean_DateTimePicker.Value
                     wt = wt.AddDays(7)
                     outputFile.WriteLine("Auto-Clean-Task-Time=" & wt)
-                    GlobalVariables.GlobalAutoCleanTaskTime = CStr(wt)
+                    globalvariables.GlobalAutoCleanTaskTime = CStr(wt)
                 End If
                 If Form1.Settings_AutoClean_Task_ComboBox.Text = "Monthly" Then
                     outputFile.WriteLine("Auto-Clean-Task-ComboBox=Monthly")
                     Dim mt As DateTime = Form1.Settings_AutoClean_DateTimePicker.Value
                     mt = mt.AddMonths(1)
                     outputFile.WriteLine("Auto-Clean-Task-Time=" & mt)
-                    GlobalVariables.GlobalAutoCleanTaskTime = CStr(mt)
+                    globalvariables.GlobalAutoCleanTaskTime = CStr(mt)
                 End If
             Else
                 outputFile.WriteLine("Auto-Clean-Enabled=False")
@@ -97,18 +97,18 @@ Public Class SettingsCodeFile
                 ' earlier is written back unchanged.
                 outputFile.WriteLine("APU=" & DateTime.Now)
             Else
-                outputFile.WriteLine("APU=" & GlobalVariables.adpopupdate)
+                outputFile.WriteLine("APU=" & globalvariables.adpopupdate)
             End If
             If NotificationWindowForm.Feedback_Popup_Shown_Label.Text = "True" Then
                 outputFile.WriteLine("APU2=" & DateTime.Now)
             Else
-                outputFile.WriteLine("APU2=" & GlobalVariables.feedbackpopupdate)
+                outputFile.WriteLine("APU2=" & globalvariables.feedbackpopupdate)
             End If
 
             ' APU3 is written only when the ad popup was shown, so in other cases the key drops
             ' out of the file.
             If NotificationWindowForm.AD_Popup_Shown_Label.Text = "True" Then
-                outputFile.WriteLine("APU3=" & GlobalVariables.pushadpopup)
+                outputFile.WriteLine("APU3=" & globalvariables.pushadpopup)
             End If
         End Using
         If Form1.Settings_Start_With_Windows_CheckBox.Checked = True Then
@@ -145,7 +145,7 @@ Public Class SettingsCodeFile
     Public Shared Sub LoadSettingsSub()
         Dim checkconfigcontents As String = "False"
         Try
-            For Each line As String In System.IO.File.ReadLines(GlobalVariables.localappdata & "\ValdaNix\Easy System Utility\config.txt")
+            For Each line As String In System.IO.File.ReadLines(globalvariables.localappdata & "\ValdaNix\Easy System Utility\config.txt")
                 Try
                     Dim settingValue As String = line
                     checkconfigcontents = "True"
@@ -156,7 +156,7 @@ Public Class SettingsCodeFile
                     ' The auto-clean and clean-on-startup keys are applied only when GlobalActivatePro
                     ' is "True". Otherwise the form keeps its current values, and the next save writes
                     ' those instead of the file's.
-                    If GlobalVariables.GlobalActivatePro = "True" Then
+                    If globalvariables.GlobalActivatePro = "True" Then
                         If line.Contains("Auto-Clean-Enabled=") Then
                             settingValue = settingValue.Replace("Auto-Clean-Enabled=", "")
                             Form1.Settings_AutoClean_CheckBox.Checked = CBool(settingValue)
@@ -168,7 +168,7 @@ Public Class SettingsCodeFile
                         If line.Contains("Auto-Clean-Task-Time=") Then
                             settingValue = settingValue.Replace("Auto-Clean-Task-Time=", "")
                             Form1.Settings_AutoClean_DateTimePicker.Value = CDate(settingValue)
-                            GlobalVariables.GlobalAutoCleanTaskTime = settingValue
+                            globalvariables.GlobalAutoCleanTaskTime = settingValue
                         End If
                         If line.Contains("Run-Clean-On-Windows-Startup=") Then
                             settingValue = settingValue.Replace("Run-Clean-On-Windows-Startup=", "")
@@ -245,15 +245,15 @@ Public Class SettingsCodeFile
                     End If
                     If line.Contains("APU=") Then
                         settingValue = settingValue.Replace("APU=", "")
-                        GlobalVariables.adpopupdate = settingValue
+                        globalvariables.adpopupdate = settingValue
                     End If
                     If line.Contains("APU2=") Then
                         settingValue = settingValue.Replace("APU2=", "")
-                        GlobalVariables.feedbackpopupdate = settingValue
+                        globalvariables.feedbackpopupdate = settingValue
                     End If
                     If line.Contains("APU3=") Then
                         settingValue = settingValue.Replace("APU3=", "")
-                        GlobalVariables.pushadpopup = settingValue
+                        globalvariables.pushadpopup = settingValue
                     End If
                 Catch ex As Exception
                     ' A line that cannot be read is skipped, and the lines after it still load.
