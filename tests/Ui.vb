@@ -38,6 +38,11 @@ Public Module Ui
         uiThread.SetApartmentState(ApartmentState.STA)
         uiThread.Start()
         ready.Wait()
+        ' At exit the UI thread ends its own loop; Mono aborting it in mid-paint can crash and hang.
+        AddHandler AppDomain.CurrentDomain.ProcessExit, Sub()
+                                                             marshalControl.BeginInvoke(New Action(AddressOf Application.ExitThread))
+                                                             uiThread.Join(10000)
+                                                         End Sub
         Return marshalControl
     End Function
 
